@@ -1,0 +1,64 @@
+Partial Class frm_Main
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents pnl_Genel_SM02 As System.Windows.Forms.Panel
+    Friend WithEvents lbl_Genel_SM02 As System.Windows.Forms.Label
+    Friend WithEvents pnl_Genel_SM01 As System.Windows.Forms.Panel
+    Friend WithEvents lbl_Genel_SM01 As System.Windows.Forms.Label
+    Friend WithEvents lbl_Genel_SM_Top As System.Windows.Forms.Label
+    Friend WithEvents pnl_Departmanlar_SlideMenu As System.Windows.Forms.Panel
+    Friend WithEvents ctm_SM_View As System.Windows.Forms.ContextMenu
+    Friend WithEvents lbl_Genel_SM11 As System.Windows.Forms.Label
+    Friend WithEvents lbl_Genel_SM08 As System.Windows.Forms.Label
+    Friend WithEvents lbl_Departmanlar_SM01 As System.Windows.Forms.Label
+    Friend WithEvents lbl_Departmanlar_SM_Top As System.Windows.Forms.Label
+    Friend WithEvents lbl_Departmanlar_SM02 As System.Windows.Forms.Label
+    Friend WithEvents lbl_Departmanlar_SM03 As System.Windows.Forms.Label
+    Friend WithEvents lbl_Departmanlar_SM04 As System.Windows.Forms.Label
+    Friend WithEvents lbl_Departmanlar_SM05 As System.Windows.Forms.Label
+    Friend WithEvents lbl_Departmanlar_SM06 As System.Windows.Forms.Label
+    Friend WithEvents lbl_Departmanlar_SM_Dummy As System.Windows.Forms.Label
+    Friend WithEvents ctm_Genel_Rapor As System.Windows.Forms.ContextMenu
+    Friend WithEvents ctm_Departmanlar_Rapor As System.Windows.Forms.ContextMenu
+    Friend WithEvents pnl_Departmanlar_SM06 As System.Windows.Forms.Panel
+    Friend WithEvents pnl_Departmanlar_SM05 As System.Windows.Forms.Panel
+    Friend WithEvents pnl_Departmanlar_SM04 As System.Windows.Forms.Panel
+    Friend WithEvents pnl_Departmanlar_SM03 As System.Windows.Forms.Panel
+    Friend WithEvents pnl_Departmanlar_SM02 As System.Windows.Forms.Panel
+    Friend WithEvents pnl_Departmanlar_SM01 As System.Windows.Forms.Panel
+    Friend WithEvents tmr_MenuOpenClose_Genel As System.Windows.Forms.Timer
+    Friend WithEvents tmr_MenuOpenClose_Departmanlar As System.Windows.Forms.Timer
+    Friend WithEvents lbl_Kullanicilar_SM01 As System.Windows.Forms.Label
+    Friend WithEvents pnl_Kullanicilar_SM01 As System.Windows.Forms.Panel
+    Friend WithEvents lbl_Kullanicilar_SM02 As System.Windows.Forms.Label
+    Friend WithEvents pnl_Kullanicilar_SM02 As System.Windows.Forms.Panel
+    Friend WithEvents lbl_Kullanicilar_SM03 As System.Windows.Forms.Label
+    Friend WithEvents pnl_Kullanicilar_SM03 As System.Windows.Forms.Panel
+    Friend WithEvents lbl_Kullanicilar_SM04 As System.Windows.Forms.Label
+    Friend WithEvents pnl_Kullanicilar_SM04 As System.Windows.Forms.Panel
+    Friend WithEvents ctm_Kullanicilar_Rapor As System.Windows.Forms.ContextMenu
+    Friend WithEvents tmr_MenuOpenClose_Kullanicilar As System.Windows.Forms.Timer
+    Friend WithEvents pnl_Kullanicilar_SlideMenu As System.Windows.Forms.Panel
+    Friend WithEvents lbl_Kullanicilar_SM_Top As System.Windows.Forms.Label
+    Friend WithEvents pnl_Dahililer_SlideMenu As System.Windows.Forms.Panel
+    Friend WithEvents pnl_Dahililer_Bottom As System.Windows.Forms.Panel
+    Friend WithEvents ctm_Dahililer_Rapor As System.Windows.Forms.ContextMenu
+    Friend WithEvents tmr_MenuOpenClose_Dahililer As System.Windows.Forms.Timer
+    Friend WithEvents pnl_Dahililer_SM04 As System.Windows.Forms.Panel
+    Friend WithEvents lbl_Dahililer_SM04 As System.Windows.Forms.Label
+    Friend WithEvents pnl_Dahililer_SM03 As System.Windows.Forms.Panel
+    Friend WithEvents lbl_Dahililer_SM03 As System.Windows.Forms.Label
+    Friend WithEvents pnl_Dahililer_SM02 As System.Windows.Forms.Panel
+    Friend WithEvents lbl_Dahililer_SM02 As System.Windows.Forms.Label
+    Friend WithEvents pnl_Dahililer_SM01 As System.Windows.Forms.Panel
+    Friend WithEvents lbl_Dahililer_SM01 As System.Windows.Forms.Label
+    Friend WithEvents lbl_Dahililer_SM_Top As System.Windows.Forms.Label
+    Friend WithEvents lbl_Kullanicilar_SM_Dummy As System.Windows.Forms.Label
+    Friend WithEvents lbl_Dahililer_SM_Dummy As System.Windows.Forms.Label
+    Friend WithEvents pnl_Hatlar_SlideMenu As System.Windows.Forms.Panel
+    Friend WithEvents lbl_Hatlar_SM_Top As System.Windows.Forms.Label
+    Friend WithEvents lbl_Hatlar_SM01 As System.Windows.Forms.Label
+    Friend WithEvents pnl_Hatlar_SM01 As System.Windows.Forms.Panel
+    Friend WithEvents lbl_Hatlar_SM02 As System.Windows.Forms.Label
+
+End Class

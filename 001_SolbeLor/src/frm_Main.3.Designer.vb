@@ -1,0 +1,64 @@
+Partial Class frm_Main
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents clb_Departmanlar_Rapor2_Departmanlar As System.Windows.Forms.CheckedListBox
+    Friend WithEvents btn_Departmanlar_Rapor3_RaporAl As System.Windows.Forms.Button
+    Friend WithEvents grb_Departmanlar_Rapor3_Departmanlar As System.Windows.Forms.GroupBox
+    Friend WithEvents clb_Departmanlar_Rapor3_Departmanlar As System.Windows.Forms.CheckedListBox
+    Friend WithEvents grb_Departmanlar_Rapor4_AramaAdedi As System.Windows.Forms.GroupBox
+    Friend WithEvents txt_Departmanlar_Rapor4_AramaAdedi As System.Windows.Forms.TextBox
+    Friend WithEvents grb_Departmanlar_Rapor4_AramaYonu As System.Windows.Forms.GroupBox
+    Friend WithEvents rad_Departmanlar_Rapor4_YonIcdis As System.Windows.Forms.RadioButton
+    Friend WithEvents rad_Departmanlar_Rapor4_YonIc As System.Windows.Forms.RadioButton
+    Friend WithEvents rad_Departmanlar_Rapor4_YonDis As System.Windows.Forms.RadioButton
+    Friend WithEvents grb_Departmanlar_Rapor4_AramaTipi As System.Windows.Forms.GroupBox
+    Friend WithEvents chk_Departmanlar_Rapor4_TelekomServisleri As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_Departmanlar_Rapor4_MesajServisleri As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_Departmanlar_Rapor4_ISPServisleri As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_Departmanlar_Rapor4_UcretsizServisler As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_Departmanlar_Rapor4_CepTelefonu As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_Departmanlar_Rapor4_Milletlerarasi As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_Departmanlar_Rapor4_Sehirlerarasi As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_Departmanlar_Rapor4_Sehirici As System.Windows.Forms.CheckBox
+    Friend WithEvents btn_Departmanlar_Rapor4_RaporAl As System.Windows.Forms.Button
+    Friend WithEvents grb_Departmanlar_Rapor4_TarihAraligi As System.Windows.Forms.GroupBox
+    Friend WithEvents dtp_Departmanlar_Rapor4_Tarih2 As System.Windows.Forms.DateTimePicker
+    Friend WithEvents dtp_Departmanlar_Rapor4_Tarih1 As System.Windows.Forms.DateTimePicker
+    Friend WithEvents grb_Departmanlar_Rapor4_Departmanlar As System.Windows.Forms.GroupBox
+    Friend WithEvents clb_Departmanlar_Rapor4_Departmanlar As System.Windows.Forms.CheckedListBox
+    Friend WithEvents grb_Departmanlar_Rapor5_AramaAdedi As System.Windows.Forms.GroupBox
+    Friend WithEvents txt_Departmanlar_Rapor5_AramaAdedi As System.Windows.Forms.TextBox
+    Friend WithEvents grb_Departmanlar_Rapor5_AramaYonu As System.Windows.Forms.GroupBox
+    Friend WithEvents rad_Departmanlar_Rapor5_YonIcdis As System.Windows.Forms.RadioButton
+    Friend WithEvents rad_Departmanlar_Rapor5_YonIc As System.Windows.Forms.RadioButton
+    Friend WithEvents rad_Departmanlar_Rapor5_YonDis As System.Windows.Forms.RadioButton
+    Friend WithEvents grb_Departmanlar_Rapor5_AramaTipi As System.Windows.Forms.GroupBox
+    Friend WithEvents chk_Departmanlar_Rapor5_TelekomServisleri As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_Departmanlar_Rapor5_MesajServisleri As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_Departmanlar_Rapor5_ISPServisleri As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_Departmanlar_Rapor5_UcretsizServisler As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_Departmanlar_Rapor5_CepTelefonu As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_Departmanlar_Rapor5_Milletlerarasi As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_Departmanlar_Rapor5_Sehirlerarasi As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_Departmanlar_Rapor5_Sehirici As System.Windows.Forms.CheckBox
+    Friend WithEvents btn_Departmanlar_Rapor5_RaporAl As System.Windows.Forms.Button
+    Friend WithEvents grb_Departmanlar_Rapor5_TarihAraligi As System.Windows.Forms.GroupBox
+    Friend WithEvents dtp_Departmanlar_Rapor5_Tarih2 As System.Windows.Forms.DateTimePicker
+    Friend WithEvents dtp_Departmanlar_Rapor5_Tarih1 As System.Windows.Forms.DateTimePicker
+    Friend WithEvents grb_Departmanlar_Rapor5_Departmanlar As System.Windows.Forms.GroupBox
+    Friend WithEvents clb_Departmanlar_Rapor5_Departmanlar As System.Windows.Forms.CheckedListBox
+    Friend WithEvents grb_Departmanlar_Rapor6_AramaYonu As System.Windows.Forms.GroupBox
+    Friend WithEvents rad_Departmanlar_Rapor6_YonIcdis As System.Windows.Forms.RadioButton
+    Friend WithEvents rad_Departmanlar_Rapor6_YonIc As System.Windows.Forms.RadioButton
+    Friend WithEvents rad_Departmanlar_Rapor6_YonDis As System.Windows.Forms.RadioButton
+    Friend WithEvents grb_Departmanlar_Rapor6_TarihAraligi As System.Windows.Forms.GroupBox
+    Friend WithEvents dtp_Departmanlar_Rapor6_Tarih2 As System.Windows.Forms.DateTimePicker
+    Friend WithEvents dtp_Departmanlar_Rapor6_Tarih1 As System.Windows.Forms.DateTimePicker
+    Friend WithEvents btn_Departmanlar_Rapor6_RaporAl As System.Windows.Forms.Button
+    Friend WithEvents grb_Departmanlar_Rapor6_Departmanlar As System.Windows.Forms.GroupBox
+    Friend WithEvents clb_Departmanlar_Rapor6_Departmanlar As System.Windows.Forms.CheckedListBox
+    Friend WithEvents grb_Kullanicilar_Rapor1_AramaYonu As System.Windows.Forms.GroupBox
+    Friend WithEvents rad_Kullanicilar_Rapor1_YonIcdis As System.Windows.Forms.RadioButton
+    Friend WithEvents rad_Kullanicilar_Rapor1_YonIc As System.Windows.Forms.RadioButton
+
+End Class

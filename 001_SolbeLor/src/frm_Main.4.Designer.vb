@@ -1,0 +1,63 @@
+Partial Class frm_Main
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents grb_Hatlar_Rapor1_AramaTipi As System.Windows.Forms.GroupBox
+    Friend WithEvents chk_Hatlar_Rapor1_TelekomServisleri As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_Hatlar_Rapor1_MesajServisleri As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_Hatlar_Rapor1_ISPServisleri As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_Hatlar_Rapor1_UcretsizServisler As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_Hatlar_Rapor1_CepTelefonu As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_Hatlar_Rapor1_Milletlerarasi As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_Hatlar_Rapor1_Sehirlerarasi As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_Hatlar_Rapor1_Sehirici As System.Windows.Forms.CheckBox
+    Friend WithEvents btn_Hatlar_Rapor1_RaporAl As System.Windows.Forms.Button
+    Friend WithEvents grb_Hatlar_Rapor1_TarihAraligi As System.Windows.Forms.GroupBox
+    Friend WithEvents dtp_Hatlar_Rapor1_Tarih2 As System.Windows.Forms.DateTimePicker
+    Friend WithEvents dtp_Hatlar_Rapor1_Tarih1 As System.Windows.Forms.DateTimePicker
+    Friend WithEvents grb_Hatlar_Rapor4_AramaYonu As System.Windows.Forms.GroupBox
+    Friend WithEvents rad_Hatlar_Rapor4_YonIcdis As System.Windows.Forms.RadioButton
+    Friend WithEvents rad_Hatlar_Rapor4_YonIc As System.Windows.Forms.RadioButton
+    Friend WithEvents rad_Hatlar_Rapor4_YonDis As System.Windows.Forms.RadioButton
+    Friend WithEvents grb_Hatlar_Rapor4_TarihAraligi As System.Windows.Forms.GroupBox
+    Friend WithEvents btn_Hatlar_Rapor4_RaporAl As System.Windows.Forms.Button
+    Friend WithEvents grb_Hatlar_Rapor3_AramaYonu As System.Windows.Forms.GroupBox
+    Friend WithEvents rad_Hatlar_Rapor3_YonIcdis As System.Windows.Forms.RadioButton
+    Friend WithEvents rad_Hatlar_Rapor3_YonIc As System.Windows.Forms.RadioButton
+    Friend WithEvents rad_Hatlar_Rapor3_YonDis As System.Windows.Forms.RadioButton
+    Friend WithEvents grb_Hatlar_Rapor3_AramaTipi As System.Windows.Forms.GroupBox
+    Friend WithEvents chk_Hatlar_Rapor3_TelekomServisleri As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_Hatlar_Rapor3_MesajServisleri As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_Hatlar_Rapor3_ISPServisleri As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_Hatlar_Rapor3_UcretsizServisler As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_Hatlar_Rapor3_CepTelefonu As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_Hatlar_Rapor3_Milletlerarasi As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_Hatlar_Rapor3_Sehirlerarasi As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_Hatlar_Rapor3_Sehirici As System.Windows.Forms.CheckBox
+    Friend WithEvents btn_Hatlar_Rapor3_RaporAl As System.Windows.Forms.Button
+    Friend WithEvents grb_Hatlar_Rapor3_TarihAraligi As System.Windows.Forms.GroupBox
+    Friend WithEvents grb_Hatlar_Rapor2_AramaYonu As System.Windows.Forms.GroupBox
+    Friend WithEvents rad_Hatlar_Rapor2_YonIcdis As System.Windows.Forms.RadioButton
+    Friend WithEvents rad_Hatlar_Rapor2_YonIc As System.Windows.Forms.RadioButton
+    Friend WithEvents rad_Hatlar_Rapor2_YonDis As System.Windows.Forms.RadioButton
+    Friend WithEvents grb_Hatlar_Rapor2_AramaTipi As System.Windows.Forms.GroupBox
+    Friend WithEvents chk_Hatlar_Rapor2_TelekomServisleri As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_Hatlar_Rapor2_MesajServisleri As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_Hatlar_Rapor2_ISPServisleri As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_Hatlar_Rapor2_UcretsizServisler As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_Hatlar_Rapor2_CepTelefonu As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_Hatlar_Rapor2_Milletlerarasi As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_Hatlar_Rapor2_Sehirlerarasi As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_Hatlar_Rapor2_Sehirici As System.Windows.Forms.CheckBox
+    Friend WithEvents btn_Hatlar_Rapor2_RaporAl As System.Windows.Forms.Button
+    Friend WithEvents grb_Hatlar_Rapor2_TarihAraligi As System.Windows.Forms.GroupBox
+    Friend WithEvents grb_Kullanicilar_Rapor1_Kullanicilar As System.Windows.Forms.GroupBox
+    Friend WithEvents clb_Kullanicilar_Rapor1_Kullanicilar As System.Windows.Forms.CheckedListBox
+    Friend WithEvents grb_Kullanicilar_Rapor2_Kullanicilar As System.Windows.Forms.GroupBox
+    Friend WithEvents clb_Kullanicilar_Rapor2_Kullanicilar As System.Windows.Forms.CheckedListBox
+    Friend WithEvents grb_Kullanicilar_Rapor3_Kullanicilar As System.Windows.Forms.GroupBox
+    Friend WithEvents clb_Kullanicilar_Rapor3_Kullanicilar As System.Windows.Forms.CheckedListBox
+    Friend WithEvents grb_Kullanicilar_Rapor4_Kullanicilar As System.Windows.Forms.GroupBox
+    Friend WithEvents clb_Kullanicilar_Rapor4_Kullanicilar As System.Windows.Forms.CheckedListBox
+    Friend WithEvents llb_Kullanicilar_Rapor1_TumunuSec As System.Windows.Forms.LinkLabel
+
+End Class

@@ -1,0 +1,50 @@
+Partial Class frm_Main
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents llb_Dahililer_Rapor3_Temizle As System.Windows.Forms.LinkLabel
+    Friend WithEvents lbl_Dahililer_Rapor3_Dummy As System.Windows.Forms.Label
+    Friend WithEvents llb_Dahililer_Rapor3_TumunuSec As System.Windows.Forms.LinkLabel
+    Friend WithEvents grb_Dahililer_Rapor4_Dahililer As System.Windows.Forms.GroupBox
+    Friend WithEvents llb_Dahililer_Rapor4_Temizle As System.Windows.Forms.LinkLabel
+    Friend WithEvents lbl_Dahililer_Rapor4_Dummy As System.Windows.Forms.Label
+    Friend WithEvents llb_Dahililer_Rapor4_TumunuSec As System.Windows.Forms.LinkLabel
+    Friend WithEvents clb_Dahililer_Rapor1_Dahililer As System.Windows.Forms.CheckedListBox
+    Friend WithEvents clb_Dahililer_Rapor2_Dahililer As System.Windows.Forms.CheckedListBox
+    Friend WithEvents clb_Dahililer_Rapor3_Dahililer As System.Windows.Forms.CheckedListBox
+    Friend WithEvents clb_Dahililer_Rapor4_Dahililer As System.Windows.Forms.CheckedListBox
+    Friend WithEvents grb_Hatlar_Rapor1_Hatlar As System.Windows.Forms.GroupBox
+    Friend WithEvents llb_Hatlar_Rapor1_Temizle As System.Windows.Forms.LinkLabel
+    Friend WithEvents lbl_Hatlar_Rapor1_Dummy As System.Windows.Forms.Label
+    Friend WithEvents llb_Hatlar_Rapor1_TumunuSec As System.Windows.Forms.LinkLabel
+    Friend WithEvents clb_Hatlar_Rapor1_Hatlar As System.Windows.Forms.CheckedListBox
+    Friend WithEvents grb_Hatlar_Rapor2_Hatlar As System.Windows.Forms.GroupBox
+    Friend WithEvents llb_Hatlar_Rapor2_Temizle As System.Windows.Forms.LinkLabel
+    Friend WithEvents lbl_Hatlar_Rapor2_Dummy As System.Windows.Forms.Label
+    Friend WithEvents llb_Hatlar_Rapor2_TumunuSec As System.Windows.Forms.LinkLabel
+    Friend WithEvents clb_Hatlar_Rapor2_Hatlar As System.Windows.Forms.CheckedListBox
+    Friend WithEvents grb_Hatlar_Rapor3_Hatlar As System.Windows.Forms.GroupBox
+    Friend WithEvents llb_Hatlar_Rapor3_Temizle As System.Windows.Forms.LinkLabel
+    Friend WithEvents lbl_Hatlar_Rapor3_Dummy As System.Windows.Forms.Label
+    Friend WithEvents llb_Hatlar_Rapor3_TumunuSec As System.Windows.Forms.LinkLabel
+    Friend WithEvents clb_Hatlar_Rapor3_Hatlar As System.Windows.Forms.CheckedListBox
+    Friend WithEvents grb_Hatlar_Rapor4_Hatlar As System.Windows.Forms.GroupBox
+    Friend WithEvents llb_Hatlar_Rapor4_Temizle As System.Windows.Forms.LinkLabel
+    Friend WithEvents lbl_Hatlar_Rapor4_Dummy As System.Windows.Forms.Label
+    Friend WithEvents llb_Hatlar_Rapor4_TumunuSec As System.Windows.Forms.LinkLabel
+    Friend WithEvents clb_Hatlar_Rapor4_Hatlar As System.Windows.Forms.CheckedListBox
+    Friend WithEvents dtp_Hatlar_Rapor4_Tarih2 As System.Windows.Forms.DateTimePicker
+    Friend WithEvents dtp_Hatlar_Rapor4_Tarih1 As System.Windows.Forms.DateTimePicker
+    Friend WithEvents dtp_Hatlar_Rapor3_Tarih2 As System.Windows.Forms.DateTimePicker
+    Friend WithEvents dtp_Hatlar_Rapor3_Tarih1 As System.Windows.Forms.DateTimePicker
+    Friend WithEvents dtp_Hatlar_Rapor2_Tarih2 As System.Windows.Forms.DateTimePicker
+    Friend WithEvents dtp_Hatlar_Rapor2_Tarih1 As System.Windows.Forms.DateTimePicker
+    Friend WithEvents ofd_ExcelFileSelector As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents lbl_Banner As System.Windows.Forms.Label
+    Friend WithEvents rad_Genel_GenelTypeCost As System.Windows.Forms.RadioButton
+    Friend WithEvents rad_Genel_GenelTypeDuration As System.Windows.Forms.RadioButton
+    Friend WithEvents rad_Genel_GenelTypeAmount As System.Windows.Forms.RadioButton
+    Friend WithEvents lbl_Genel_GenelInfoHead As System.Windows.Forms.Label
+    Friend WithEvents lbl_Genel_DepartmanInfoHead As System.Windows.Forms.Label
+    Friend WithEvents rad_Genel_DepartmanTypeAmount As System.Windows.Forms.RadioButton
+    Friend WithEvents rad_Genel_DepartmanTypeDuration As System.Windows.Forms.RadioButton
+End Class

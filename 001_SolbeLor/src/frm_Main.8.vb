@@ -1,0 +1,13 @@
+Option Explicit On
+Imports CrystalDecisions
+Imports CrystalDecisions.Shared
+Imports CrystalDecisions.CrystalReports
+
+Partial Public Class frm_Main
+    Inherits System.Windows.Forms.Form
+
+#Region " Windows Form Designer generated code "
+
+#End Region
+
+End Class

@@ -1,0 +1,64 @@
+Partial Class frm_Main
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents lbl_KullaniciKodlari_SM04 As System.Windows.Forms.Label
+    Friend WithEvents pnl_KullaniciKodlari_SM03 As System.Windows.Forms.Panel
+    Friend WithEvents lbl_KullaniciKodlari_SM03 As System.Windows.Forms.Label
+    Friend WithEvents pnl_KullaniciKodlari_SM02 As System.Windows.Forms.Panel
+    Friend WithEvents lbl_KullaniciKodlari_SM02 As System.Windows.Forms.Label
+    Friend WithEvents pnl_KullaniciKodlari_SM01 As System.Windows.Forms.Panel
+    Friend WithEvents grb_KullaniciKodlari_Rapor1_KullaniciKodlari As System.Windows.Forms.GroupBox
+    Friend WithEvents llb_KullaniciKodlari_Rapor1_Temizle As System.Windows.Forms.LinkLabel
+    Friend WithEvents llb_KullaniciKodlari_Rapor1_Dummy As System.Windows.Forms.Label
+    Friend WithEvents llb_KullaniciKodlari_Rapor1_TumunuSec As System.Windows.Forms.LinkLabel
+    Friend WithEvents clb_KullaniciKodlari_Rapor1_KullaniciKodlari As System.Windows.Forms.CheckedListBox
+    Friend WithEvents grb_KullaniciKodlari_Rapor1_AramaYonu As System.Windows.Forms.GroupBox
+    Friend WithEvents rad_KullaniciKodlari_Rapor1_YonIcdis As System.Windows.Forms.RadioButton
+    Friend WithEvents grb_KullaniciKodlari_Rapor1_AramaTipi As System.Windows.Forms.GroupBox
+    Friend WithEvents chk_KullaniciKodlari_Rapor1_TelekomServisleri As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_KullaniciKodlari_Rapor1_MesajServisleri As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_KullaniciKodlari_Rapor1_ISPServisleri As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_KullaniciKodlari_Rapor1_UcretsizServisler As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_KullaniciKodlari_Rapor1_CepTelefonu As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_KullaniciKodlari_Rapor1_Milletlerarasi As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_KullaniciKodlari_Rapor1_Sehirlerarasi As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_KullaniciKodlari_Rapor1_Sehirici As System.Windows.Forms.CheckBox
+    Friend WithEvents btn_KullaniciKodlari_Rapor1_RaporAl As System.Windows.Forms.Button
+    Friend WithEvents grb_KullaniciKodlari_Rapor1_TarihAraligi As System.Windows.Forms.GroupBox
+    Friend WithEvents dtp_KullaniciKodlari_Rapor1_Tarih2 As System.Windows.Forms.DateTimePicker
+    Friend WithEvents dtp_KullaniciKodlari_Rapor1_Tarih1 As System.Windows.Forms.DateTimePicker
+    Friend WithEvents lbl_KullaniciKodlari_SM01 As System.Windows.Forms.Label
+    Friend WithEvents lbl_KullaniciKodlari_SM_Top As System.Windows.Forms.Label
+    Friend WithEvents grb_KullaniciKodlari_Rapor4_AramaYonu As System.Windows.Forms.GroupBox
+    Friend WithEvents rad_KullaniciKodlari_Rapor4_YonIcdis As System.Windows.Forms.RadioButton
+    Friend WithEvents rad_KullaniciKodlari_Rapor4_YonIc As System.Windows.Forms.RadioButton
+    Friend WithEvents rad_KullaniciKodlari_Rapor4_YonDis As System.Windows.Forms.RadioButton
+    Friend WithEvents grb_KullaniciKodlari_Rapor4_TarihAraligi As System.Windows.Forms.GroupBox
+    Friend WithEvents dtp_KullaniciKodlari_Rapor4_Tarih2 As System.Windows.Forms.DateTimePicker
+    Friend WithEvents dtp_KullaniciKodlari_Rapor4_Tarih1 As System.Windows.Forms.DateTimePicker
+    Friend WithEvents grb_KullaniciKodlari_Rapor3_AramaYonu As System.Windows.Forms.GroupBox
+    Friend WithEvents rad_KullaniciKodlari_Rapor3_YonIcdis As System.Windows.Forms.RadioButton
+    Friend WithEvents rad_KullaniciKodlari_Rapor3_YonIc As System.Windows.Forms.RadioButton
+    Friend WithEvents rad_KullaniciKodlari_Rapor3_YonDis As System.Windows.Forms.RadioButton
+    Friend WithEvents grb_KullaniciKodlari_Rapor3_AramaTipi As System.Windows.Forms.GroupBox
+    Friend WithEvents grb_KullaniciKodlari_Rapor3_TarihAraligi As System.Windows.Forms.GroupBox
+    Friend WithEvents dtp_KullaniciKodlari_Rapor3_Tarih2 As System.Windows.Forms.DateTimePicker
+    Friend WithEvents dtp_KullaniciKodlari_Rapor3_Tarih1 As System.Windows.Forms.DateTimePicker
+    Friend WithEvents llb_KullaniciKodlari_Rapor2_Temizle As System.Windows.Forms.LinkLabel
+    Friend WithEvents lbl_KullaniciKodlari_Rapor2_Dummy As System.Windows.Forms.Label
+    Friend WithEvents llb_KullaniciKodlari_Rapor2_TumunuSec As System.Windows.Forms.LinkLabel
+    Friend WithEvents grb_KullaniciKodlari_Rapor2_AramaYonu As System.Windows.Forms.GroupBox
+    Friend WithEvents rad_KullaniciKodlari_Rapor2_YonIcdis As System.Windows.Forms.RadioButton
+    Friend WithEvents rad_KullaniciKodlari_Rapor2_YonIc As System.Windows.Forms.RadioButton
+    Friend WithEvents rad_KullaniciKodlari_Rapor2_YonDis As System.Windows.Forms.RadioButton
+    Friend WithEvents grb_KullaniciKodlari_Rapor2_AramaTipi As System.Windows.Forms.GroupBox
+    Friend WithEvents chk_KullaniciKodlari_Rapor2_TelekomServisleri As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_KullaniciKodlari_Rapor2_MesajServisleri As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_KullaniciKodlari_Rapor2_ISPServisleri As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_KullaniciKodlari_Rapor2_UcretsizServisler As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_KullaniciKodlari_Rapor2_CepTelefonu As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_KullaniciKodlari_Rapor2_Milletlerarasi As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_KullaniciKodlari_Rapor2_Sehirlerarasi As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_KullaniciKodlari_Rapor2_Sehirici As System.Windows.Forms.CheckBox
+
+End Class

@@ -1,0 +1,62 @@
+Partial Public Class frm_Main
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents pnl_Kullanicilar As System.Windows.Forms.Panel
+    Friend WithEvents mct_Kullanicilar_Kullanici As MultiChart.MultiChart
+    Friend WithEvents pnl_Departmanlar As System.Windows.Forms.Panel
+    Friend WithEvents mct_Departmanlar_Departman As MultiChart.MultiChart
+    Friend WithEvents pnl_Dahililer As System.Windows.Forms.Panel
+    Friend WithEvents pnl_Hatlar As System.Windows.Forms.Panel
+    Friend WithEvents pnl_Telekomlar As System.Windows.Forms.Panel
+    Friend WithEvents pic_HeadLeft As System.Windows.Forms.PictureBox
+    Friend WithEvents pic_HeadMid As System.Windows.Forms.PictureBox
+    Friend WithEvents pic_HeadRight As System.Windows.Forms.PictureBox
+    Friend WithEvents pnl_Head As System.Windows.Forms.Panel
+    Friend WithEvents lbl_HeadText As System.Windows.Forms.Label
+    Friend WithEvents pic_BannerLogo As System.Windows.Forms.PictureBox
+    Friend WithEvents pnl_Genel_SlideMenu As System.Windows.Forms.Panel
+    Friend WithEvents grb_Rapor1_TarihAraligi As System.Windows.Forms.GroupBox
+    Friend WithEvents dtp_Rapor1_Tarih2 As System.Windows.Forms.DateTimePicker
+    Friend WithEvents dtp_Rapor1_Tarih1 As System.Windows.Forms.DateTimePicker
+    Friend WithEvents pic_Icons_DahiliTanimla As System.Windows.Forms.PictureBox
+    Friend WithEvents pic_Icons_KullaniciTanimla As System.Windows.Forms.PictureBox
+    Friend WithEvents pic_Icons_DepartmanTanimla As System.Windows.Forms.PictureBox
+    Friend WithEvents pic_Icons_HatTanimla As System.Windows.Forms.PictureBox
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents PictureBox2 As System.Windows.Forms.PictureBox
+    Friend WithEvents Panel2 As System.Windows.Forms.Panel
+    Friend WithEvents Panel3 As System.Windows.Forms.Panel
+    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+    Friend WithEvents Panel4 As System.Windows.Forms.Panel
+    Friend WithEvents Panel5 As System.Windows.Forms.Panel
+    Friend WithEvents Panel6 As System.Windows.Forms.Panel
+    Friend WithEvents Panel7 As System.Windows.Forms.Panel
+    Friend WithEvents Panel8 As System.Windows.Forms.Panel
+    Friend WithEvents Panel9 As System.Windows.Forms.Panel
+    Friend WithEvents lbl_Departmanlar_Departman As System.Windows.Forms.Label
+    Friend WithEvents lbl_Departmanlar_DepartmanInfo As System.Windows.Forms.Label
+    Friend WithEvents pnl_Departmanlar_DepartmanInfoArea As System.Windows.Forms.Panel
+    Friend WithEvents tmr_Scroll2 As System.Windows.Forms.Timer
+    Friend WithEvents lbl_Departmanlar_DepartmanInfoScrollDown As System.Windows.Forms.Label
+    Friend WithEvents lbl_Departmanlar_DepartmanInfoScrollUp As System.Windows.Forms.Label
+    Friend WithEvents Panel11 As System.Windows.Forms.Panel
+    Friend WithEvents Panel22 As System.Windows.Forms.Panel
+    Friend WithEvents Panel24 As System.Windows.Forms.Panel
+    Friend WithEvents lbl_Kullanicilar_KullaniciInfoScrollDown As System.Windows.Forms.Label
+    Friend WithEvents Panel25 As System.Windows.Forms.Panel
+    Friend WithEvents lbl_Kullanicilar_KullaniciInfoScrollUp As System.Windows.Forms.Label
+    Friend WithEvents Panel26 As System.Windows.Forms.Panel
+    Friend WithEvents Panel27 As System.Windows.Forms.Panel
+    Friend WithEvents Panel28 As System.Windows.Forms.Panel
+    Friend WithEvents PictureBox3 As System.Windows.Forms.PictureBox
+    Friend WithEvents Panel29 As System.Windows.Forms.Panel
+    Friend WithEvents Panel30 As System.Windows.Forms.Panel
+    Friend WithEvents PictureBox4 As System.Windows.Forms.PictureBox
+    Friend WithEvents lbl_Kullanicilar_Kullanici As System.Windows.Forms.Label
+    Friend WithEvents pnl_Kullanicilar_KullaniciInfoArea As System.Windows.Forms.Panel
+    Friend WithEvents lbl_Kullanicilar_KullaniciInfo As System.Windows.Forms.Label
+    Friend WithEvents pnl_Genel_GenelBorder As System.Windows.Forms.Panel
+    Friend WithEvents Panel23 As System.Windows.Forms.Panel
+    Friend WithEvents Panel31 As System.Windows.Forms.Panel
+
+End Class
