@@ -103,11 +103,11 @@ Public Class OperatorSecici
 
                     'create sql-statement
                     Select Case cfgDatabaseType
-                        Case DatabaseType.mnuAccess
+                        Case DatabaseType.SQLite
                             strSQL = "SELECT calldatetime, callduration, phonenumber, internaltransfer FROM " & _
                                     "sec_log1 WHERE (SUBSTR(calldatetime, 1, 10) BETWEEN ? AND ?)" & _
                                     strSQLDirection
-                        Case DatabaseType.mnuMSSQL
+                        Case DatabaseType.SQLServer
                             strSQL = "SELECT calldatetime, callduration, phonenumber, internaltransfer FROM sec_log1 " & _
                                     "WHERE (CONVERT(VARCHAR(10), calldatetime, 120) BETWEEN ? AND ?)" & _
                                     strSQLDirection
@@ -392,11 +392,11 @@ Public Class OperatorSecici
 
                 'create sql-statement
                 Select Case cfgDatabaseType
-                    Case DatabaseType.mnuAccess
+                    Case DatabaseType.SQLite
                         strSQL = "SELECT COUNT(*) AS cntNumber, SUM(cost) AS sumCost FROM " & _
                                 "sec_log1 WHERE (SUBSTR(calldatetime, 1, 10) BETWEEN ? AND ?)" & _
                                 strSQLDirection
-                    Case DatabaseType.mnuMSSQL
+                    Case DatabaseType.SQLServer
                         strSQL = "SELECT COUNT(*) AS cntNumber, SUM(cost) AS sumCost FROM sec_log1 " & _
                                 "WHERE (CONVERT(VARCHAR(10), calldatetime, 120) BETWEEN ? AND ?)" & _
                                 strSQLDirection

@@ -1,4 +1,4 @@
-Imports Odbc = Microsoft.Data.Odbc
+Imports Odbc = System.Data.Odbc
 
 Public Class frm_DepartmanDuzenleme
     Inherits System.Windows.Forms.Form

@@ -551,11 +551,11 @@ Public Class frm_GorusmeListeleme
         Me.Cursor = Cursors.WaitCursor
 
         Select Case (cfgDatabaseType)
-            Case DatabaseType.Unsupported  'Extentions are not supported in this database type
+            Case DatabaseType.MySQL, DatabaseType.Oracle, DatabaseType.PostgreSQL  'Extentions are not supported in this database type
                 strFinalSQL = "UNSUPPORTED SQL"
 
 
-            Case DatabaseType.MSDE 'Microsoft SQL Server
+            Case DatabaseType.SQLServer 'Microsoft SQL Server
                 ' In SQL Server, "+" with a NULL gives NULL, so COALESCE uses the account code's
                 ' user (U2) first, then the extension's user (U1), then ''. By the same rule the
                 ' phonebook text becomes '' when any of name, last name or company is NULL. Styles

@@ -61,7 +61,7 @@ Partial Public Class frm_Main
                             sqlCommand.Parameters.Add(New Odbc.OdbcParameter("pb_lastname", strLastName))
                             sqlCommand.Parameters.Add(New Odbc.OdbcParameter("pb_company", strCompany))
                             sqlCommand.ExecuteNonQuery()
-                        Case DatabaseType.MSSQL
+                        Case DatabaseType.SQLServer
                             ' MSSQL has no INSERT OR form, so the count decides between insert and
                             ' update. With IGNORE, an existing number is left untouched.
                             sqlCommand = New Odbc.OdbcCommand("SELECT COUNT(*) FROM pb_item WHERE pb_phonenumber = ?", oc1)

@@ -2,7 +2,6 @@ Option Strict Off
 Option Explicit On 
 Imports System.Data.SqlClient
 Imports System.Math
-Imports Interop.ARINIManagerLib
 Imports System.Data.Odbc
 Imports CrystalDecisions.Shared
 Imports CrystalDecisions.CrystalReports.Engine

@@ -157,7 +157,7 @@ Partial Public Class frm_Main
 
         Select Case cfgDatabaseType
 
-            Case DatabaseType.Access
+            Case DatabaseType.SQLite
 
                 ' The first ten characters of calldatetime are the day part. Grouping by user and
                 ' day gives one row per user per active day.
@@ -170,7 +170,7 @@ Partial Public Class frm_Main
                 ") AND (" & strCallTypeFilter & ") AND (" & strCallUsersFilter & ")" & strCallDirectionFilter & _
                 " GROUP BY usr_main.id, dt ORDER BY usr_main.id, dt", oc1)
 
-            Case DatabaseType.MSSQL
+            Case DatabaseType.SQLServer
 
                 ' Style 120 renders the date as yyyy-mm-dd, so VARCHAR(10) keeps only the day. The
                 ' same expression is repeated in GROUP BY and ORDER BY.

@@ -142,7 +142,7 @@ Partial Public Class frm_Main
 			'STEP 2 - READ CALL RECORDS GROUPED BY ACC.CODE AND NO OF UNIQUE DAYS
 			'-----------------------------------------------------------
 			Select Case cfgDatabaseType
-				Case DatabaseType.Access
+				Case DatabaseType.SQLite
 					' Both database branches produce a yyyy-MM-dd day key, so grouping by id and
 					' day yields one row per active day.
 					cmdOdbcCommand = New OdbcCommand("SELECT acc_main.id, SUBSTR(calldatetime, 1, 10) AS dt " & _
@@ -154,7 +154,7 @@ Partial Public Class frm_Main
 					strAdvancedText & " " & _
 					"GROUP BY acc_main.id, dt " & _
 					"ORDER BY acc_main.id, dt", oc1)
-				Case DatabaseType.MSSQL
+				Case DatabaseType.SQLServer
 					cmdOdbcCommand = New OdbcCommand("SELECT acc_main.id, CONVERT(VARCHAR(10), sec_log1.calldatetime, 120) AS dt " & _
 					"FROM acc_main, sec_log1 " & _
 					"WHERE acc_main.accountcode = sec_log1.accountcode " & _

@@ -130,12 +130,12 @@ Partial Public Class frm_Main
         End Try
         '# --- Sorgu için kullanılacak değişkenleri ayarla
         Select Case cfgDatabaseType
-            Case DatabaseType.Access
+            Case DatabaseType.SQLite
                 ' Grouping by line and day gives one row per day with calls. The range runs from
                 ' 00:00:00 on the first day to 23:59:59 on the last, so the whole end day is
                 ' included.
                 MyOdbcCommand = New OdbcCommand("SELECT tnk_main.id, SUBSTR(calldatetime, 1, 10) AS dt FROM tnk_main, sec_log1 WHERE tnk_main.tnk_trunk = sec_log1.trunk AND (sec_log1.calldatetime BETWEEN '" & Format(DateSerial(intCurrentYear, intCurrentMonth, intCurrentDay), "yyyy-MM-dd") & " 00:00:00' AND '" & Format(DateSerial(intCurrentYearFinal, intCurrentMonthFinal, intCurrentDayFinal), "yyyy-MM-dd") & " 23:59:59') AND (" & strAramaKriteri_GorusmeTipleri & ") AND (" & strAramaKriteri_Hatlar & ")" & strAramaKriteri_Yon & " GROUP BY tnk_main.id, dt ORDER BY tnk_main.id, dt", oc1)
-            Case DatabaseType.MsSql
+            Case DatabaseType.SQLServer
                 ' The CONVERT expression is repeated in GROUP BY and ORDER BY instead of using the
                 ' dt alias. Style 120 gives "yyyy-mm-dd" in the first 10 characters.
                 MyOdbcCommand = New OdbcCommand("SELECT tnk_main.id, CONVERT(VARCHAR(10), sec_log1.calldatetime, 120) AS dt FROM tnk_main, sec_log1 WHERE tnk_main.tnk_trunk = sec_log1.trunk AND (sec_log1.calldatetime BETWEEN '" & Format(DateSerial(intCurrentYear, intCurrentMonth, intCurrentDay), "yyyy-MM-dd") & " 00:00:00' AND '" & Format(DateSerial(intCurrentYearFinal, intCurrentMonthFinal, intCurrentDayFinal), "yyyy-MM-dd") & " 23:59:59') AND (" & strAramaKriteri_GorusmeTipleri & ") AND (" & strAramaKriteri_Hatlar & ")" & strAramaKriteri_Yon & " GROUP BY tnk_main.id, CONVERT(VARCHAR(10), sec_log1.calldatetime, 120) ORDER BY tnk_main.id, CONVERT(VARCHAR(10), sec_log1.calldatetime, 120)", oc1)

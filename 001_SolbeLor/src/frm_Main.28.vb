@@ -284,7 +284,7 @@ Partial Public Class frm_Main
                         MessageBoxIcon.Question) = Windows.Forms.DialogResult.No Then Exit Sub
 
         'First delete account code from acc_main
-        Dim OdbcCommand_Delete As New Microsoft.Data.Odbc.OdbcCommand("DELETE FROM acc_main WHERE id = " + CType(id, String), oc1)
+        Dim OdbcCommand_Delete As New System.Data.Odbc.OdbcCommand("DELETE FROM acc_main WHERE id = " + CType(id, String), oc1)
         ' A failure here is only logged and shown. The usr_accountcode delete and the reloads
         ' below still run.
         Try
@@ -300,7 +300,7 @@ Partial Public Class frm_Main
 
         'Lets delete accountcode for Users too
         'Literally, this is not need, but just for Clean usr_accountcode table.
-        OdbcCommand_Delete = New Microsoft.Data.Odbc.OdbcCommand("DELETE FROM usr_accountcode WHERE acc_id = " + CType(id, String), oc1)
+        OdbcCommand_Delete = New System.Data.Odbc.OdbcCommand("DELETE FROM usr_accountcode WHERE acc_id = " + CType(id, String), oc1)
         ' This removes the user links to the deleted code. It runs whether or not the acc_main
         ' delete succeeded.
         Try

@@ -130,7 +130,7 @@ Partial Public Class frm_Main
         ' Both branches cut calldatetime to its first 10 characters (yyyy-MM-dd), so grouping by
         ' dt gives one row per extension per day.
         Select Case cfgDatabaseType
-            Case DatabaseType.Access
+            Case DatabaseType.SQLite
                 cmd1 = New OdbcCommand("SELECT int_main.id, SUBSTR(calldatetime, 1, 10) AS dt FROM int_main, sec_log1 " + _
                 "WHERE int_main.internal = sec_log1.internal AND (sec_log1.calldatetime BETWEEN '" & _
                 Format(DateSerial(y1, m1, d1), "yyyy-MM-dd") & " 00:00:00' AND '" & _

@@ -100,9 +100,9 @@ Public Class frm_UcretlendirmeAraci
         Dim strWherePart As String
         strWherePart = GetWherePart()
         Select Case cfgDatabaseType
-            Case DatabaseType.Standard
+            Case DatabaseType.SQLite
                 strQuery = "SELECT sec_log1.rowid, sec_log1.calldatetime, sec_log1.callduration, sec_log1.phonenumber, sec_log1.internaltransfer, sec_log1.counter, tnk_main.tariff_key, tnk_main.billing_type FROM sec_log1 LEFT JOIN tnk_main ON tnk_main.tnk_trunk = sec_log1.trunk" & strWherePart
-            Case DatabaseType.CallCenter2AfterFebruary
+            Case DatabaseType.SQLServer
                 strQuery = "SELECT sec_log1.id, sec_log1.calldatetime, sec_log1.callduration, sec_log1.phonenumber, sec_log1.internaltransfer, sec_log1.counter, tnk_main.tariff_key, tnk_main.billing_type FROM sec_log1 LEFT JOIN tnk_main ON tnk_main.tnk_trunk = sec_log1.trunk" & strWherePart
         End Select
 
@@ -177,9 +177,9 @@ Public Class frm_UcretlendirmeAraci
             Dim strCost As String = FormatNumber(dblCost, 6, TriState.True, TriState.False, TriState.False).Replace(",", ".")
 
             Select Case cfgDatabaseType
-                Case DatabaseType.Standard
+                Case DatabaseType.SQLite
                     strQuery = "UPDATE sec_log1 SET cost = " & strCost & " WHERE rowid = " & intID
-                Case DatabaseType.CallCenter2AfterFebruary
+                Case DatabaseType.SQLServer
                     strQuery = "UPDATE sec_log1 SET cost = " & strCost & " WHERE id = " & intID
             End Select
             ocCommand = New OdbcCommand(strQuery, oc4)
@@ -328,7 +328,7 @@ Public Class frm_UcretlendirmeAraci
         Dim strWherePart As String = ""
         If chk_TarihAraligiEtkin.Checked Then
             Select Case cfgDatabaseType
-                Case DatabaseType.Standard
+                Case DatabaseType.SQLite
                     ' Compares the date part of calldatetime as text. BETWEEN includes both ends,
                     ' so the whole last day counts. If Tarih1 is later than Tarih2, nothing
                     ' matches.
@@ -337,7 +337,7 @@ Public Class frm_UcretlendirmeAraci
                                         "' AND '" & _
                                         CType(Format(dtp_Tarih2.Value, "yyyy-MM-dd"), String) & _
                                         "')"
-                Case DatabaseType.CallCenter2AfterFebruary
+                Case DatabaseType.SQLServer
                     ' Style 120 gives "yyyy-mm-dd hh:mi:ss", so VARCHAR(10) keeps only the date,
                     ' matching the Standard branch.
                     strWherePart = " WHERE (CONVERT(VARCHAR(10), sec_log1.calldatetime, 120) BETWEEN '" & _

@@ -63,7 +63,7 @@ Public Class frm_YedeklemeAraci
         Dim intErrorLine As Integer
         Dim strSQLFilterString, strSQLCommand As String
         Select Case cfgDatabaseType
-            Case DatabaseType.MSAccess
+            Case DatabaseType.SQLite
                 ' The date part of calldatetime is compared as "yyyy-MM-dd" text, so string order
                 ' equals date order. BETWEEN includes both end days.
                 strSQLFilterString = "FROM sec_log1 WHERE SUBSTR(calldatetime, 1, 10) BETWEEN '" & _
@@ -79,7 +79,7 @@ Public Class frm_YedeklemeAraci
         ' Counting first aborts on an empty range and sizes the progress bar. The count is also
         ' written to the file header and shown when confirming the delete.
         strSQLCommand = "SELECT COUNT(*) " & strSQLFilterString
-        Dim dbCommand As New Microsoft.Data.Odbc.OdbcCommand(strSQLCommand, oc1)
+        Dim dbCommand As New System.Data.Odbc.OdbcCommand(strSQLCommand, oc1)
         Dim lngRecordCount As Integer
         Try
             lngRecordCount = dbCommand.ExecuteScalar
@@ -112,8 +112,8 @@ Public Class frm_YedeklemeAraci
         epr_Backup.Minimum = 0
         epr_Backup.Maximum = lngRecordCount
         strSQLCommand = "SELECT * " & strSQLFilterString
-        dbCommand = New Microsoft.Data.Odbc.OdbcCommand(strSQLCommand, oc1)
-        Dim dbDataReader As Microsoft.Data.Odbc.OdbcDataReader
+        dbCommand = New System.Data.Odbc.OdbcCommand(strSQLCommand, oc1)
+        Dim dbDataReader As System.Data.Odbc.OdbcDataReader
         Try
             dbDataReader = dbCommand.ExecuteReader
         Catch err As Exception
@@ -209,7 +209,7 @@ Public Class frm_YedeklemeAraci
                     ' This uses the same filter as the backup, so the delete targets the same date
                     ' range that was saved.
                     strSQLCommand = "DELETE " & strSQLFilterString
-                    Dim dbCommand2 As New Microsoft.Data.Odbc.OdbcCommand(strSQLCommand, oc1)
+                    Dim dbCommand2 As New System.Data.Odbc.OdbcCommand(strSQLCommand, oc1)
                     Try
                         dbCommand2.ExecuteNonQuery()
                     Catch err As Exception
@@ -232,7 +232,7 @@ Abort_Backup:
 
     ' ----------------------------------------------------------------------------------------------------------------------------
     Private Sub btn_DigerYedekle_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btn_DigerYedekle.Click
-        Dim dbDataReader As Microsoft.Data.Odbc.OdbcDataReader
+        Dim dbDataReader As System.Data.Odbc.OdbcDataReader
         Dim sw_TableRecords As System.IO.StreamWriter
         'Check if one of the table boxes are checked
         If Me.clb_DigerTablolar.CheckedItems.Count = 0 Then
@@ -312,7 +312,7 @@ Abort_Backup:
                 End Select
                 'Check the record count of selected table
                 strSQLCommand = "SELECT COUNT(*) FROM " & strTableName
-                Dim dbCommand As New Microsoft.Data.Odbc.OdbcCommand(strSQLCommand, oc1)
+                Dim dbCommand As New System.Data.Odbc.OdbcCommand(strSQLCommand, oc1)
                 Dim lngRecordCount As Integer
                 Try
                     lngRecordCount = dbCommand.ExecuteScalar
@@ -333,7 +333,7 @@ Abort_Backup:
                 epr_Backup.Maximum = lngRecordCount
                 'Retrieve Records
                 strSQLCommand = "SELECT * FROM " & strTableName
-                dbCommand = New Microsoft.Data.Odbc.OdbcCommand(strSQLCommand, oc1)
+                dbCommand = New System.Data.Odbc.OdbcCommand(strSQLCommand, oc1)
                 Try
                     dbDataReader = dbCommand.ExecuteReader
                 Catch err As Exception
@@ -437,7 +437,7 @@ Abort_Backup:
         Dim bytRestoreContent() As Byte
         Dim bytBinaryData() As Byte
         Dim intLength As Integer
-        Dim dbRestoreCommand As Microsoft.Data.Odbc.OdbcCommand
+        Dim dbRestoreCommand As System.Data.Odbc.OdbcCommand
 
         'Check file header
         Dim fs As System.IO.FileStream
@@ -478,15 +478,15 @@ Abort_Backup:
                         ' BEGIN TRANSACTION is tried first. If it fails, a COMMIT is sent and a
                         ' new transaction is begun, and this second attempt has no error handling
                         ' of its own.
-                        dbRestoreCommand = New Microsoft.Data.Odbc.OdbcCommand(strRestoreSQL, oc1)
+                        dbRestoreCommand = New System.Data.Odbc.OdbcCommand(strRestoreSQL, oc1)
                         Try
                             dbRestoreCommand.ExecuteNonQuery()
                         Catch err As Exception
                             strRestoreSQL = "COMMIT"
-                            dbRestoreCommand = New Microsoft.Data.Odbc.OdbcCommand(strRestoreSQL, oc1)
+                            dbRestoreCommand = New System.Data.Odbc.OdbcCommand(strRestoreSQL, oc1)
                             dbRestoreCommand.ExecuteNonQuery()
                             strRestoreSQL = "BEGIN TRANSACTION"
-                            dbRestoreCommand = New Microsoft.Data.Odbc.OdbcCommand(strRestoreSQL, oc1)
+                            dbRestoreCommand = New System.Data.Odbc.OdbcCommand(strRestoreSQL, oc1)
                             dbRestoreCommand.ExecuteNonQuery()
                         End Try
                         'Restore Call Log Records
@@ -517,14 +517,14 @@ Abort_Backup:
                         ' date expressions as the backup filter. Rows added to that range after
                         ' the backup are removed as well.
                         Select Case cfgDatabaseType
-                            Case DatabaseType.MSAccess
+                            Case DatabaseType.SQLite
                                 strRestoreSQL = "DELETE FROM " & strTableName & " WHERE SUBSTR(calldatetime, 1, 10) BETWEEN ? AND ?"
                             Case DatabaseType.SQLServer
                                 strRestoreSQL = "DELETE FROM " & strTableName & " WHERE CONVERT(VARCHAR(10), sec_log1.calldatetime, 120) BETWEEN ? AND ?"
                         End Select
-                        dbRestoreCommand = New Microsoft.Data.Odbc.OdbcCommand(strRestoreSQL, oc1)
-                        dbRestoreCommand.Parameters.Add(New Microsoft.Data.Odbc.OdbcParameter("", strStartDate))
-                        dbRestoreCommand.Parameters.Add(New Microsoft.Data.Odbc.OdbcParameter("", strEndDate))
+                        dbRestoreCommand = New System.Data.Odbc.OdbcCommand(strRestoreSQL, oc1)
+                        dbRestoreCommand.Parameters.Add(New System.Data.Odbc.OdbcParameter("", strStartDate))
+                        dbRestoreCommand.Parameters.Add(New System.Data.Odbc.OdbcParameter("", strEndDate))
                         Try
                             dbRestoreCommand.ExecuteNonQuery()
                         Catch err As Exception
@@ -554,9 +554,9 @@ Abort_Backup:
                                     End If
                                 Next
                                 strRestoreSQL = "INSERT INTO " & strTableName & " (" & strFields & ") VALUES (" & strRestoreSQL & ")"
-                                dbRestoreCommand = New Microsoft.Data.Odbc.OdbcCommand(strRestoreSQL, oc1)
+                                dbRestoreCommand = New System.Data.Odbc.OdbcCommand(strRestoreSQL, oc1)
                                 For Each strRestoreValue As String In arrRestoreFields
-                                    dbRestoreCommand.Parameters.Add(New Microsoft.Data.Odbc.OdbcParameter("", strRestoreValue))
+                                    dbRestoreCommand.Parameters.Add(New System.Data.Odbc.OdbcParameter("", strRestoreValue))
                                 Next
                                 Try
                                     dbRestoreCommand.ExecuteNonQuery()
@@ -574,7 +574,7 @@ Abort_Backup:
                                 If blnEscapePressed Then
                                     blnEscapePressed = False
                                     strRestoreSQL = "COMMIT"
-                                    dbRestoreCommand = New Microsoft.Data.Odbc.OdbcCommand(strRestoreSQL, oc1)
+                                    dbRestoreCommand = New System.Data.Odbc.OdbcCommand(strRestoreSQL, oc1)
                                     dbRestoreCommand.ExecuteNonQuery()
                                     GoTo Abort_Restore
                                 End If
@@ -584,15 +584,15 @@ Abort_Backup:
                     Else
                         Dim strOverWrite As String = ""
                         strRestoreSQL = "BEGIN TRANSACTION"
-                        dbRestoreCommand = New Microsoft.Data.Odbc.OdbcCommand(strRestoreSQL, oc1)
+                        dbRestoreCommand = New System.Data.Odbc.OdbcCommand(strRestoreSQL, oc1)
                         Try
                             dbRestoreCommand.ExecuteNonQuery()
                         Catch err As Exception
                             strRestoreSQL = "COMMIT"
-                            dbRestoreCommand = New Microsoft.Data.Odbc.OdbcCommand(strRestoreSQL, oc1)
+                            dbRestoreCommand = New System.Data.Odbc.OdbcCommand(strRestoreSQL, oc1)
                             dbRestoreCommand.ExecuteNonQuery()
                             strRestoreSQL = "BEGIN TRANSACTION"
-                            dbRestoreCommand = New Microsoft.Data.Odbc.OdbcCommand(strRestoreSQL, oc1)
+                            dbRestoreCommand = New System.Data.Odbc.OdbcCommand(strRestoreSQL, oc1)
                             dbRestoreCommand.ExecuteNonQuery()
                         End Try
                         'Choose Delete / Overwrite Condition
@@ -635,7 +635,7 @@ Abort_Backup:
                                     ' table.
                                     If cfgDatabaseType = DatabaseType.SQLServer Then
                                         strRestoreSQL = "SET IDENTITY_INSERT " & strTableName & " ON"
-                                        dbRestoreCommand = New Microsoft.Data.Odbc.OdbcCommand(strRestoreSQL, oc1)
+                                        dbRestoreCommand = New System.Data.Odbc.OdbcCommand(strRestoreSQL, oc1)
                                         Try
                                             dbRestoreCommand.ExecuteNonQuery()
                                         Catch err As Exception
@@ -671,14 +671,14 @@ Abort_Backup:
                                             End If
                                         Next
                                         Select Case cfgDatabaseType
-                                            Case DatabaseType.MSAccess ' Insert or Replace Into Table Values (....)
+                                            Case DatabaseType.SQLite ' Insert or Replace Into Table Values (....)
                                                 ' strOverWrite is spliced in as "INSERT OR REPLACE"
                                                 ' or "INSERT OR IGNORE", so it must stay one of
                                                 ' those two words.
                                                 strRestoreSQL = "INSERT OR " & strOverWrite & " INTO " & strTableName & " (" & strFields & ") VALUES (" & strRestoreSQL & ")"
-                                                dbRestoreCommand = New Microsoft.Data.Odbc.OdbcCommand(strRestoreSQL, oc1)
+                                                dbRestoreCommand = New System.Data.Odbc.OdbcCommand(strRestoreSQL, oc1)
                                                 For Each strRestoreValue As String In lstRestoreValues
-                                                    dbRestoreCommand.Parameters.Add(New Microsoft.Data.Odbc.OdbcParameter("", strRestoreValue))
+                                                    dbRestoreCommand.Parameters.Add(New System.Data.Odbc.OdbcParameter("", strRestoreValue))
                                                 Next
                                                 Try
                                                     dbRestoreCommand.ExecuteNonQuery()
@@ -692,13 +692,13 @@ Abort_Backup:
                                                 ' On SQL Server the first field (id) decides between
                                                 ' INSERT and UPDATE. When the user chose No
                                                 ' (IGNORE), an existing row is left as it is.
-                                                dbRestoreCommand = New Microsoft.Data.Odbc.OdbcCommand("SELECT COUNT(*) FROM " & strTableName & " WHERE id = ?", oc1)
-                                                dbRestoreCommand.Parameters.Add(New Microsoft.Data.Odbc.OdbcParameter("", arrRestoreFields(0)))
+                                                dbRestoreCommand = New System.Data.Odbc.OdbcCommand("SELECT COUNT(*) FROM " & strTableName & " WHERE id = ?", oc1)
+                                                dbRestoreCommand.Parameters.Add(New System.Data.Odbc.OdbcParameter("", arrRestoreFields(0)))
                                                 If dbRestoreCommand.ExecuteScalar = 0 Then 'RECORD DOESNT EXISTS, DO INSERT
                                                     strRestoreSQL = "INSERT INTO " & strTableName & " (" & strFields & ") VALUES (" & strRestoreSQL & ")"
-                                                    dbRestoreCommand = New Microsoft.Data.Odbc.OdbcCommand(strRestoreSQL, oc1)
+                                                    dbRestoreCommand = New System.Data.Odbc.OdbcCommand(strRestoreSQL, oc1)
                                                     For Each strRestoreValue As String In lstRestoreValues
-                                                        dbRestoreCommand.Parameters.Add(New Microsoft.Data.Odbc.OdbcParameter("", strRestoreValue))
+                                                        dbRestoreCommand.Parameters.Add(New System.Data.Odbc.OdbcParameter("", strRestoreValue))
                                                     Next
                                                     Try
                                                         dbRestoreCommand.ExecuteNonQuery()
@@ -725,14 +725,14 @@ Abort_Backup:
                                                             End If
                                                         Next
                                                         strRestoreSQL = "UPDATE " & strTableName & " SET " & strUpdateCriteria & " WHERE id = ?"
-                                                        dbRestoreCommand = New Microsoft.Data.Odbc.OdbcCommand(strRestoreSQL, oc1)
+                                                        dbRestoreCommand = New System.Data.Odbc.OdbcCommand(strRestoreSQL, oc1)
                                                         ' Parameters are added only for "?" tokens, in the
                                                         ' same order as the SET list. The id is added last,
                                                         ' for the WHERE clause.
                                                         For k As Integer = 1 To UBound(arrFields)
-                                                            If arrValues(k) = "?" Then dbRestoreCommand.Parameters.Add(New Microsoft.Data.Odbc.OdbcParameter("", arrRestoreFields(k)))
+                                                            If arrValues(k) = "?" Then dbRestoreCommand.Parameters.Add(New System.Data.Odbc.OdbcParameter("", arrRestoreFields(k)))
                                                         Next
-                                                        dbRestoreCommand.Parameters.Add(New Microsoft.Data.Odbc.OdbcParameter("", arrRestoreFields(0)))
+                                                        dbRestoreCommand.Parameters.Add(New System.Data.Odbc.OdbcParameter("", arrRestoreFields(0)))
                                                         Try
                                                             dbRestoreCommand.ExecuteNonQuery()
                                                         Catch err As Exception
@@ -752,7 +752,7 @@ Abort_Backup:
                                         If blnEscapePressed Then
                                             blnEscapePressed = False
                                             strRestoreSQL = "COMMIT"
-                                            dbRestoreCommand = New Microsoft.Data.Odbc.OdbcCommand(strRestoreSQL, oc1)
+                                            dbRestoreCommand = New System.Data.Odbc.OdbcCommand(strRestoreSQL, oc1)
                                             dbRestoreCommand.ExecuteNonQuery()
                                             GoTo Abort_Restore
                                         End If
@@ -760,7 +760,7 @@ Abort_Backup:
                                     Next
                                     If cfgDatabaseType = DatabaseType.SQLServer Then
                                         strRestoreSQL = "SET IDENTITY_INSERT " & strTableName & " OFF"
-                                        dbRestoreCommand = New Microsoft.Data.Odbc.OdbcCommand(strRestoreSQL, oc1)
+                                        dbRestoreCommand = New System.Data.Odbc.OdbcCommand(strRestoreSQL, oc1)
                                         Try
                                             dbRestoreCommand.ExecuteNonQuery()
                                         Catch err As Exception
@@ -777,7 +777,7 @@ Abort_Backup:
                     ' One COMMIT ends the transaction for both the call-record and the table
                     ' branches.
                     strRestoreSQL = "COMMIT"
-                    dbRestoreCommand = New Microsoft.Data.Odbc.OdbcCommand(strRestoreSQL, oc1)
+                    dbRestoreCommand = New System.Data.Odbc.OdbcCommand(strRestoreSQL, oc1)
                     dbRestoreCommand.ExecuteNonQuery()
                 End If
                 InitDataSets()

@@ -69,7 +69,7 @@ Module mdl_InitDepartmanlar
                 ' 3600 + 120 + 3 = 3723. The name of the substring function is taken from
                 ' strSQLSubString.
                 myGroup = "SUM(" + strSQLSubString + "(callduration, 1, 2) * 3600 + " + strSQLSubString + "(callduration, 4, 2) * 60 + " + strSQLSubString + "(callduration, 7, 2))"
-            Case GraphType.Numbers
+            Case GraphType.Amount
                 lblHead.Text = strMonths(dtNowY - 1) + " " + CType(dtNowM, String) + " " & myDictionary("Chart Of Number of Calls By Departments")
                 myGroup = "COUNT(*)"
         End Select
@@ -156,7 +156,7 @@ Module mdl_InitDepartmanlar
                             ' Seconds are shown as whole hours, e.g. 5400 s is 1.5 and rounds to
                             ' 2, while 9000 s is 2.5 and also rounds to 2.
                             iCostresult = CType(Val(odbcrdr.Item(0) & vbNullString) / 3600, Long)
-                        Case GraphType.Numbers
+                        Case GraphType.Amount
                             iCostresult = CType(Val(odbcrdr.Item(0) & vbNullString), Long)
                     End Select
                 Else
@@ -246,7 +246,7 @@ Module mdl_InitDepartmanlar
                     .SetMaskFormat("|: # " & myDictionary("YTL."))
                 Case GraphType.Duration
                     .SetMaskFormat("|: # " & myDictionary("Hour"))
-                Case GraphType.Numbers
+                Case GraphType.Amount
                     .SetMaskFormat("|: # " & myDictionary("Number"))
             End Select
             .ShowLegend = True
@@ -264,7 +264,7 @@ Module mdl_InitDepartmanlar
             Case GraphType.Duration
                 lblInfoHead.Text = myDictionary("Department Call Durations")
                 metrekup_birim = myDictionary("Hour")
-            Case GraphType.Numbers
+            Case GraphType.Amount
                 lblInfoHead.Text = myDictionary("Department Number of Calls")
                 metrekup_birim = myDictionary("Number")
         End Select

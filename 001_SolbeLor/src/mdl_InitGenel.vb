@@ -13,7 +13,7 @@ Module mdl_InitGenel
         Dim counter_i, counter_j, counter_k, counter_l As Integer
         Dim c1, c2 As New MultiChart.MultiChart.clsChart
         Dim p2d_1, p2d_2 As New MultiChart.MultiChart.clsPoint2d
-        Dim dbrData As Microsoft.Data.Odbc.OdbcDataReader
+        Dim dbrData As System.Data.Odbc.OdbcDataReader
         Dim dblValTemp As Long
         Dim clg As MultiChart.Legend
 
@@ -32,16 +32,16 @@ Module mdl_InitGenel
         End While
 
         Select Case gfxGenel_Genel
-            Case GraphType.YearlyAverageCost
+            Case GraphType.Cost
                 lblHead.Text = myDictionary.Item("Yearly Cost (YTL)")
                 strSQL = "SUM(cost)"
-            Case GraphType.YearlyAverageDuration
+            Case GraphType.Duration
                 lblHead.Text = myDictionary.Item("Yearly Duration (Hours)")
                 ' Assumes callduration is text in the form HH:MM:SS, so characters 1, 4 and 7
                 ' start the hours, minutes and seconds. For example, "01:02:03" sums as 3600 + 120
                 ' + 3 = 3723 seconds.
                 strSQL = "SUM(" & strSQLSubString & "(callduration, 1, 2) * 3600 + " & strSQLSubString & "(callduration, 4, 2) * 60 + " & strSQLSubString & "(callduration, 7, 2))"
-            Case GraphType.YearlyAverageNoOfCalls
+            Case GraphType.Amount
                 lblHead.Text = myDictionary.Item("Yearly Number of Calls")
                 strSQL = "COUNT(*)"
         End Select
@@ -58,15 +58,15 @@ Module mdl_InitGenel
                 ' and a missing reader both plot as 0.
                 If IsNumeric(dbrData.Item(0)) Then
                     Select Case gfxGenel_Genel
-                        Case GraphType.YearlyAverageCost
+                        Case GraphType.Cost
                             ' The result is stored in a Long, so Val's Double is rounded to a
                             ' whole number. Fractional cost is lost, and duration is rounded to
                             ' whole hours. For example, 3723 seconds divided by 3600 is about
                             ' 1.03, which is stored as 1.
                             dblValTemp = Val(dbrData.Item(0) & Nothing)
-                        Case GraphType.YearlyAverageDuration
+                        Case GraphType.Duration
                             dblValTemp = Val(dbrData.Item(0) & Nothing) / (3600)
-                        Case GraphType.YearlyAverageNoOfCalls
+                        Case GraphType.Amount
                             dblValTemp = Val(dbrData.Item(0) & Nothing)
                     End Select
                 Else
@@ -81,7 +81,7 @@ Module mdl_InitGenel
             ' The X value is the 0-based position. The label is the first three letters of the
             ' month name, an apostrophe, then the last two digits of the year. Month names in
             ' strMonths must be at least three characters long.
-            clcCollection.Add(New MultiChart.MultiChart.clsPoint2d(counter_i, dblValTemp, strMonths.Item(intMonth - 1).Substring(0, 3) & "'" & CStr(intYear).Substring(2, 2), ""))
+            clcCollection.Add(New MultiChart.MultiChart.clsPoint2d(counter_i, dblValTemp, strMonths(intMonth - 1).Substring(0, 3) & "'" & CStr(intYear).Substring(2, 2), ""))
 
             dtmVal = dtmVal.AddMonths(1)
             intMonth = dtmVal.Month
@@ -144,11 +144,11 @@ Module mdl_InitGenel
             .Chart.Add(c1)
 
             Select Case gfxGenel_Genel
-                Case GraphType.YearlyAverageCost
+                Case GraphType.Cost
                     .SetMaskFormat("|: # " & myDictionary.Item("YTL."))
-                Case GraphType.YearlyAverageDuration
+                Case GraphType.Duration
                     .SetMaskFormat("|: # " & myDictionary.Item("Hour"))
-                Case GraphType.YearlyAverageNoOfCalls
+                Case GraphType.Amount
                     .SetMaskFormat("|: # " & myDictionary.Item("Number"))
             End Select
             .ShowLegend = True
@@ -156,11 +156,11 @@ Module mdl_InitGenel
         End With
 
         Select Case gfxGenel_Genel
-            Case GraphType.YearlyAverageCost
+            Case GraphType.Cost
                 strVal = myDictionary.Item("YTL.#")
-            Case GraphType.YearlyAverageDuration
+            Case GraphType.Duration
                 strVal = myDictionary.Item("Hour#")
-            Case GraphType.YearlyAverageNoOfCalls
+            Case GraphType.Amount
                 strVal = myDictionary.Item("Number#")
         End Select
 
@@ -226,7 +226,7 @@ Module mdl_InitGenel
         Dim counter_i, counter_j, counter_k, counter_l As Integer
         Dim c1, c2 As New MultiChart.MultiChart.clsChart
         Dim p2d_1 As New MultiChart.MultiChart.clsPoint2d
-        Dim dbrData As Microsoft.Data.Odbc.OdbcDataReader
+        Dim dbrData As System.Data.Odbc.OdbcDataReader
         Dim dblValTemp As Long
         Dim clg As MultiChart.Legend
         Dim strValTemp As String
@@ -244,14 +244,14 @@ Module mdl_InitGenel
         End While
 
         Select Case gfxGenel_Departman
-            Case GraphType.AverageCost
-                lblHead.Text = strMonths.Item(intMonth - 1) & " " & intYear & " " & myDictionary.Item("Chart Of Call Costs By Departments (YTL)")
+            Case GraphType.Cost
+                lblHead.Text = strMonths(intMonth - 1) & " " & intYear & " " & myDictionary.Item("Chart Of Call Costs By Departments (YTL)")
                 strSQL = "SUM(cost)"
-            Case GraphType.AverageDuration
-                lblHead.Text = strMonths.Item(intMonth - 1) & " " & intYear & " " & myDictionary.Item("Chart Of Call Durations By Departments (Hours)")
+            Case GraphType.Duration
+                lblHead.Text = strMonths(intMonth - 1) & " " & intYear & " " & myDictionary.Item("Chart Of Call Durations By Departments (Hours)")
                 strSQL = "SUM(" & strSQLSubString & "(callduration, 1, 2) * 3600 + " & strSQLSubString & "(callduration, 4, 2) * 60 + " & strSQLSubString & "(callduration, 7, 2))"
-            Case GraphType.AverageNoOfCalls
-                lblHead.Text = strMonths.Item(intMonth - 1) & " " & intYear & " " & myDictionary.Item("Chart Of Number of Calls By Departments")
+            Case GraphType.Amount
+                lblHead.Text = strMonths(intMonth - 1) & " " & intYear & " " & myDictionary.Item("Chart Of Number of Calls By Departments")
                 strSQL = "COUNT(*)"
         End Select
         ' FindRows and Find search on the Sort key, so each view must be sorted by the column it
@@ -295,11 +295,11 @@ Module mdl_InitGenel
 
                 If IsNumeric(dbrData.Item(0)) Then
                     Select Case gfxGenel_Departman
-                        Case GraphType.AverageCost
+                        Case GraphType.Cost
                             dblValTemp = Val(dbrData.Item(0) & Nothing)
-                        Case GraphType.AverageDuration
+                        Case GraphType.Duration
                             dblValTemp = Val(dbrData.Item(0) & Nothing) / 3600
-                        Case GraphType.AverageNoOfCalls
+                        Case GraphType.Amount
                             dblValTemp = Val(dbrData.Item(0) & Nothing)
                     End Select
                 Else
@@ -361,11 +361,11 @@ Module mdl_InitGenel
             .Chart.Add(c2)
 
             Select Case gfxGenel_Departman
-                Case GraphType.AverageCost
+                Case GraphType.Cost
                     .SetMaskFormat("|: # " & myDictionary.Item("YTL."))
-                Case GraphType.AverageDuration
+                Case GraphType.Duration
                     .SetMaskFormat("|: # " & myDictionary.Item("Hour"))
-                Case GraphType.AverageNoOfCalls
+                Case GraphType.Amount
                     .SetMaskFormat("|: # " & myDictionary.Item("Number"))
             End Select
             .ShowLegend = True
@@ -373,13 +373,13 @@ Module mdl_InitGenel
         End With
 
         Select Case gfxGenel_Departman
-            Case GraphType.AverageCost
+            Case GraphType.Cost
                 lblInfoHead.Text = myDictionary.Item("Department Call Costs")
                 strValTemp = myDictionary.Item("YTL.")
-            Case GraphType.AverageDuration
+            Case GraphType.Duration
                 lblInfoHead.Text = myDictionary.Item("Department Call Durations")
                 strValTemp = myDictionary.Item("Hour")
-            Case GraphType.AverageNoOfCalls
+            Case GraphType.Amount
                 lblInfoHead.Text = myDictionary.Item("Department Number of Calls")
                 strValTemp = myDictionary.Item("Number")
         End Select
@@ -429,7 +429,7 @@ Module mdl_InitGenel
         Dim counter_i, counter_j, counter_k, counter_l As Integer
         Dim c1, c2 As New MultiChart.MultiChart.clsChart
         Dim p2d_1 As New MultiChart.MultiChart.clsPoint2d
-        Dim dbrData As Microsoft.Data.Odbc.OdbcDataReader
+        Dim dbrData As System.Data.Odbc.OdbcDataReader
         Dim dblValTemp As Long
         Dim clg As MultiChart.Legend
         Dim strVal As String
@@ -447,14 +447,14 @@ Module mdl_InitGenel
         End While
 
         Select Case gfxGenel_Kullanici
-            Case GraphType.AverageCost
-                lblHead.Text = strMonths.Item(intMonth - 1) & " " & intYear & " " & myDictionary.Item("Chart Of Call Costs By Users (YTL)")
+            Case GraphType.Cost
+                lblHead.Text = strMonths(intMonth - 1) & " " & intYear & " " & myDictionary.Item("Chart Of Call Costs By Users (YTL)")
                 strSQL = "SUM(cost)"
-            Case GraphType.AverageDuration
-                lblHead.Text = strMonths.Item(intMonth - 1) & " " & intYear & " " & myDictionary.Item("Chart Of Call Durations By Users (Hours)")
+            Case GraphType.Duration
+                lblHead.Text = strMonths(intMonth - 1) & " " & intYear & " " & myDictionary.Item("Chart Of Call Durations By Users (Hours)")
                 strSQL = "SUM(" & strSQLSubString & "(callduration, 1, 2) * 3600 + " & strSQLSubString & "(callduration, 4, 2) * 60 + " & strSQLSubString & "(callduration, 7, 2))"
-            Case GraphType.AverageNoOfCalls
-                lblHead.Text = strMonths.Item(intMonth - 1) & " " & intYear & " " & myDictionary.Item("Chart Of Number of Calls By Users")
+            Case GraphType.Amount
+                lblHead.Text = strMonths(intMonth - 1) & " " & intYear & " " & myDictionary.Item("Chart Of Number of Calls By Users")
                 strSQL = "COUNT(*)"
         End Select
 
@@ -487,11 +487,11 @@ Module mdl_InitGenel
 
                 If IsNumeric(dbrData.Item(0)) Then
                     Select Case gfxGenel_Kullanici
-                        Case GraphType.AverageCost
+                        Case GraphType.Cost
                             dblValTemp = Val(dbrData.Item(0) & Nothing)
-                        Case GraphType.AverageDuration
+                        Case GraphType.Duration
                             dblValTemp = Val(dbrData.Item(0) & Nothing) / 3600
-                        Case GraphType.AverageNoOfCalls
+                        Case GraphType.Amount
                             dblValTemp = Val(dbrData.Item(0) & Nothing)
                     End Select
                 Else
@@ -553,11 +553,11 @@ Module mdl_InitGenel
             .Chart.Add(c2)
 
             Select Case gfxGenel_Kullanici
-                Case GraphType.AverageCost
+                Case GraphType.Cost
                     .SetMaskFormat("|: # " & myDictionary.Item("YTL."))
-                Case GraphType.AverageDuration
+                Case GraphType.Duration
                     .SetMaskFormat("|: # " & myDictionary.Item("Hour"))
-                Case GraphType.AverageNoOfCalls
+                Case GraphType.Amount
                     .SetMaskFormat("|: # " & myDictionary.Item("Number"))
             End Select
             .ShowLegend = True
@@ -565,13 +565,13 @@ Module mdl_InitGenel
         End With
 
         Select Case gfxGenel_Kullanici
-            Case GraphType.AverageCost
+            Case GraphType.Cost
                 lblInfoHead.Text = myDictionary.Item("User Call Costs")
                 strVal = myDictionary.Item("YTL.")
-            Case GraphType.AverageDuration
+            Case GraphType.Duration
                 lblInfoHead.Text = myDictionary.Item("User Call Durations")
                 strVal = myDictionary.Item("Hour")
-            Case GraphType.AverageNoOfCalls
+            Case GraphType.Amount
                 lblInfoHead.Text = myDictionary.Item("User Call Number Of Calls")
                 strVal = myDictionary.Item("Number")
         End Select

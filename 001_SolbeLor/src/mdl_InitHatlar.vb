@@ -42,7 +42,7 @@ Module mdl_InitHatlar
         Loop
 
         Select Case gfxHatlar_Hat
-            Case GraphType.gfxHatYTL
+            Case GraphType.Cost
                 ' Yazi baslik
                 lblHead.Text = strMonths(MonthOfDate - 1) & " " & CStr(YearOfDate) & " " & myDictionary("Chart Of Call Costs By External Lines (YTL)")
                 ' SQL
@@ -50,13 +50,13 @@ Module mdl_InitHatlar
 
             ' callduration is read as hh:mm:ss text: characters 1-2 are hours, 4-5 are minutes and
             ' 7-8 are seconds, so 01:02:03 sums as 3723 seconds.
-            Case GraphType.gfxHatSure_Saat
+            Case GraphType.Duration
                 ' Yazi baslik
                 lblHead.Text = strMonths(MonthOfDate - 1) & " " & CStr(YearOfDate) & " " & myDictionary("Chart Of Call Durations By External Lines (Hours)")
                 ' SQL
                 SQLAggregateFunc = "SUM(" & strSQLSubString & "(callduration, 1, 2) * 3600 + " & strSQLSubString & "(callduration, 4, 2) * 60 + " & strSQLSubString & "(callduration, 7, 2))"
 
-            Case GraphType.gfxHatCagriSayisi
+            Case GraphType.Amount
                 ' Yazi baslik
                 lblHead.Text = strMonths(MonthOfDate - 1) & " " & CStr(YearOfDate) & " " & myDictionary("Chart Of Number of Calls By External Lines")
                 ' SQL
@@ -74,14 +74,14 @@ Module mdl_InitHatlar
                 ' SUM over no matching calls gives NULL, which fails IsNumeric and charts as 0.
                 If IsNumeric(odrSQLResult(0)) Then
                     Select Case gfxHatlar_Hat
-                        Case GraphType.gfxHatYTL
+                        Case GraphType.Cost
                             lngValue = Val(odrSQLResult(0) & vbNullString)
-                        Case GraphType.gfxHatSure_Saat
+                        Case GraphType.Duration
                             ' Seconds become hours, and storing the result in a Long rounds to the
                             ' nearest whole hour with halves going to even. So 5400 s and 9000 s
                             ' both give 2.
                             lngValue = Val(odrSQLResult(0) & vbNullString) / 3600
-                        Case GraphType.gfxHatCagriSayisi
+                        Case GraphType.Amount
                             lngValue = Val(odrSQLResult(0) & vbNullString)
                     End Select
                 Else
@@ -108,7 +108,7 @@ Module mdl_InitHatlar
             .MaxY = Math.Max(1, .MaxY * 1.1)
             .PercentOfPaddingH = 6
 
-            .ChartType = MultiChart.MultiChart.clsChart.ChartTypes.gfxBar
+            .ChartType = MultiChart.MultiChart.clsChart.ChartTypes.Bar
             .ShowPoints = True
             .ShowLines = 0
             .ShowCurves = True
@@ -131,8 +131,8 @@ Module mdl_InitHatlar
             .MaxY = Math.Max(1, .MaxY * 1.1)
             .PercentOfPaddingH = 6
 
-            .ChartType = MultiChart.MultiChart.clsChart.ChartTypes.gfxCurve
-            .FillStyle = MultiChart.MultiChart.clsChart.FillTypes.gfxFill
+            .ChartType = MultiChart.MultiChart.clsChart.ChartTypes.Area
+            .FillStyle = MultiChart.MultiChart.clsChart.FillTypes.Solid
             .MultiColor = 1
             .ShowLabels = 0
         End With
@@ -155,11 +155,11 @@ Module mdl_InitHatlar
             .Chart.Add(objChart2)
 
             Select Case gfxHatlar_Hat
-                Case GraphType.gfxHatYTL
+                Case GraphType.Cost
                     .SetMaskFormat("|: # " & myDictionary("YTL."))
-                Case GraphType.gfxHatSure_Saat
+                Case GraphType.Duration
                     .SetMaskFormat("|: # " & myDictionary("Hour"))
-                Case GraphType.gfxHatCagriSayisi
+                Case GraphType.Amount
                     .SetMaskFormat("|: # " & myDictionary("Number"))
             End Select
 
@@ -168,13 +168,13 @@ Module mdl_InitHatlar
         End With
 
         Select Case gfxHatlar_Hat
-            Case GraphType.gfxHatYTL
+            Case GraphType.Cost
                 lblInfoHead.Text = myDictionary("External Line Call Costs")
                 strInfoHead = myDictionary("YTL.")
-            Case GraphType.gfxHatSure_Saat
+            Case GraphType.Duration
                 lblInfoHead.Text = myDictionary("External Line Call Durations")
                 strInfoHead = myDictionary("Hour")
-            Case GraphType.gfxHatCagriSayisi
+            Case GraphType.Amount
                 lblInfoHead.Text = myDictionary("External Line Number Of Calls")
                 strInfoHead = myDictionary("Number")
         End Select

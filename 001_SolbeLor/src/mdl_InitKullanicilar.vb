@@ -47,20 +47,20 @@ Module mdl_InitKullanicilar
         Loop
 
         Select Case gfxKullanicilar_Kullanici
-            Case GraphType.gfxKullaniciCagriMalYTL
+            Case GraphType.Cost
                 ' Yazi baslik
                 lblHead.Text = strMonths(MonthOfDate - 1) & " " & CStr(YearOfDate) & " " & myDictionary("Chart Of Call Costs By Users (YTL)")
                 ' SQL
                 SQLAggregateFunc = "SUM(cost)"
 
             ' callduration is parsed as hh:mm:ss text, so 00:10:30 sums as 630 seconds.
-            Case GraphType.gfxKullaniciCagriSure_Saat
+            Case GraphType.Duration
                 ' Yazi baslik
                 lblHead.Text = strMonths(MonthOfDate - 1) & " " & CStr(YearOfDate) & " " & myDictionary("Chart Of Call Durations By Users (Hours)")
                 ' SQL
                 SQLAggregateFunc = "SUM(" & strSQLSubString & "(callduration, 1, 2) * 3600 + " & strSQLSubString & "(callduration, 4, 2) * 60 + " & strSQLSubString & "(callduration, 7, 2))"
 
-            Case GraphType.gfxKullaniciCagriSayisi
+            Case GraphType.Amount
                 ' Yazi baslik
                 lblHead.Text = strMonths(MonthOfDate - 1) & " " & CStr(YearOfDate) & " " & myDictionary("Chart Of Number of Calls By Users")
                 ' SQL
@@ -106,13 +106,13 @@ Module mdl_InitKullanicilar
                     ' 0.
                     If IsNumeric(odrSQLResult(0)) Then
                         Select Case gfxKullanicilar_Kullanici
-                            Case GraphType.gfxKullaniciCagriMalYTL
+                            Case GraphType.Cost
                                 lngValue = Val(odrSQLResult(0) & vbNullString)
-                            Case GraphType.gfxKullaniciCagriSure_Saat
+                            Case GraphType.Duration
                                 ' Storing into a Long rounds to the nearest whole hour with halves
                                 ' going to even, so 5400 s gives 2.
                                 lngValue = Val(odrSQLResult(0) & vbNullString) / 3600
-                            Case GraphType.gfxKullaniciCagriSayisi
+                            Case GraphType.Amount
                                 lngValue = Val(odrSQLResult(0) & vbNullString)
                         End Select
                     Else
@@ -145,7 +145,7 @@ Module mdl_InitKullanicilar
             .MaxY = Math.Max(1, .MaxY * 1.1)
             .PercentOfPaddingH = 6
 
-            .ChartType = MultiChart.MultiChart.clsChart.ChartTypes.gfxBar
+            .ChartType = MultiChart.MultiChart.clsChart.ChartTypes.Bar
             .ShowPoints = True
             .ShowLines = 0
             .ShowCurves = True
@@ -168,8 +168,8 @@ Module mdl_InitKullanicilar
             .MaxY = Math.Max(1, .MaxY * 1.1)
             .PercentOfPaddingH = 6
 
-            .ChartType = MultiChart.MultiChart.clsChart.ChartTypes.gfxCurve
-            .FillStyle = MultiChart.MultiChart.clsChart.FillTypes.gfxFill
+            .ChartType = MultiChart.MultiChart.clsChart.ChartTypes.Area
+            .FillStyle = MultiChart.MultiChart.clsChart.FillTypes.Solid
             .MultiColor = 1
             .ShowLabels = 0
         End With
@@ -192,11 +192,11 @@ Module mdl_InitKullanicilar
             .Chart.Add(objChart2)
 
             Select Case gfxKullanicilar_Kullanici
-                Case GraphType.gfxKullaniciCagriMalYTL
+                Case GraphType.Cost
                     .SetMaskFormat("|: # " & myDictionary("YTL."))
-                Case GraphType.gfxKullaniciCagriSure_Saat
+                Case GraphType.Duration
                     .SetMaskFormat("|: # " & myDictionary("Hour"))
-                Case GraphType.gfxKullaniciCagriSayisi
+                Case GraphType.Amount
                     .SetMaskFormat("|: # " & myDictionary("Number"))
             End Select
 
@@ -205,13 +205,13 @@ Module mdl_InitKullanicilar
         End With
 
         Select Case gfxKullanicilar_Kullanici
-            Case GraphType.gfxKullaniciCagriMalYTL
+            Case GraphType.Cost
                 lblInfoHead.Text = myDictionary("User Call Costs")
                 strInfoHead = myDictionary("YTL.")
-            Case GraphType.gfxKullaniciCagriSure_Saat
+            Case GraphType.Duration
                 lblInfoHead.Text = myDictionary("User Call Durations")
                 strInfoHead = myDictionary("Hour")
-            Case GraphType.gfxKullaniciCagriSayisi
+            Case GraphType.Amount
                 lblInfoHead.Text = myDictionary("User Call Number Of Calls")
                 strInfoHead = myDictionary("Number")
         End Select

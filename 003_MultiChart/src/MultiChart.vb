@@ -29,6 +29,8 @@ Public Class MultiChart
         Public Enum ChartTypes
             [Line]
             Bar
+            Area
+            Pie3D
         End Enum
         Public ChartType As ChartTypes = ChartTypes.Line
 
@@ -370,7 +372,10 @@ Public Class MultiChart
                             End If
 
 
-                        Case MultiChart.clsChart.ChartTypes.Bar
+                        Case MultiChart.clsChart.ChartTypes.Pie3D
+                            DrawPie3D(e.Graphics, curChart, ctrH, ctrV)
+
+                        Case MultiChart.clsChart.ChartTypes.Bar, MultiChart.clsChart.ChartTypes.Area
                             'Draw axis
                             If curChart.ShowAxis Then 'Drawing axis
                                 ' pth here is either its starting value of 1 or the value set by
@@ -406,6 +411,10 @@ Public Class MultiChart
                             While Me.Mask.Count <> 0
                                 Me.Mask.Remove(1)
                             End While
+                            If curChart.ChartType = MultiChart.clsChart.ChartTypes.Area Then
+                                DrawArea(e.Graphics, curChart, curvePoints, ctrH, ctrV)
+                                Continue For
+                            End If
                             For i = 0 To UBound(curvePoints)
                                 If curChart.MultiColor Then
                                     p = curChart.ColorOfElement(i)
@@ -461,6 +470,97 @@ Public Class MultiChart
             Me.gChartWidth = Me.Width
             Me.gChartHeight = Me.Height
         End If
+    End Sub
+
+    ''' <summary>
+    ''' Area chart: the points stand at the centres of the bar slots, as a bar chart with the same
+    ''' points places them, and each point fills its own slice under the line that joins them, in
+    ''' its own colour when MultiColor is on. Each slice is also a tooltip region.
+    ''' </summary>
+    Private Sub DrawArea(ByVal g As Graphics, ByVal curChart As MultiChart.clsChart, ByVal curvePoints() As PointF, ByVal ctrH As Integer, ByVal ctrV As Integer)
+        Dim i As Integer
+        Dim p As Color
+        Dim intCount As Integer = curvePoints.Length
+        Dim sngBase As Single = CSng(ctrV * ((100 - curChart.PercentOfPaddingV) / 100) - 1)
+        Dim sngSlot As Single = CSng(ctrH * (100 - curChart.PercentOfPaddingH) / 100 / intCount)
+        Dim tops(intCount - 1) As PointF
+        Dim pntLeft As PointF, pntRight As PointF
+        Dim rctSlice As RectangleF
+
+        For i = 0 To intCount - 1
+            tops(i) = New PointF(curvePoints(i).X + 1 + sngSlot / 4, curvePoints(i).Y)
+        Next
+        For i = 0 To intCount - 1
+            If curChart.MultiColor Then
+                p = curChart.ColorOfElement(i)
+            Else
+                p = curChart.ColorOfPoints
+            End If
+            ' A slice reaches halfway to each neighbour; the first and last end at their point.
+            pntLeft = tops(i)
+            pntRight = tops(i)
+            If i > 0 Then pntLeft = New PointF((tops(i - 1).X + tops(i).X) / 2, (tops(i - 1).Y + tops(i).Y) / 2)
+            If i < intCount - 1 Then pntRight = New PointF((tops(i + 1).X + tops(i).X) / 2, (tops(i + 1).Y + tops(i).Y) / 2)
+            Dim pntSlice() As PointF = {New PointF(pntLeft.X, sngBase), pntLeft, tops(i), pntRight, New PointF(pntRight.X, sngBase)}
+            rctSlice = RectangleF.FromLTRB(pntLeft.X, Math.Min(tops(i).Y, Math.Min(pntLeft.Y, pntRight.Y)), Math.Max(pntRight.X, pntLeft.X + 1), sngBase)
+            Select Case curChart.FillStyle
+                Case MultiChart.clsChart.FillTypes.Solid
+                    g.FillPolygon(New SolidBrush(p), pntSlice)
+                Case Else
+                    ' Gradient and Cylinder both shade from the colour at the top to a pale one at
+                    ' the base.
+                    g.FillPolygon(New Drawing2D.LinearGradientBrush(New RectangleF(rctSlice.X, rctSlice.Y - 1, rctSlice.Width, rctSlice.Height + 2), p, Color.FromArgb(p.R \ 4 + 191, p.G \ 4 + 191, p.B \ 4 + 191), Drawing2D.LinearGradientMode.Vertical), pntSlice)
+            End Select
+            Me.Mask.Add(Rectangle.Round(rctSlice))
+        Next
+        If curChart.ShowLines And intCount > 1 Then
+            g.DrawLines(New Pen(curChart.ColorOfLine), tops)
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Pie chart with depth: one slice per point, its angle in proportion to the point's Y, drawn
+    ''' right of the legend. Points with no positive Y get no slice.
+    ''' </summary>
+    Private Sub DrawPie3D(ByVal g As Graphics, ByVal curChart As MultiChart.clsChart, ByVal ctrH As Integer, ByVal ctrV As Integer)
+        Dim i As Integer, k As Integer
+        Dim p As Color
+        Dim dblTotal As Double = 0
+        Dim sngStart As Single
+        Dim sngSweep As Single
+        Dim intLeft As Integer = CInt(ctrH * curChart.PercentOfPaddingH / 100)
+        Dim intTop As Integer = CInt(ctrV * curChart.PercentOfPaddingV / 100)
+        Dim intWidth As Integer, intHeight As Integer, intDepth As Integer
+
+        If Me.myLegend.Visible Then intLeft += Me.myLegend.Right
+        intWidth = Math.Max(ctrH - intLeft - CInt(ctrH * curChart.PercentOfPaddingH / 100), 10)
+        intHeight = Math.Max(ctrV - 2 * intTop, 10)
+        intDepth = intHeight \ 8
+        intHeight -= intDepth
+
+        For i = 1 To curChart.Points.Count
+            dblTotal += Math.Max(CType(curChart.Points(i), MultiChart.clsPoint2d).Y, 0)
+        Next
+        If dblTotal = 0 Then
+            g.DrawEllipse(New Pen(curChart.ColorOfAxis), intLeft, intTop, intWidth, intHeight)
+            Exit Sub
+        End If
+
+        ' The side is drawn first, from the bottom up in darker colours, then the top.
+        For k = intDepth To 0 Step -1
+            sngStart = -90
+            For i = 1 To curChart.Points.Count
+                If curChart.MultiColor Then
+                    p = curChart.ColorOfElement(i - 1)
+                Else
+                    p = curChart.ColorOfPoints
+                End If
+                If k > 0 Then p = Color.FromArgb(p.R * 2 \ 3, p.G * 2 \ 3, p.B * 2 \ 3)
+                sngSweep = CSng(Math.Max(CType(curChart.Points(i), MultiChart.clsPoint2d).Y, 0) / dblTotal * 360)
+                If sngSweep > 0 Then g.FillPie(New SolidBrush(p), intLeft, intTop + k, intWidth, intHeight, sngStart, sngSweep)
+                sngStart += sngSweep
+            Next
+        Next
     End Sub
 
     Protected Overrides Sub OnResize(ByVal eventargs As System.EventArgs)
