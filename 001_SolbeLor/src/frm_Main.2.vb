@@ -20,6 +20,10 @@ Partial Public Class frm_Main
         Public Shared Sub Main()
         Application.Run(frm_Main)
     End Sub
+    Public Sub New()
+        MyBase.New()
+        InitializeComponent()
+    End Sub
     Protected Overloads Overrides Sub Dispose(ByVal disposing As Boolean)
         ' When disposing is False the call comes from the finalizer, so managed objects must not
         ' be touched.
