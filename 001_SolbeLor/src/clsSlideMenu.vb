@@ -8,10 +8,9 @@ Public Class clsSlideMenu
     Public panel As Panel
     Public label As Label
 
-    Public Sub New(ByVal pnlMenu As Panel, ByVal lblMenu As Label, ByVal blnOpened As Boolean)
+    Public Sub New(ByVal pnlMenu As Panel, ByVal lblMenu As Label)
         panel = pnlMenu
         label = lblMenu
         MenuHeight = pnlMenu.Height
-        Opened = blnOpened
     End Sub
 End Class

@@ -11,8 +11,8 @@ Module mdl_Globals
 	''' Folder of the running executable plus "\pictures\"; the trailing backslash lets a file name
 	''' be appended directly.
 	''' </summary>
-	Public strPictureFolder As String = Application.ExecutablePath.Substring(0, Application.ExecutablePath.LastIndexOf("\")) & "\pictures\"
-	Public strConfigFolder As String = Application.ExecutablePath.Substring(0, Application.ExecutablePath.LastIndexOf("\")) & "\config\"
+	Public strPictureFolder As String = Application.ExecutablePath.Substring(0, Application.ExecutablePath.LastIndexOf(IO.Path.DirectorySeparatorChar)) & "\pictures\"
+	Public strConfigFolder As String = Application.ExecutablePath.Substring(0, Application.ExecutablePath.LastIndexOf(IO.Path.DirectorySeparatorChar)) & "\config\"
 
 	Public cfgDatabaseType As DatabaseType = DatabaseType.SQLite
 	Public cfgDSN1 As String = "zalsalioeasy"
