@@ -316,7 +316,7 @@ Public Class OperatorSecici
                 odr = odc.ExecuteReader
 
                 Do While odr.Read = True
-                    .AddItem(IIf(IsDBNull(odr.Item("tariff_key")), "NULL", CType(odr.Item("tariff_key"), Guid).ToString), _
+                    .AddItem(IIf(IsDBNull(odr.Item("tariff_key")), "NULL", odr.Item("tariff_key").ToString), _
                              CType(odr.Item("operatorName") & " - " & odr.Item("tariffName") & _
                              IIf(odr.Item("tariffDesc") = "", "", " (" & odr.Item("tariffDesc") & ")"), String))
                 Loop

@@ -589,7 +589,7 @@ Public Class frm_GorusmeListeleme
 
         ' report_table4 is emptied before every listing, so each run replaces the previous rows.
         ' On failure the insert is skipped and the report is not shown.
-        cmdExecute = New OdbcCommand("TRUNCATE TABLE report_table4", oc3)
+        cmdExecute = New OdbcCommand(IIf(cfgDatabaseType = DatabaseType.SQLite, "DELETE FROM report_table4", "TRUNCATE TABLE report_table4"), oc3)
         Try
             cmdExecute.ExecuteNonQuery()
         Catch exErrTrunc As Exception

@@ -207,7 +207,7 @@ Public Class frm_HatDuzenleme
             cmdTmp1 = New OdbcCommand("SELECT * FROM blOperator ORDER BY name", oc2)
             dtrTmp1 = cmdTmp1.ExecuteReader
             Do While dtrTmp1.Read
-                clOperatorKey.Add(CType(dtrTmp1("operator_key"), Guid).ToString)
+                clOperatorKey.Add(dtrTmp1("operator_key").ToString)
                 clOperatorName.Add(dtrTmp1("name"))
             Loop
             ' The operator list is read completely and this reader is closed before the tariff
@@ -222,10 +222,10 @@ Public Class frm_HatDuzenleme
                 Do While dtrTmp1.Read
                     ' The shown text is "operator - tariff", with " (description)" added only when
                     ' a description exists.
-                    .Items.Add(New clsItemData(clOperatorName(i) & " - " & dtrTmp1("name") & IIf(dtrTmp1("description") = "", "", " (" & dtrTmp1("description") & ")"), IIf(IsDBNull(dtrTmp1("tariff_key")), "NULL", CType(dtrTmp1("tariff_key"), Guid).ToString)))
+                    .Items.Add(New clsItemData(clOperatorName(i) & " - " & dtrTmp1("name") & IIf(dtrTmp1("description") = "", "", " (" & dtrTmp1("description") & ")"), IIf(IsDBNull(dtrTmp1("tariff_key")), "NULL", dtrTmp1("tariff_key").ToString)))
                     If Not IsDBNull(dtrTmp1("tariff_key")) And Not IsDBNull(dtvHatlar(intRow)("tariff_key")) Then
-                        If CType(dtrTmp1("tariff_key"), Guid).ToString = CType(dtvHatlar(intRow)("tariff_key"), Guid).ToString Then
-                            strPriceKey = CType(dtrTmp1("tariff_key"), Guid).ToString
+                        If dtrTmp1("tariff_key").ToString = dtvHatlar(intRow)("tariff_key").ToString Then
+                            strPriceKey = dtrTmp1("tariff_key").ToString
                             .SelectedIndex = .Items.Count - 1
                         End If
                     End If

@@ -68,7 +68,7 @@ Partial Public Class frm_Main
 
       ' The report table is emptied first so each run shows only this selection. If that fails,
       ' the code jumps straight to cleanup and runs no queries.
-      Dim comTemp As New OdbcCommand("TRUNCATE TABLE report_table2", oc3)
+      Dim comTemp As New OdbcCommand(IIf(cfgDatabaseType = DatabaseType.SQLite, "DELETE FROM report_table2", "TRUNCATE TABLE report_table2"), oc3)
       Try
          comTemp.ExecuteNonQuery()
       Catch ex As Exception

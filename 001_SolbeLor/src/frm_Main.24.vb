@@ -137,7 +137,7 @@ Partial Public Class frm_Main
 
         ' The work table is shared by every run of this report, so it is emptied first. Without
         ' this, rows from the previous report would be mixed into the results and divided again.
-        Dim sqlCmd2 As New OdbcCommand("TRUNCATE TABLE report_table1", oc3)
+        Dim sqlCmd2 As New OdbcCommand(IIf(cfgDatabaseType = DatabaseType.SQLite, "DELETE FROM report_table1", "TRUNCATE TABLE report_table1"), oc3)
 
         Try
 

@@ -128,7 +128,7 @@ Partial Public Class frm_Main
 			Dim reader As OdbcDataReader
 			' Leftover rows would appear in the report. Step 4 would also divide any leftover row
 			' whose fld4 matches a current code.
-			Dim cmdOdbcCommand As New OdbcCommand("TRUNCATE TABLE report_table1", oc3)
+			Dim cmdOdbcCommand As New OdbcCommand(IIf(cfgDatabaseType = DatabaseType.SQLite, "DELETE FROM report_table1", "TRUNCATE TABLE report_table1"), oc3)
 			Try
 				cmdOdbcCommand.ExecuteNonQuery()
 			Catch ex As Exception

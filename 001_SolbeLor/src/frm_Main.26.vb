@@ -120,7 +120,7 @@ Partial Public Class frm_Main
         'Sorgu için kullanılacak değişkenleri ayarla
         Me.Cursor = Cursors.WaitCursor
         'Clean the Report Temporary Table
-        MyOdbcCommand = New OdbcCommand("TRUNCATE TABLE report_table1", oc3)
+        MyOdbcCommand = New OdbcCommand(IIf(cfgDatabaseType = DatabaseType.SQLite, "DELETE FROM report_table1", "TRUNCATE TABLE report_table1"), oc3)
         Try
             MyOdbcCommand.ExecuteNonQuery()
         Catch errMyErrorHandler As Exception

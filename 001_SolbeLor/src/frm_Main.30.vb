@@ -42,9 +42,9 @@ Partial Public Class frm_Main
                     NewNode = New TreeNode(row.Item("name") & GetDescription(row.Item("description")))
                     ' The tag is a type letter (O, T or P) followed by the key. SetItem relies on
                     ' this: it reads the first character as the type and the rest as the key.
-                    NewNode.Tag = "O" & IIf(DirectCast(row.Item("operator_key"), Guid).ToString = "", row.Item("name"), DirectCast(row.Item("operator_key"), Guid).ToString)
+                    NewNode.Tag = "O" & IIf(row.Item("operator_key").ToString = "", row.Item("name"), row.Item("operator_key").ToString)
                     tvOperator.Nodes.Add(NewNode)
-                    If DirectCast(row.Item("operator_key"), Guid).ToString = strSelectedKey Then SelectedNode = NewNode
+                    If row.Item("operator_key").ToString = strSelectedKey Then SelectedNode = NewNode
                 Next
                 ' Only operator and tariff keys are matched against strSelectedKey. With no key
                 ' given, the first operator is selected.
@@ -66,16 +66,16 @@ Partial Public Class frm_Main
                 For RowNum = 0 To TotalNumOfTariffs
                     row = .Item(RowNum)
                     NewNode = New TreeNode(row.Item("name") & GetDescription(row.Item("description")))
-                    NewNode.Tag = "T" & DirectCast(row.Item("tariff_key"), Guid).ToString
+                    NewNode.Tag = "T" & row.Item("tariff_key").ToString
                     ' A tariff is attached to the operator whose tag carries its operator_key. A
                     ' tariff with no matching operator is not shown.
                     For NodeNum = 0 To tvOperator.GetNodeCount(False) - 1
-                        If tvOperator.Nodes(NodeNum).Tag = "O" & DirectCast(row.Item("operator_key"), Guid).ToString Then
+                        If tvOperator.Nodes(NodeNum).Tag = "O" & row.Item("operator_key").ToString Then
                             tvOperator.Nodes(NodeNum).Nodes.Add(NewNode)
                             Exit For
                         End If
                     Next
-                    If DirectCast(row.Item("tariff_key"), Guid).ToString = strSelectedKey Then SelectedNode = NewNode
+                    If row.Item("tariff_key").ToString = strSelectedKey Then SelectedNode = NewNode
                 Next
                 If Len(strSelectedKey) Then
                     tvOperator.SelectedNode = SelectedNode
@@ -94,10 +94,10 @@ Partial Public Class frm_Main
                 For RowNum = 0 To TotalNumOfPrefixes
                     rowPref = .Item(RowNum)
                     NewNode = New TreeNode(rowPref.Item("name") & GetDescription(rowPref.Item("description")))
-                    NewNode.Tag = "P" & DirectCast(rowPref.Item("prefix_key"), Guid).ToString
+                    NewNode.Tag = "P" & rowPref.Item("prefix_key").ToString
                     For NodeNum = 0 To tvOperator.GetNodeCount(False) - 1
                         For NumOfTariffNodes = 0 To tvOperator.Nodes(NodeNum).GetNodeCount(False) - 1
-                            If tvOperator.Nodes(NodeNum).Nodes(NumOfTariffNodes).Tag = "T" & DirectCast(rowPref.Item("tariff_key"), Guid).ToString Then
+                            If tvOperator.Nodes(NodeNum).Nodes(NumOfTariffNodes).Tag = "T" & rowPref.Item("tariff_key").ToString Then
                                 tvOperator.Nodes(NodeNum).Nodes(NumOfTariffNodes).Nodes.Add(NewNode)
                                 ' The jump leaves both loops once the prefix is placed. A prefix
                                 ' whose tariff node is not found is not shown.

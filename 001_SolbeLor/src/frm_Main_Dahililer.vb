@@ -118,7 +118,7 @@ Partial Public Class frm_Main
 
 
         'Gecici tabloyu sil
-        cmd1 = New OdbcCommand("TRUNCATE TABLE report_table1", oc3)
+        cmd1 = New OdbcCommand(IIf(cfgDatabaseType = DatabaseType.SQLite, "DELETE FROM report_table1", "TRUNCATE TABLE report_table1"), oc3)
         Try
             cmd1.ExecuteNonQuery()
         Catch ex As System.Exception

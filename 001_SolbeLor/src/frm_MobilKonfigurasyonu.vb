@@ -42,7 +42,7 @@ Public Class frm_MobilKonfigurasyonu
             myOdbcDataReader = myOdbcCommand.ExecuteReader
             If myOdbcDataReader.Read() Then
                 If Not IsDBNull(myOdbcDataReader.Item("operator_key")) Then
-                    myOperator_Key = CType(myOdbcDataReader.Item("operator_key"), Guid).ToString
+                    myOperator_Key = myOdbcDataReader.Item("operator_key").ToString
                 End If
             End If
             myOdbcDataReader.Close()
@@ -191,7 +191,7 @@ Public Class frm_MobilKonfigurasyonu
                 If IsDBNull(myOdbcDataReader.Item("tariff_key")) Then
                     myTariffKey = ""
                 Else
-                    myTariffKey = CType(myOdbcDataReader.Item("tariff_key"), Guid).ToString
+                    myTariffKey = myOdbcDataReader.Item("tariff_key").ToString
                 End If
 
                 If myApplicationUserID = 0 Then
@@ -254,7 +254,7 @@ Public Class frm_MobilKonfigurasyonu
             myOdbcCommand = New Odbc.OdbcCommand("SELECT * FROM blOperator ORDER BY name", oc2)
             myOdbcDataReader = myOdbcCommand.ExecuteReader
             While myOdbcDataReader.Read
-                myCLB_UcretTarifesiKey.Add(CType(myOdbcDataReader.Item("operator_key"), Guid).ToString)
+                myCLB_UcretTarifesiKey.Add(myOdbcDataReader.Item("operator_key").ToString)
                 myCLB_UcretTarifesiName.Add(myOdbcDataReader.Item("name"))
             End While
             myOdbcDataReader.Close()
@@ -267,7 +267,7 @@ Public Class frm_MobilKonfigurasyonu
                     ' Each entry reads "Operator - Tariff (description)". The brackets are left
                     ' out when the description is empty. ItemData holds the tariff_key GUID as a
                     ' string, which the save code and the selection handler compare against.
-                    .Items.Add(New clsItemData(myCLB_UcretTarifesiName.Item(myIndex) & " - " & myOdbcDataReader.Item("name") & IIf(myOdbcDataReader.Item("description") = "", "", " (" & myOdbcDataReader.Item("description") & ")"), CType(myOdbcDataReader.Item("tariff_key"), Guid).ToString))
+                    .Items.Add(New clsItemData(myCLB_UcretTarifesiName.Item(myIndex) & " - " & myOdbcDataReader.Item("name") & IIf(myOdbcDataReader.Item("description") = "", "", " (" & myOdbcDataReader.Item("description") & ")"), myOdbcDataReader.Item("tariff_key").ToString))
                 End While
                 myOdbcDataReader.Close()
             Next

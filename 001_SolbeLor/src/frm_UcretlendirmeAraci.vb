@@ -52,10 +52,10 @@ Public Class frm_UcretlendirmeAraci
             cmb_Ucretlendirme.Items.Add(New clsItemData _
                 (odrReader("operatorName") & " - " & odrReader("tariffName") & _
                  IIf(odrReader("tariffDesc") = "", "", " (" & odrReader("tariffDesc") & ")"), _
-                 IIf(IsDBNull(odrReader("tariff_key")), "NULL", CType(odrReader("tariff_key"), Guid).ToString())))
+                 IIf(IsDBNull(odrReader("tariff_key")), "NULL", odrReader("tariff_key").ToString())))
             ' Reselects the tariff chosen on the last run. A NULL key is compared as the text
             ' "NULL", the same way the item stores it.
-            If strDefaultPriceDescriptionKey = CStr(IIf(IsDBNull(odrReader("tariff_key")), "NULL", CType(odrReader("tariff_key"), Guid).ToString())) Then
+            If strDefaultPriceDescriptionKey = CStr(IIf(IsDBNull(odrReader("tariff_key")), "NULL", odrReader("tariff_key").ToString())) Then
                 cmb_Ucretlendirme.SelectedIndex = cmb_Ucretlendirme.Items.Count - 1
             End If
         Loop
@@ -150,7 +150,7 @@ Public Class frm_UcretlendirmeAraci
             If TypeOf (odrReader("tariff_key")) Is System.DBNull Then
                 strPricingTariff = "DEF29A3D-7AF7-49E4-9530-04D441B12DEF"
             Else
-                strPricingTariff = CType(odrReader("tariff_key"), System.Guid).ToString()
+                strPricingTariff = odrReader("tariff_key").ToString()
             End If
             Dim intBillingType As Integer
             If Not (TypeOf (odrReader("billing_type")) Is System.DBNull) Then
