@@ -75,4 +75,41 @@ Partial Public Class frm_Main
         InitHatlar_01(mct_Hatlar_Hat, lbl_Hatlar_HatInfoHead, lbl_Hatlar_HatInfo, lbl_Hatlar_Hat)
     End Sub
 
+    '-------------------------------------------------------------------------------------------------------------------------
+    ' The Current buttons bring their chart back to the month of today.
+    Private Sub btn_Genel_GenelCurrent_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles btn_Genel_GenelCurrent.Click
+        dtGenel_Genel = Today
+        InitGenel_01(mct_Genel_FirmaGenel, lbl_Genel_GenelInfoHead, lbl_Genel_GenelInfo, lbl_Genel_FirmaGenel)
+    End Sub
+
+    '-------------------------------------------------------------------------------------------------------------------------
+    Private Sub btn_Genel_DepartmanCurrent_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles btn_Genel_DepartmanCurrent.Click
+        dtGenel_Departman = Today
+        InitGenel_02(mct_Genel_Departman, lbl_Genel_DepartmanInfoHead, lbl_Genel_DepartmanInfo, lbl_Genel_Departman)
+    End Sub
+
+    '-------------------------------------------------------------------------------------------------------------------------
+    Private Sub btn_Genel_KullaniciCurrent_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles btn_Genel_KullaniciCurrent.Click
+        dtGenel_Kullanici = Today
+        InitGenel_03(mct_Genel_Kullanici, lbl_Genel_KullaniciInfoHead, lbl_Genel_KullaniciInfo, lbl_Genel_Kullanici)
+    End Sub
+
+    '-------------------------------------------------------------------------------------------------------------------------
+    Private Sub btn_Departmanlar_DepartmanCurrent_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles btn_Departmanlar_DepartmanCurrent.Click
+        dtDepartmanlar_Departman = Today
+        InitDepartmanlar_01(mct_Departmanlar_Departman, lbl_Departmanlar_DepartmanInfoHead, lbl_Departmanlar_DepartmanInfo, lbl_Departmanlar_Departman)
+    End Sub
+
+    '-------------------------------------------------------------------------------------------------------------------------
+    Private Sub btn_Kullanicilar_KullaniciCurrent_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles btn_Kullanicilar_KullaniciCurrent.Click
+        dtKullanicilar_Kullanici = Today
+        InitKullanicilar_01(mct_Kullanicilar_Kullanici, lbl_Kullanicilar_KullaniciInfoHead, lbl_Kullanicilar_KullaniciInfo, lbl_Kullanicilar_Kullanici)
+    End Sub
+
+    '-------------------------------------------------------------------------------------------------------------------------
+    Private Sub btn_Hatlar_HatCurrent_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles btn_Hatlar_HatCurrent.Click
+        dtHatlar_Hat = Today
+        InitHatlar_01(mct_Hatlar_Hat, lbl_Hatlar_HatInfoHead, lbl_Hatlar_HatInfo, lbl_Hatlar_Hat)
+    End Sub
+
 End Class
