@@ -246,17 +246,17 @@ Partial Public Class frm_Main
          intToplams(intIDX) += resultReader(1)
          dblToplams(intIDX) += resultReader(2)
          intTSurelers(intIDX) += resultReader(3)
-         ' Slot 4 is filled only here, after the earlier queries have added to the running totals.
-         ' This query must therefore stay last.
-         strAllDirection(intIDX, 4, 0) = intToplams(intIDX)
-         strAllDirection(intIDX, 4, 1) = dblToplams(intIDX)
-         strAllDirection(intIDX, 4, 1) = strAllDirection(intIDX, 4, 1).Replace(",", ".")
-         strAllDirection(intIDX, 4, 2) = intTSurelers(intIDX)
       Loop
       resultReader.Close()
 
       ' One row is inserted per user, including users with no calls, who get all zeros.
       For intIDX = 0 To UBound(strDepartmanlar)
+         ' Slot 4 takes the running totals of all four queries, also for a user with no call in
+         ' the last category.
+         strAllDirection(intIDX, 4, 0) = intToplams(intIDX)
+         strAllDirection(intIDX, 4, 1) = dblToplams(intIDX)
+         strAllDirection(intIDX, 4, 1) = strAllDirection(intIDX, 4, 1).Replace(",", ".")
+         strAllDirection(intIDX, 4, 2) = intTSurelers(intIDX)
          ' Department and name go in as parameters, since they are free text. The numbers are
          ' built into the SQL text.
          strSQL = "INSERT INTO report_table2" & _
