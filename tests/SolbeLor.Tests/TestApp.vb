@@ -6,7 +6,10 @@
 Public Module TestApp
 
     Public Function StartMainForm() As frm_Main
-        Dim frm As New frm_Main
+        Dim frm As frm_Main
+        ' A new process starts with this False; an earlier test's form left it True.
+        blnApplicationStarted = False
+        frm = New frm_Main
         frm.InitGlobals()
         frm.ReadConfigFile()
         strLanguageFile = "en.xml"
