@@ -186,7 +186,7 @@ Partial Public Class frm_Main
         intScrollStep2 = 4
         clrMenuHoverColor = Color.FromArgb(195, 201, 222)
         clrTabHoverColor = Color.FromArgb(195, 201, 222)
-        clrTabNormalColor = Color.Transparent
+        clrTabNormalColor = Color.FromArgb(225, 228, 238)
         clrRadioHoverColor = Color.FromArgb(98, 107, 138)
         clrRadioNormalColor = Color.FromArgb(138, 147, 178)
         blnTabView = True
@@ -216,7 +216,7 @@ Partial Public Class frm_Main
             New Label() {lbl_Hatlar_SM01, lbl_Hatlar_SM02, lbl_Hatlar_SM03, lbl_Hatlar_SM04}, _
             ctm_Hatlar_Rapor, AddressOf lbl_Hatlar_SM_Click)
 
-        'Phonebook letters
+        'Phonebook: letters, the three pages on one spot with the list shown, the new-entry grid, the list
         For i = 0 To cLetterIndex.Length - 1
             radLetter = New RadioButton
             With radLetter
@@ -233,6 +233,11 @@ Partial Public Class frm_Main
             pnl_Rehber_LetterIndex.Controls.Add(radLetter)
         Next
         CType(pnl_Rehber_LetterIndex.Controls(0), RadioButton).Checked = True
+        pnl_Rehber_YeniKayit.Location = pnl_Rehber_Listele.Location
+        pnl_Rehber_Arama.Location = pnl_Rehber_Listele.Location
+        lbl_Rebher_Tab_Listele_Click(lbl_Rehber_Tab_Listele, EventArgs.Empty)
+        dtg_Rehber_YeniKayit.DataSource = dtsRehber.Tables(0)
+        UpdateRehberList()
 
         'Window
         AddHandler Me.Paint, AddressOf frm_Main_Paint
