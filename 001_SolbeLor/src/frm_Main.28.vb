@@ -207,7 +207,7 @@ Partial Public Class frm_Main
     ''' <summary>
     ''' Show the call list. (Gorusme listesi)
     ''' </summary>
-    Private Sub pic_Icons_GorusmeListesi_Click(sender As Object, e As EventArgs) Handles pic_Icons_GorusmeListesi.Click
+    Private Sub pic_Icons_GorusmeListesi_Click(sender As Object, e As EventArgs) Handles pic_Icons_GorusmeListesi.Click, mni_GorusmeListesi.Click
         Dim frmGorusmeListeleme As New frm_GorusmeListeleme
         frmGorusmeListeleme.ShowDialog()
         frmGorusmeListeleme.Dispose()
@@ -217,7 +217,7 @@ Partial Public Class frm_Main
     ''' <summary>
     ''' Database backup or restore tool (Yedekleme araci)
     ''' </summary>
-    Private Sub pic_Icons_YedeklemeAraci_Click(sender As Object, e As EventArgs) Handles pic_Icons_YedeklemeAraci.Click
+    Private Sub pic_Icons_YedeklemeAraci_Click(sender As Object, e As EventArgs) Handles pic_Icons_YedeklemeAraci.Click, mni_YedeklemeAraci.Click
         Dim frmYedeklemeAraci As New frm_YedeklemeAraci
         frmYedeklemeAraci.ShowDialog()
         frmYedeklemeAraci.Dispose()
