@@ -229,6 +229,9 @@ Public Class frm_GorusmeListeleme
         Dim strSearchCompany As String
         Dim strSearchPhone As String
         Dim lstSearchValues As New ArrayList
+        Dim lstDahiliValues As New ArrayList
+        Dim lstTrunkValues As New ArrayList
+        Dim lstYetkikoduValues As New ArrayList
 
         Dim strMinCost As String
         Dim strMaxCost As String
@@ -381,6 +384,7 @@ Public Class frm_GorusmeListeleme
 
         For intCount = 0 To Me.clb_Dahililer.CheckedItems.Count - 1
             strDahiliWhere = strDahiliWhere + " OR sec_log1.internal = '" & CType(Me.clb_Dahililer.CheckedItems(intCount), clsItemData).Name & "'"
+            lstDahiliValues.Add(CType(Me.clb_Dahililer.CheckedItems(intCount), clsItemData).Name)
             strExtentionsList = strExtentionsList + ", " & CType(Me.clb_Dahililer.CheckedItems(intCount), clsItemData).Name
         Next
 
@@ -393,6 +397,7 @@ Public Class frm_GorusmeListeleme
         'Account Codes for sec_log1!
         For intCount = 0 To Me.clb_YetkiKodlari.CheckedItems.Count - 1
             strYetkikoduWhere = strYetkikoduWhere + " OR sec_log1.accountcode = '" & CType(Me.clb_YetkiKodlari.CheckedItems(intCount), clsItemData).Name & "'"
+            lstYetkikoduValues.Add(CType(Me.clb_YetkiKodlari.CheckedItems(intCount), clsItemData).Name)
             strDisplayAccountList = strDisplayAccountList + ", " & CType(Me.clb_YetkiKodlari.CheckedItems(intCount), clsItemData).Name
         Next
 
@@ -426,6 +431,7 @@ Public Class frm_GorusmeListeleme
                     intCountD = dvDahililer.Find(foundUserRow(intExtentionIndex).Item("int_id"))
                     If (intCountD <> -1) Then
                         strDahiliWhere = strDahiliWhere & " OR sec_log1.internal = '" & dvDahililer(intCountD).Item("internal") & "'"
+                        lstDahiliValues.Add(dvDahililer(intCountD).Item("internal"))
                     End If
                 Next
             End If
@@ -461,6 +467,7 @@ Public Class frm_GorusmeListeleme
                             intCountD = dvDahililer.Find(foundUserRow(intExtentionIndex).Item("int_id"))
                             If (intCountD <> -1) Then
                                 strDahiliWhere = strDahiliWhere & " OR sec_log1.internal = '" & dvDahililer(intCountD).Item("internal") & "'"
+                                lstDahiliValues.Add(dvDahililer(intCountD).Item("internal"))
                             End If
                         Next
                     End If
@@ -499,6 +506,7 @@ Public Class frm_GorusmeListeleme
             ' on the display format staying as it is.
             strTrunkWhere = strTrunkWhere & " OR sec_log1.trunk = '" & Trim(CType(Me.clb_Hatlar.CheckedItems(intCount), clsItemData).Name.Substring(0, CType(Me.clb_Hatlar.CheckedItems(intCount), clsItemData).Name.IndexOf("(") - 1)) & "'"
             strDisplayTrunksList = strDisplayTrunksList & ", " & Trim(CType(Me.clb_Hatlar.CheckedItems(intCount), clsItemData).Name.Substring(0, CType(Me.clb_Hatlar.CheckedItems(intCount), clsItemData).Name.IndexOf("(") - 1))
+            lstTrunkValues.Add(Trim(CType(Me.clb_Hatlar.CheckedItems(intCount), clsItemData).Name.Substring(0, CType(Me.clb_Hatlar.CheckedItems(intCount), clsItemData).Name.IndexOf("(") - 1)))
         Next
 
         If (strDisplayTrunksList.Length = 0) Then
@@ -585,6 +593,38 @@ Public Class frm_GorusmeListeleme
                 " AND sec_log1.cost >= " & strMinCost & " AND sec_log1.cost <= " & strMaxCost & vbCrLf + _
                 " AND (" & strCalldirWhere & ") AND (" & strTrunkWhere & ") AND (" & strDahiliWhere & ") AND (" & strYetkikoduWhere & ") " & strPhonebookWhere & strIntWhere
 
+            Case DatabaseType.SQLite
+                ' The same listing in SQLite's words: "||" joins text (NULL when any part is NULL,
+                ' as "+" does above) and SUBSTR cuts the date and the time out of the
+                ' 'yyyy-MM-dd HH:mm:ss' text. The values are bound in the order of their "?" marks:
+                ' dates, hours, durations, costs, lines, extensions, account codes, then the
+                ' phonebook search values already in lstSearchValues.
+                Dim lstValues As New ArrayList(New Object() {Format(dtp_Tarih1.Value, "yyyy-MM-dd"), Format(dtp_Tarih2.Value, "yyyy-MM-dd"), _
+                    Format(dtp_Saat1.Value, "HH:mm:ss"), Format(dtp_Saat2.Value, "HH:mm:ss"), Format(dtp_Sure1.Value, "HH:mm:ss"), Format(dtp_Sure2.Value, "HH:mm:ss"), _
+                    Val(strMinCost), Val(strMaxCost)})
+                strFinalSQL = "INSERT INTO report_table4 (internal, name, calldate, calltime, callduration, direction, trunk, phonenumber, phonebook, cost, accountcode)" + vbCrLf + _
+                "SELECT sec_log1.internal," & vbCrLf + _
+                "COALESCE(U2.usr_name || ' ' || U2.usr_lastname, U1.usr_name || ' ' || U1.usr_lastname, '') AS name," & vbCrLf + _
+                "SUBSTR(sec_log1.calldatetime, 1, 10) AS calldate, SUBSTR(sec_log1.calldatetime, 12, 8) AS calltime," & vbCrLf + _
+                "callduration, direction, trunk, phonenumber," & vbCrLf + _
+                "COALESCE(pb_name || ' ' || pb_lastname || ' ' || pb_company, '') AS phonebook," & vbCrLf + _
+                "cost, sec_log1.accountcode" & vbCrLf + _
+                "FROM sec_log1 " & vbCrLf + _
+                "LEFT JOIN int_main I ON sec_log1.internal = I.internal" & vbCrLf + _
+                "LEFT JOIN acc_main A ON sec_log1.accountcode = A.accountcode" & vbCrLf + _
+                "LEFT JOIN usr_internal UI ON UI.int_id = I.id" & vbCrLf + _
+                "LEFT JOIN usr_accountcode UA ON UA.acc_id = A.id" & vbCrLf + _
+                "LEFT JOIN usr_main U1 ON UI.usr_id = U1.id" & vbCrLf + _
+                "LEFT JOIN usr_main U2 ON UA.usr_id = U2.id" & vbCrLf + _
+                "LEFT JOIN pb_item ON sec_log1.phonenumber = pb_item.pb_phonenumber" & vbCrLf + _
+                "WHERE (SUBSTR(sec_log1.calldatetime, 1, 10) BETWEEN ? AND ?)" & vbCrLf + _
+                " AND SUBSTR(sec_log1.calldatetime, 12, 8) >= ? AND SUBSTR(sec_log1.calldatetime, 12, 8) <= ?" & vbCrLf + _
+                " AND sec_log1.callduration >= ? AND sec_log1.callduration <= ?" & vbCrLf + _
+                " AND sec_log1.cost >= ? AND sec_log1.cost <= ?" & vbCrLf + _
+                " AND (" & strCalldirWhere & ") AND (" & GetInSQL("sec_log1.trunk", lstTrunkValues, lstValues) & ") AND (" & GetInSQL("sec_log1.internal", lstDahiliValues, lstValues) & _
+                ") AND (" & GetInSQL("sec_log1.accountcode", lstYetkikoduValues, lstValues) & ") " & strPhonebookWhere & strIntWhere
+                lstSearchValues.InsertRange(0, lstValues)
+
         End Select
 
         ' report_table4 is emptied before every listing, so each run replaces the previous rows.
@@ -644,5 +684,15 @@ Finish:
         dvKullaniciDepartman = Nothing
         dvDepartmanlar = Nothing
     End Sub
+
+    ''' <summary>
+    ''' "strColumn IN (?, ?, ...)" with one mark for each of lstItems, whose values are added to
+    ''' lstValues in that order; "1=1" (no filter) when lstItems is empty.
+    ''' </summary>
+    Private Function GetInSQL(ByVal strColumn As String, ByVal lstItems As ArrayList, ByVal lstValues As ArrayList) As String
+        If (lstItems.Count = 0) Then Return "1=1"
+        lstValues.AddRange(lstItems)
+        Return strColumn & " IN (?" & Replace(Space(lstItems.Count - 1), " ", ", ?") & ")"
+    End Function
 
 End Class
