@@ -172,6 +172,26 @@ Namespace CrystalDecisions.Windows.Forms
     Public Class CrystalReportViewer
         Inherits UserControl
 
+        ''' <summary>
+        ''' A formula made only of string literals and Chr(n) joined by &amp; is shown as the text
+        ''' it gives; any other formula as it is written.
+        ''' </summary>
+        Public Shared Function FormulaText(ByVal strFormula As String) As String
+            Dim sbText As New System.Text.StringBuilder
+            Dim intAt As Integer = 0
+            For Each m As System.Text.RegularExpressions.Match In System.Text.RegularExpressions.Regex.Matches(strFormula, "'([^']*)'|""([^""]*)""|Chr\((\d+)\)|&|\s+")
+                If m.Index <> intAt Then Return strFormula
+                intAt = m.Index + m.Length
+                If m.Groups(3).Success Then
+                    sbText.Append(ChrW(CInt(m.Groups(3).Value)))
+                Else
+                    sbText.Append(m.Groups(1).Value).Append(m.Groups(2).Value)
+                End If
+            Next
+            If intAt <> strFormula.Length Then Return strFormula
+            Return sbText.ToString().Replace(vbCr, Environment.NewLine)
+        End Function
+
         Private objReportSource As Object
         Public ActiveViewIndex As Integer = -1
         Public ReadOnly lblTitle As New Label
@@ -210,7 +230,7 @@ Namespace CrystalDecisions.Windows.Forms
                     lblTitle.Text = rpt.SummaryInfo.ReportTitle
                     Dim sbText As New Text.StringBuilder
                     For Each ffd As CrystalDecisions.CrystalReports.Engine.FormulaFieldDefinition In rpt.DataDefinition.FormulaFields
-                        sbText.Append(ffd.Name).Append(": ").Append(ffd.Text).Append(Environment.NewLine)
+                        sbText.Append(ffd.Name).Append(": ").Append(FormulaText(ffd.Text)).Append(Environment.NewLine)
                     Next
                     txtFormulas.Text = sbText.ToString()
                     grdRows.DataSource = rpt.GetRows()

@@ -103,7 +103,7 @@ Public Class GenelReportTests
     Public Sub AverageDurationReportDividesByDaysWithCalls()
         Dim frm As frm_Main = StartCompany()
         SetMarch(frm.dtp_Rapor3_Tarih1, frm.dtp_Rapor3_Tarih2)
-        Dim dtRows As DataTable = RunReport(frm, frm.btn_Genel_Rapor3_RaporAl, "Average Duration Report", "'Date Interval: 01/03/2024 - 31/03/2024' & Chr(13) & 'Call Direction: Incoming+Outgoing' & Chr(13) & 'Call Type: All'")
+        Dim dtRows As DataTable = RunReport(frm, frm.btn_Genel_Rapor3_RaporAl, "Average Duration Report", "Date Interval: 01/03/2024 - 31/03/2024" & Environment.NewLine & "Call Direction: Incoming+Outgoing" & Environment.NewLine & "Call Type: All")
         Assert.IsType(Of rpt_Genel_OrtalamaSure)(rptGlobalReport)
         ' Ada: 100 + 300 seconds on two days; Bob: 30 + 120 on two days.
         Assert.Equal("Ada|Lovelace|200 / Bob|Byte|75", RowText(dtRows))
