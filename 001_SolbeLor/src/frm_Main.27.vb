@@ -37,14 +37,17 @@ Partial Public Class frm_Main
             blnContinuous = CInt(IIf(chkContinuous.CheckState <> CheckState.Unchecked, 1, 0))
             ' The continuous flag is always 0 or 1, so it goes straight into the SQL text. The
             ' other three values bind to the ? marks by position, so the Add calls must stay in
-            ' this order.
+            ' this order. SQLite has no stored procedures: its form stores the row itself and binds
+            ' the flag as a fourth value.
             strSQL = "UpdateTariff ?,?,?," & CStr(blnContinuous)
+            If cfgDatabaseType = DatabaseType.SQLite Then strSQL = "INSERT OR REPLACE INTO blTariff (start_date, tariff_key, prefix_key, continuous) VALUES (?, ?, ?, ?)"
             cmd = New Odbc.OdbcCommand(strSQL, oc1)
             ' This uses the same yyyy-MM-dd form as the delete branch, so apply and delete address
             ' the same start_date.
             cmd.Parameters.Add(New Odbc.OdbcParameter("start_date", Format(GetSelectedDate, "yyyy-MM-dd")))
             cmd.Parameters.Add(New Odbc.OdbcParameter("tariff_key", mItem.strKey1 & ""))
             cmd.Parameters.Add(New Odbc.OdbcParameter("description", strDescription & ""))
+            If cfgDatabaseType = DatabaseType.SQLite Then cmd.Parameters.Add(New Odbc.OdbcParameter("continuous", blnContinuous))
             cmd.ExecuteNonQuery()
         Else
             strSQL = "DELETE FROM blTariff WHERE start_date=? AND tariff_key=?"

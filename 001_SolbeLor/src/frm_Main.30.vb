@@ -46,8 +46,8 @@ Partial Public Class frm_Main
                     tvOperator.Nodes.Add(NewNode)
                     If row.Item("operator_key").ToString = strSelectedKey Then SelectedNode = NewNode
                 Next
-                ' Only operator and tariff keys are matched against strSelectedKey. With no key
-                ' given, the first operator is selected.
+                ' Operator, tariff and prefix keys are matched against strSelectedKey. With no
+                ' key given, the first operator is selected.
                 If Len(strSelectedKey) Then
                     tvOperator.SelectedNode = SelectedNode
                 Else
@@ -95,6 +95,7 @@ Partial Public Class frm_Main
                     rowPref = .Item(RowNum)
                     NewNode = New TreeNode(rowPref.Item("name") & GetDescription(rowPref.Item("description")))
                     NewNode.Tag = "P" & rowPref.Item("prefix_key").ToString
+                    If rowPref.Item("prefix_key").ToString = strSelectedKey Then SelectedNode = NewNode
                     For NodeNum = 0 To tvOperator.GetNodeCount(False) - 1
                         For NumOfTariffNodes = 0 To tvOperator.Nodes(NodeNum).GetNodeCount(False) - 1
                             If tvOperator.Nodes(NodeNum).Nodes(NumOfTariffNodes).Tag = "T" & rowPref.Item("tariff_key").ToString Then
@@ -107,6 +108,7 @@ Partial Public Class frm_Main
                     Next
 NextPrefix:
                 Next
+                If Len(strSelectedKey) Then tvOperator.SelectedNode = SelectedNode
             End If
         End With
 
@@ -136,7 +138,7 @@ NextPrefix:
                     dtsOperatorsView.Sort = "operator_key"
                     ' Find returns -1 when the key is absent. The name, description and isfixed
                     ' values then keep whatever was set for the previous selection.
-                    iRow = dtsOperatorsView.Find(New Guid(strKey))
+                    iRow = dtsOperatorsView.Find(strKey)
 
                     If iRow >= 0 Then
                         .strName = CStr(dtsOperatorsView.Item(iRow).Item("name"))
@@ -148,7 +150,7 @@ NextPrefix:
                     .siItemType = SelectedItemEnum.siTariff
 
                     dtsTariffsView.Sort = "tariff_key"
-                    iRow = dtsTariffsView.Find(New Guid(strKey))
+                    iRow = dtsTariffsView.Find(strKey)
 
                     If iRow >= 0 Then
                         .strName = CStr(dtsTariffsView.Item(iRow).Item("name"))
@@ -166,7 +168,7 @@ NextPrefix:
                     .siItemType = SelectedItemEnum.siPrefix
 
                     dtsPrefixView.Sort = "prefix_key"
-                    iRow = dtsPrefixView.Find(New Guid(strKey))
+                    iRow = dtsPrefixView.Find(strKey)
 
                     If iRow >= 0 Then
                         .strName = CStr(dtsPrefixView.Item(iRow).Item("name"))
@@ -416,6 +418,11 @@ NextPrefix:
                         .CellBackColor = CellColorEnum.ccWeekend
                     End If
                     strCommand = "{call GetPrefixKey(?, ?)}"
+                    ' SQLite has no stored procedures. Its form returns the same row: the latest
+                    ' blTariff row of the tariff that starts on the date (isreal=1), or before it and
+                    ' continuous.
+                    If cfgDatabaseType = DatabaseType.SQLite Then strCommand = "SELECT prefix_key, CASE WHEN start_date = d.dt THEN 1 ELSE 0 END AS isreal, continuous " & _
+                        "FROM (SELECT ? AS dt) d, blTariff WHERE tariff_key = ? AND (start_date = d.dt OR (start_date < d.dt AND continuous = 1)) ORDER BY start_date DESC"
                     myCommand = New OdbcCommand(strCommand, oc1)
                     ' The date is passed as yyyy-MM-dd text, so the value does not depend on the
                     ' regional date format. The procedure is called once per day of the month.
@@ -530,11 +537,11 @@ NextPrefix:
                     ' Items layout: index 0 is the key, and 1 to 6 are the six grid columns. Index
                     ' 0 is not shown in the grid. A new row copies the current row, and
                     ' non-numeric pulse or cost values become 0.
-                    Items = New Object() {New Guid(mItem.strKey1), strItem(0), strItem(1), strItem(2), strItem(3), IIf(IsNumeric(strItem(4)), CDbl(strItem(4)), "0"), IIf(IsNumeric(strItem(5)), CDbl(strItem(5)), "0")}
+                    Items = New Object() {mItem.strKey1, strItem(0), strItem(1), strItem(2), strItem(3), IIf(IsNumeric(strItem(4)), CDbl(strItem(4)), "0"), IIf(IsNumeric(strItem(5)), CDbl(strItem(5)), "0")}
                 Else
                     ' With no current data row, the new row covers the whole day, 00:00 to 23:59,
                     ' with zero pulse and cost.
-                    Items = New Object() {New Guid(mItem.strKey1), "", "", "00:00", "23:59", 0, 0}
+                    Items = New Object() {mItem.strKey1, "", "", "00:00", "23:59", 0, 0}
                 End If
             Else
                 'insert specified items as a new line
