@@ -537,7 +537,7 @@ NextPrefix:
                     ' Items layout: index 0 is the key, and 1 to 6 are the six grid columns. Index
                     ' 0 is not shown in the grid. A new row copies the current row, and
                     ' non-numeric pulse or cost values become 0.
-                    Items = New Object() {mItem.strKey1, strItem(0), strItem(1), strItem(2), strItem(3), IIf(IsNumeric(strItem(4)), CDbl(strItem(4)), "0"), IIf(IsNumeric(strItem(5)), CDbl(strItem(5)), "0")}
+                    Items = New Object() {mItem.strKey1, strItem(0), strItem(1), strItem(2), strItem(3), If(IsNumeric(strItem(4)), CDbl(strItem(4)), "0"), If(IsNumeric(strItem(5)), CDbl(strItem(5)), "0")}
                 Else
                     ' With no current data row, the new row covers the whole day, 00:00 to 23:59,
                     ' with zero pulse and cost.

@@ -262,6 +262,7 @@ Partial Public Class frm_Main
 
         blnApplicationStarted = True
         pblnInitialized = True
+        LoadSelectedItem()
     End Sub
 
     ''' <summary>
