@@ -215,7 +215,6 @@ Partial Public Class frm_Main
             Exit Sub
         End If
 
-        Me.Dispose(True)
         Me.Close()
     End Sub
     Private Sub lbl_WndClose_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles lbl_WndClose.MouseEnter

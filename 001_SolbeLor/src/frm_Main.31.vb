@@ -25,6 +25,7 @@ Partial Public Class frm_Main
 
         InitMainForm()
         frmSplash.Close()
+        tmr_GuncellemeKontrol.Start()
     End Sub
 
     ''' <summary>
@@ -254,6 +255,13 @@ Partial Public Class frm_Main
         FillReportLists()
         LoadTreeView()
         OperatorSecici1.InitOperatorSecici()
+
+        'Caption buttons; tab view, on the first tab
+        lbl_WndClose.Image = imgCloseNormal
+        lbl_WndMaximizeExSize.Image = imgMaximizeNormal
+        lbl_WndMinimize.Image = imgMinimizeNormal
+        pnl_LeftIconMenu.Hide()
+        lbl_TM_Genel_Click(lbl_TM_Genel, EventArgs.Empty)
 
         blnApplicationStarted = True
         pblnInitialized = True
