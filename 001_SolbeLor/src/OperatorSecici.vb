@@ -17,6 +17,30 @@ Public Class OperatorSecici
         AddHandler Me.Load, AddressOf OperatorSecici_Load
     End Sub
 
+    ''' <summary>
+    ''' Runs before the main window's start-up, so it reads no database: the months carry "01" to
+    ''' "12" (SetLanguage gives them their names), the years this one and the nine before, and the
+    ''' four call types are bound to their rows. InitOperatorSecici fills their tariff lists.
+    ''' </summary>
+    Private Sub OperatorSecici_Load(ByVal sender As Object, ByVal e As EventArgs)
+        Dim i As Integer
+
+        cmb_Ay.Items.Clear()
+        For i = 1 To 12
+            cmb_Ay.Items.Add(New clsItemData(MonthName(i), Format(i, "00")))
+        Next
+        cmb_Yil.Items.Clear()
+        For i = Year(Now) To Year(Now) - 9 Step -1
+            cmb_Yil.Items.Add(New clsItemData(CStr(i), CStr(i)))
+        Next
+
+        colDirections.Clear()
+        colDirections.Add(New clsDirections(1, cmb_Sehirici, lbl_SehiriciMevcut, lbl_SehiriciHesaplanan, lbl_SehiriciFark))
+        colDirections.Add(New clsDirections(2, cmb_Sehirlerarasi, lbl_SehirlerarasiMevcut, lbl_SehirlerarasiHesaplanan, lbl_SehirlerarasiFark))
+        colDirections.Add(New clsDirections(3, cmb_Milletlerarasi, lbl_MilletlerarasiMevcut, lbl_MilletlerarasiHesaplanan, lbl_MilletlerarasiFark))
+        colDirections.Add(New clsDirections(4, cmb_GSM, lbl_GSMMevcut, lbl_GSMHesaplanan, lbl_GSMFark))
+    End Sub
+
     Private Sub OperatorSecici_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Disposed
         DisconnectDB(oc1)
         DisconnectDB(oc2)
@@ -126,8 +150,8 @@ Public Class OperatorSecici
                     epr_Ucretlendirme.Maximum = CType(colDirections.Item(i), clsDirections).Adet
 
                     Do While odr.Read = True
-                        strDate = Format(odr.Item("calldatetime"), "yyyy-MM-dd hh:mm:ss").Substring(0, 10)
-                        strTime = Format(odr.Item("calldatetime"), "yyyy-MM-dd hh:mm:ss").Substring(11)
+                        strDate = Format(odr.Item("calldatetime"), "yyyy-MM-dd HH:mm:ss").Substring(0, 10)
+                        strTime = Format(odr.Item("calldatetime"), "yyyy-MM-dd HH:mm:ss").Substring(11)
                         strDuration = Trim(CStr(odr.Item("callduration")))
                         strPhonenumber = Trim(CStr(odr.Item("phonenumber")))
                         ' Asterisks are stripped first, so a value made only of asterisks counts
