@@ -227,7 +227,7 @@ Partial Public Class frm_Main
     ''' <summary>
     ''' Manual billing tool (Ucretlendirme araci)
     ''' </summary>
-    Private Sub pic_Icons_UcretlendirmeAraci_Click(sender As Object, e As EventArgs) Handles pic_Icons_UcretlendirmeAraci.Click
+    Private Sub pic_Icons_UcretlendirmeAraci_Click(sender As Object, e As EventArgs) Handles pic_Icons_UcretlendirmeAraci.Click, mni_UcretlendirmeAraci.Click
         Dim frmUcretlendirmeAraci As New frm_UcretlendirmeAraci
         frmUcretlendirmeAraci.ShowDialog()
         frmUcretlendirmeAraci.Dispose()

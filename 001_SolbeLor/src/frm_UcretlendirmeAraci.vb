@@ -165,7 +165,7 @@ Public Class frm_UcretlendirmeAraci
                 blnInternalTransfer = True
             End If
 
-            If Trim(strPricingTariff) <> "" Then
+            If strPricingTariff = "DEF29A3D-7AF7-49E4-9530-04D441B12DEF" Then
                 strPricingTariff = strDefaultPriceDescriptionKey
             End If
 
