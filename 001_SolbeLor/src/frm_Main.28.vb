@@ -140,7 +140,7 @@ Partial Public Class frm_Main
     ''' <summary>
     ''' Do "Dahili Tanimlama"
     ''' </summary>
-    Private Sub pic_Icons_DahiliTanimla_Click(sender As Object, e As EventArgs) Handles pic_Icons_DahiliTanimla.Click
+    Private Sub pic_Icons_DahiliTanimla_Click(sender As Object, e As EventArgs) Handles pic_Icons_DahiliTanimla.Click, mni_DahiliTanimlama.Click
         ' ShowDialog does not dispose a form when it closes, so each dialog below is disposed
         ' explicitly once it returns.
         Dim frm_Dahili As New frm_DahiliTanimlama
@@ -155,7 +155,7 @@ Partial Public Class frm_Main
     ''' <summary>
     ''' AccountCode Tanimlamayi (Ekle , Duzenle , Sil)
     ''' </summary>
-    Private Sub pic_Icons_AccountCodeTanimla_Click(sender As Object, e As EventArgs) Handles pic_Icons_AccountCodeTanimla.Click
+    Private Sub pic_Icons_AccountCodeTanimla_Click(sender As Object, e As EventArgs) Handles pic_Icons_AccountCodeTanimla.Click, mni_AccountCodeTanimlama.Click
         Dim frm_Kodu As New frm_AccountCodeTanimlama
         frm_Kodu.ShowDialog()
         frm_Kodu.Dispose()
@@ -168,7 +168,7 @@ Partial Public Class frm_Main
     ''' <summary>
     ''' Kullanici Tanimlamayi (Ekle , Duzenle , Sil)
     ''' </summary>
-    Private Sub pic_Icons_KullaniciTanimla_Click(sender As Object, e As EventArgs) Handles pic_Icons_KullaniciTanimla.Click
+    Private Sub pic_Icons_KullaniciTanimla_Click(sender As Object, e As EventArgs) Handles pic_Icons_KullaniciTanimla.Click, mni_KullaniciTanimlama.Click
         Dim frm_Kullanici As New frm_KullaniciTanimlama
         frm_Kullanici.ShowDialog()
         frm_Kullanici.Dispose()
@@ -181,7 +181,7 @@ Partial Public Class frm_Main
     ''' <summary>
     ''' Departman Tanimlamayi (Ekle , Duzenle , Sil)
     ''' </summary>
-    Private Sub pic_Icons_DepartmanTanimla_Click(sender As Object, e As EventArgs) Handles pic_Icons_DepartmanTanimla.Click
+    Private Sub pic_Icons_DepartmanTanimla_Click(sender As Object, e As EventArgs) Handles pic_Icons_DepartmanTanimla.Click, mni_DepartmanTanimlama.Click
         Dim frm_Departman As New frm_DepartmanTanimlama
         frm_Departman.ShowDialog()
         frm_Departman.Dispose()
@@ -194,7 +194,7 @@ Partial Public Class frm_Main
     ''' <summary>
     ''' Hat Tanimlamayi (Ekle , Duzenle , Sil)
     ''' </summary>
-    Private Sub pic_Icons_HatTanimla_Click(sender As Object, e As EventArgs) Handles pic_Icons_HatTanimla.Click
+    Private Sub pic_Icons_HatTanimla_Click(sender As Object, e As EventArgs) Handles pic_Icons_HatTanimla.Click, mni_HatTanimlama.Click
         Dim frm_Hat As New frm_HatTanimlama
         frm_Hat.ShowDialog()
         frm_Hat.Dispose()
@@ -290,7 +290,7 @@ Partial Public Class frm_Main
         Try
             OdbcCommand_Delete.ExecuteNonQuery()
         Catch ex As Exception
-            ErrorHandler(ex, "frm_Main->evtDeleteInternal")
+            ErrorHandler(ex, "frm_Main->evtDeleteAccountCode")
             MessageBox.Show(myDictionary("An Error Occured While Deleting A Record") & vbCrLf & vbCrLf & _
                 myDictionary("Error Message:") & vbCrLf & ex.Message, CType(myDictionary("Error!"), String), MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
