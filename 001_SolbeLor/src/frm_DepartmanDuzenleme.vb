@@ -147,10 +147,10 @@ Public Class frm_DepartmanDuzenleme
         ' A new file was chosen and its path differs, ignoring case, from the picture currently
         ' loaded.
         If ofd_Resim.FileName.Length > 0 And Not ofd_Resim.FileName.ToLower = strDepartmentPicture.ToLower Then
-            ' Splits at the last backslash, e.g. "C:\pics\a.jpg" gives folder "C:\pics\" and name
+            ' Splits at the last separator, e.g. "C:\pics\a.jpg" gives folder "C:\pics\" and name
             ' "a.jpg".
-            strPictureFolder = ofd_Resim.FileName.Substring(0, ofd_Resim.FileName.LastIndexOf("\")) & "\"
-            strDepartmentPictureName = ofd_Resim.FileName.Substring(ofd_Resim.FileName.LastIndexOf("\") + 1)
+            strPictureFolder = ofd_Resim.FileName.Substring(0, ofd_Resim.FileName.LastIndexOf(IO.Path.DirectorySeparatorChar)) & IO.Path.DirectorySeparatorChar
+            strDepartmentPictureName = ofd_Resim.FileName.Substring(ofd_Resim.FileName.LastIndexOf(IO.Path.DirectorySeparatorChar) + 1)
             ' A file outside the application's picture folder is saved into it; one already inside
             ' is only referenced by name.
             If Not strPictureFolder.ToLower = mdl_Globals.strPictureFolder.ToLower Then
@@ -181,8 +181,8 @@ Public Class frm_DepartmanDuzenleme
 
         ' Only the file name is stored; DepartmanResmiDegistir prefixes
         ' mdl_Globals.strPictureFolder when loading.
-        If strDepartmentPictureName.LastIndexOf("\") >= 0 Then
-            strDepartmentPictureName = strDepartmentPictureName.Substring(strDepartmentPictureName.LastIndexOf("\") + 1)
+        If strDepartmentPictureName.LastIndexOf(IO.Path.DirectorySeparatorChar) >= 0 Then
+            strDepartmentPictureName = strDepartmentPictureName.Substring(strDepartmentPictureName.LastIndexOf(IO.Path.DirectorySeparatorChar) + 1)
         End If
 
         objOdbcCommand = New Odbc.OdbcCommand("UPDATE dep_main SET department = ?, dep_picture = ? WHERE id = " & intDepartmentID, mdl_Globals.oc1)

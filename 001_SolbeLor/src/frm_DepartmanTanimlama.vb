@@ -68,8 +68,8 @@ Public Class frm_DepartmanTanimlama
         'Resim varsa, resim dosyasını kopyala
         If ofd_Resim.FileName <> "" Then
             'FileName'den dosya yolu ve adı çıkartılıyor
-            strSelectedFolder = ofd_Resim.FileName.Substring(0, ofd_Resim.FileName.LastIndexOf("\")) & "\"
-            strSelectedFileName = ofd_Resim.FileName.Substring(ofd_Resim.FileName.LastIndexOf("\") + 1)
+            strSelectedFolder = ofd_Resim.FileName.Substring(0, ofd_Resim.FileName.LastIndexOf(IO.Path.DirectorySeparatorChar)) & IO.Path.DirectorySeparatorChar
+            strSelectedFileName = ofd_Resim.FileName.Substring(ofd_Resim.FileName.LastIndexOf(IO.Path.DirectorySeparatorChar) + 1)
 
             'Seçilen dosya resim dosyaları folder'ında değilse
             If strSelectedFolder.ToLower <> strPictureFolder.ToLower Then

@@ -104,9 +104,9 @@ Public Class frm_KullaniciDuzenleme
 			intUserDepartmanID = 0
 		End If
 		' usr_picture holds only the file name, while the snapshot holds the full path, so the
-		' folder is stripped. "C:\pics\a.jpg" gives "a.jpg". A value without a backslash is kept
+		' folder is stripped. "C:\pics\a.jpg" gives "a.jpg". A value without a separator is kept
 		' whole, because LastIndexOf returns -1 and the substring starts at 0.
-		strOriginalPicture = strFirstUserPicture.Substring(strFirstUserPicture.LastIndexOf("\") + 1)
+		strOriginalPicture = strFirstUserPicture.Substring(strFirstUserPicture.LastIndexOf(IO.Path.DirectorySeparatorChar) + 1)
 
 		If dvKullanicilar(intKullanicilarIDX)("usr_name") = strFirstUserName And dvKullanicilar(intKullanicilarIDX)("usr_lastname") = strFirstUserLastName And dvKullanicilar(intKullanicilarIDX)("usr_email") = strFirstUserEmail And dvKullanicilar(intKullanicilarIDX)("usr_picture") = strOriginalPicture And intUserDepartmanID = intFirstDepartmanId Then
 			blnDataStill = True
@@ -233,8 +233,8 @@ Public Class frm_KullaniciDuzenleme
 
 		'--- Resim Dosyası İşlemleri Başlangıç ---'
 		If ofd_Resim.FileName.Length > 0 And Not ofd_Resim.FileName.ToLower = strUserPicture.ToLower Then
-			strSourceFolder = ofd_Resim.FileName.Substring(0, ofd_Resim.FileName.LastIndexOf("\")) & "\"
-			strFilename = ofd_Resim.FileName.Substring(ofd_Resim.FileName.LastIndexOf("\") + 1)
+			strSourceFolder = ofd_Resim.FileName.Substring(0, ofd_Resim.FileName.LastIndexOf(IO.Path.DirectorySeparatorChar)) & IO.Path.DirectorySeparatorChar
+			strFilename = ofd_Resim.FileName.Substring(ofd_Resim.FileName.LastIndexOf(IO.Path.DirectorySeparatorChar) + 1)
 
 			' A file already inside the picture folder is used where it is. Any other file is
 			' written into that folder under the same name.
@@ -271,8 +271,8 @@ Public Class frm_KullaniciDuzenleme
 		End If
 
 		' The column stores a bare file name, so any folder the snapshot path carries is stripped.
-		If strRecordPicture.LastIndexOf("\") >= 0 Then
-			strRecordPicture = strRecordPicture.Substring(strRecordPicture.LastIndexOf("\") + 1)
+		If strRecordPicture.LastIndexOf(IO.Path.DirectorySeparatorChar) >= 0 Then
+			strRecordPicture = strRecordPicture.Substring(strRecordPicture.LastIndexOf(IO.Path.DirectorySeparatorChar) + 1)
 		End If
 		'--- Resim Dosyası İşlemleri Son ---'
 

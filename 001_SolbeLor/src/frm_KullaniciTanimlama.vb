@@ -85,10 +85,10 @@ Public Class frm_KullaniciTanimlama
         If ofd_Resim.FileName <> "" Then
 
             ' Splits the chosen path into folder and file name. For "C:\pics\a.jpg" this gives
-            ' strPFrom "C:\pics\" and strTo "a.jpg". strPictureFolder must end with "\" both for
-            ' this comparison and for the save path below.
-            strPFrom = ofd_Resim.FileName.Substring(0, ofd_Resim.FileName.LastIndexOf("\")) & "\"
-            strTo = ofd_Resim.FileName.Substring(ofd_Resim.FileName.LastIndexOf("\") + 1)
+            ' strPFrom "C:\pics\" and strTo "a.jpg". strPictureFolder must end with the separator
+            ' both for this comparison and for the save path below.
+            strPFrom = ofd_Resim.FileName.Substring(0, ofd_Resim.FileName.LastIndexOf(IO.Path.DirectorySeparatorChar)) & IO.Path.DirectorySeparatorChar
+            strTo = ofd_Resim.FileName.Substring(ofd_Resim.FileName.LastIndexOf(IO.Path.DirectorySeparatorChar) + 1)
 
             ' aynı dizinse sorma kaydet
             If strPFrom.ToLower <> strPictureFolder.ToLower Then
