@@ -237,7 +237,7 @@ Partial Class AccountCodeCont
         Me.lbl_AccountCode.Font = New System.Drawing.Font("Microsoft Sans Serif", 17.25!)
         Me.lbl_AccountCode.Location = New System.Drawing.Point(52, 4)
         Me.lbl_AccountCode.Name = "lbl_AccountCode"
-        Me.lbl_AccountCode.Size = New System.Drawing.Size(100, 24)
+        Me.lbl_AccountCode.Size = New System.Drawing.Size(100, 28)
         Me.lbl_AccountCode.TabIndex = 7
         Me.lbl_AccountCode.Text = "-"
         '

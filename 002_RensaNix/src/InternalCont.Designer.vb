@@ -226,7 +226,7 @@ Partial Public Class InternalCont
         Me.lbl_DahiliNo.Font = New System.Drawing.Font("Microsoft Sans Serif", 17.25!)
         Me.lbl_DahiliNo.Location = New System.Drawing.Point(52, 4)
         Me.lbl_DahiliNo.Name = "lbl_DahiliNo"
-        Me.lbl_DahiliNo.Size = New System.Drawing.Size(100, 24)
+        Me.lbl_DahiliNo.Size = New System.Drawing.Size(100, 28)
         Me.lbl_DahiliNo.TabIndex = 7
         Me.lbl_DahiliNo.Text = "-"
         '
