@@ -118,15 +118,7 @@ Partial Public Class frm_Main
         Dim strIsaretler As String
 
         Me.Cursor = Cursors.WaitCursor
-        odcKomut = New OdbcCommand(IIf(cfgDatabaseType = DatabaseType.SQLite, "DELETE FROM ", "TRUNCATE TABLE ") & strTablo, oc3)
-        Try
-            odcKomut.ExecuteNonQuery()
-        Catch ex As Exception
-            ErrorHandler(ex, "frm_Main->" & strYer)
-            MessageBox.Show(myDictionary("An Error Occured While Deleting A Record") & ControlChars.NewLine & ControlChars.NewLine & myDictionary("Error Message:") & _
-                ControlChars.NewLine & ex.Message, myDictionary("Error!"), MessageBoxButtons.OK, MessageBoxIcon.Error)
-            GoTo Cikis_Gec
-        End Try
+        If Not ClearReportTable(strTablo, "frm_Main->" & strYer) Then GoTo Cikis_Gec
 
         For Each objSatir As Object() In lstSatirlar
             odcKomut = New OdbcCommand("", oc3)
@@ -136,14 +128,7 @@ Partial Public Class frm_Main
                 odcKomut.Parameters.Add(New OdbcParameter("", objDeger))
             Next
             odcKomut.CommandText = "INSERT INTO " & strTablo & " (" & strKolonlar & ") VALUES (" & strIsaretler.Substring(2) & ")"
-            Try
-                odcKomut.ExecuteNonQuery()
-            Catch ex As Exception
-                ErrorHandler(ex, "frm_Main->" & strYer)
-                MessageBox.Show(myDictionary("An Error Occured While Inserting A Record") & ControlChars.NewLine & ControlChars.NewLine & myDictionary("Error Message:") & _
-                    ControlChars.NewLine & ex.Message, myDictionary("Error!"), MessageBoxButtons.OK, MessageBoxIcon.Error)
-                GoTo Cikis_Gec
-            End Try
+            If Not ExecuteReportCommand(odcKomut, "An Error Occured While Inserting A Record", "frm_Main->" & strYer) Then GoTo Cikis_Gec
         Next
 
         rptGlobalReport = rptRapor

@@ -3,9 +3,6 @@ Partial Public Class frm_Main
 
 #Region "Reports of the departments, users, extensions, account codes and external lines"
 
-    ' The call types in the order of their dir_pattern direction and of GetDirectionSQL's index.
-    Private ReadOnly strCallTypeKeys() As String = {"Local", "Long Distance", "International", "Mobile Phone", "Toll-Free Services", "Internet", "Information Services", "Operator Services"}
-
     ' Each screen's report query gives the ticked item's id, its name and second name, and the
     ' report value {0} over the item's calls; {1} continues the WHERE clause with the selections
     ' of the report panel (SetReportSelections).
@@ -176,44 +173,15 @@ Partial Public Class frm_Main
     ''' the parameters of cmdRapor, and returns the conditions that continue its WHERE clause.
     ''' </summary>
     Private Function SetReportSelections(ByVal cmdRapor As OdbcCommand, ByVal dtpTarih1 As DateTimePicker, ByVal dtpTarih2 As DateTimePicker, ByVal radYonIc As RadioButton, ByVal radYonDis As RadioButton, ByVal chkTipler() As CheckBox, ByVal clbListe As CheckedListBox, ByVal strIDColumn As String, ByVal strListeKey As String) As String
-        Dim strFilter As String = " AND (sec_log1.calldatetime BETWEEN ? AND ?)"
-        Dim strYon As String = myDictionary("Incoming+Outgoing")
-        Dim strTipSQL As String = ""
-        Dim strTipler As String = ""
+        Dim lstDegerler As New List(Of Object)
+        Dim strFilter As String = " AND " & GenelRaporSecimleri(dtpTarih1, dtpTarih2, radYonIc, radYonDis, chkTipler, lstDegerler)
         Dim strIDler As String = ""
         Dim strIsimler As String = ""
         Dim i As Integer
 
-        cmdRapor.Parameters.Add(New OdbcParameter("@Tarih1", Format(dtpTarih1.Value, "yyyy-MM-dd") & " 00:00:00"))
-        cmdRapor.Parameters.Add(New OdbcParameter("@Tarih2", Format(dtpTarih2.Value, "yyyy-MM-dd") & " 23:59:59"))
-
-        ' Direction 1 is incoming, 0 outgoing; both directions add no condition.
-        If radYonIc.Checked Then
-            strFilter &= " AND sec_log1.direction = ?"
-            cmdRapor.Parameters.Add(New OdbcParameter("@Yon", 1))
-            strYon = myDictionary("Incoming")
-        ElseIf radYonDis.Checked Then
-            strFilter &= " AND sec_log1.direction = ?"
-            cmdRapor.Parameters.Add(New OdbcParameter("@Yon", 0))
-            strYon = myDictionary("Outgoing")
-        End If
-
-        If chkTipler IsNot Nothing Then
-            For i = 0 To chkTipler.Length - 1
-                If chkTipler(i).Checked Then
-                    strTipSQL &= GetDirectionSQL(i)
-                    strTipler &= ", " & myDictionary(strCallTypeKeys(i))
-                End If
-            Next
-            ' As in the average duration reports, types without patterns leave the calls unfiltered.
-            If strTipSQL.Length = 0 Then
-                strTipler = myDictionary("All")
-            Else
-                strFilter &= " AND (" & strTipSQL.Substring(4) & ")"
-                strTipler = strTipler.Substring(2)
-            End If
-        End If
-
+        For Each objDeger As Object In lstDegerler
+            cmdRapor.Parameters.Add(New OdbcParameter("", objDeger))
+        Next
         For i = 0 To clbListe.CheckedItems.Count - 1
             strIDler &= ", ?"
             cmdRapor.Parameters.Add(New OdbcParameter("@ID" & i, CInt(CType(clbListe.CheckedItems(i), clsItemData).ItemData)))
@@ -227,12 +195,7 @@ Partial Public Class frm_Main
             strFilter &= " AND " & strIDColumn & " IN (" & strIDler.Substring(2) & ")"
             strIsimler = strIsimler.Substring(2)
         End If
-
-        strRaporKriterleri = "Chr(13) & '=" & myDictionary("Selections") & "=' & Chr(13) & "
-        strRaporKriterleri &= "'" & myDictionary("Date Interval") & ": " & Format(dtpTarih1.Value, "dd/MM/yyyy") & " - " & Format(dtpTarih2.Value, "dd/MM/yyyy") & "' & Chr(13) & "
-        strRaporKriterleri &= "'" & myDictionary("Call Direction") & ": " & strYon & "' & Chr(13) & "
-        If chkTipler IsNot Nothing Then strRaporKriterleri &= "'" & myDictionary("Call Type") & ": " & strTipler & "' & Chr(13) & "
-        strRaporKriterleri &= "'" & myDictionary(strListeKey) & ": " & strIsimler & "'"
+        strRaporKriterleri &= " & Chr(13) & '" & myDictionary(strListeKey) & ": " & strIsimler & "'"
 
         Return strFilter
     End Function
@@ -260,11 +223,11 @@ Partial Public Class frm_Main
 
         Me.Cursor = Cursors.WaitCursor
         blnBasarili = ClearReportTable("report_table1", strPlace)
-        For intTip = 0 To strCallTypeKeys.Length - 1
+        For intTip = 0 To strGenelAramaTipleri.Length - 1
             ' A call type without patterns has no calls and no rows.
             strTipSQL = GetDirectionSQL(intTip)
             If blnBasarili And strTipSQL.Length > 0 Then
-                blnBasarili = FillReportTable1(cmdRapor, String.Format(strSQL, "SUM(CASE WHEN (" & strTipSQL.Substring(4) & ") THEN 1 ELSE 0 END) * 100.0 / COUNT(*)", strFilter), myDictionary(strCallTypeKeys(intTip)), strPlace)
+                blnBasarili = FillReportTable1(cmdRapor, String.Format(strSQL, "SUM(CASE WHEN (" & strTipSQL.Substring(4) & ") THEN 1 ELSE 0 END) * 100.0 / COUNT(*)", strFilter), myDictionary(strGenelAramaTipleri(intTip)), strPlace)
             End If
         Next
         If blnBasarili Then ShowReport(rptRapor, "Call Ratios By Call Type")
