@@ -105,6 +105,8 @@ Public Class BillingTests
         Assert.Equal(7.0, CDbl(TestDb.Scalar("SELECT SUM(cost) FROM sec_log1 WHERE calldatetime < '2024-04-01'")), 6)
 
         Dim strFile As String = IO.Path.Combine(TestDb.Folder, "operator.xls")
+        ' The save dialog starts in the test's folder (Mono's default, the desktop, may not exist).
+        ctl.sfd_ExcelFile.InitialDirectory = TestDb.Folder
         TestApp.WithDialogs(Sub() TestApp.CallMember(ctl, "btn_ExceleAktar_Click", ctl.btn_ExceleAktar, EventArgs.Empty), Sub(f As Form) SaveAs(f, strFile))
         Dim strLines() As String = IO.File.ReadAllText(strFile).Split(New String() {vbCrLf}, StringSplitOptions.None)
         Assert.Equal("=""Date""" & vbTab & "=""March 2024""", strLines(0))
@@ -189,7 +191,7 @@ Public Class BillingTests
                 stkControls.Push(ctlChild)
             Next
         Loop
-        btnSave.PerformClick()
+        frmDialog.BeginInvoke(New MethodInvoker(AddressOf btnSave.PerformClick))
     End Sub
 
 End Class

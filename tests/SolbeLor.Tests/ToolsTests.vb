@@ -85,6 +85,9 @@ Public Class ToolsTests
         Dim frm As frm_Main = TestApp.StartMainForm()
         Dim dlg As New frm_YedeklemeAraci
         dlg.Show()
+        ' The file dialogs start in the test's folder (Mono's default, the desktop, may not exist).
+        dlg.sfd_BackupFile.InitialDirectory = TestDb.Folder
+        dlg.ofd_BackupFile.InitialDirectory = TestDb.Folder
         dlg.dtp_Tarih1.Value = #3/1/2024#
         dlg.dtp_Tarih2.Value = #3/31/2024#
 
@@ -127,6 +130,9 @@ Public Class ToolsTests
         Dim frm As frm_Main = TestApp.StartMainForm()
         Dim dlg As New frm_YedeklemeAraci
         dlg.Show()
+        ' The file dialogs start in the test's folder (Mono's default, the desktop, may not exist).
+        dlg.sfd_BackupFile.InitialDirectory = TestDb.Folder
+        dlg.ofd_BackupFile.InitialDirectory = TestDb.Folder
 
         TestApp.WithDialogs(Sub() TestApp.CallMember(dlg, "btn_DigerYedekle_Click", dlg.btn_DigerYedekle, EventArgs.Empty), _
             Sub(f As Form) AnswerFileDialogOr(dlg.sfd_BackupFile, f, strFile, DialogResult.OK))
@@ -294,8 +300,10 @@ Public Class ToolsTests
             Return
         End If
         Dim flgPrivate As Reflection.BindingFlags = Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic
+        Dim btnOpenSave As Button = CType(GetType(FileDialog).GetField("openSaveButton", flgPrivate).GetValue(fd), Button)
         CType(GetType(FileDialog).GetField("fileNameComboBox", flgPrivate).GetValue(fd), ComboBox).Text = strFile
-        CType(GetType(FileDialog).GetField("openSaveButton", flgPrivate).GetValue(fd), Button).PerformClick()
+        ' Pressed from the dialog's own message loop, so a message box it opens is answered too.
+        f.BeginInvoke(New MethodInvoker(AddressOf btnOpenSave.PerformClick))
     End Sub
 
 End Class
