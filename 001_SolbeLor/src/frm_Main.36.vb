@@ -88,6 +88,7 @@ Partial Public Class frm_Main
 
         Try
             For Each drw In dtsRehber.Tables(0).Rows
+                If drw.RowState = DataRowState.Detached OrElse drw.RowState = DataRowState.Deleted Then Continue For
                 drw.ClearErrors()
                 sqlCommand = New Odbc.OdbcCommand("SELECT COUNT(*) FROM pb_item WHERE pb_phonenumber = ?", oc1)
                 sqlCommand.Parameters.Add(New Odbc.OdbcParameter("pb_phonenumber", CleanNumeric(drw(3) & "")))

@@ -104,15 +104,20 @@ Public Class PhonebookTests
     Public Sub NewEntriesAreSaved()
         TestDb.Reset()
         Dim frm As frm_Main = TestApp.StartMainForm()
+        ' The grid holds the rows as on the page, its current cell on the last row as after typing,
+        ' so removing each saved row moves that cell.
+        Dim hnd As IntPtr = frm.dtg_Rehber_YeniKayit.Handle
         dtsRehber.Tables(0).Rows.Add("Asli", "Demir", "Gamma", "0212 444 44 44")
+        dtsRehber.Tables(0).Rows.Add("Ada", "Lovelace", "", "0212 555 7777")
         dtsRehber.Tables(0).Rows.Add("Nobody", "", "", "-")
+        frm.dtg_Rehber_YeniKayit.CurrentRowIndex = 2
         Dim lstSeen As List(Of String) = TestApp.WithDialogs(Sub() TestApp.CallMember(frm, "btn_Rehber_Kaydet_Click", frm.btn_Rehber_Kaydet, EventArgs.Empty), TestApp.Answer(DialogResult.OK))
         Assert.Equal(New String() {"Information: Records are successfully entered"}, lstSeen.ToArray)
         ' The number is stored cleaned; the row without a number is left out.
-        Assert.Equal(1L, CLng(TestDb.Scalar("SELECT COUNT(*) FROM pb_item")))
+        Assert.Equal(2L, CLng(TestDb.Scalar("SELECT COUNT(*) FROM pb_item")))
         Assert.Equal("Demir", TestDb.Scalar("SELECT pb_lastname FROM pb_item WHERE pb_phonenumber = '02124444444'"))
         Assert.Equal(0, dtsRehber.Tables(0).Rows.Count)
-        Assert.Equal("Asli Demir", Names(frm.lsv_Rehber_Liste))
+        Assert.Equal("Ada Lovelace, Asli Demir", Names(frm.lsv_Rehber_Liste))
         frm.Dispose()
     End Sub
 
