@@ -438,6 +438,8 @@ Abort_Backup:
         Dim bytBinaryData() As Byte
         Dim intLength As Integer
         Dim dbRestoreCommand As System.Data.Odbc.OdbcCommand
+        ' True while the transaction this restore began on oc1 is neither committed nor rolled back.
+        Dim blnRestoreTransactionOpen As Boolean = False
 
         'Check file header
         Dim fs As System.IO.FileStream
@@ -466,10 +468,10 @@ Abort_Backup:
                     Val(bytFileHeader(6).ToString)
                 arrRestoreResult = zlibFiles.funcDecompByteArray(bytBinaryData, intLength)
                 bytRestoreContent = CType(arrRestoreResult.byteResult, Byte())
-                ' Asc in PackAndSave and Encoding.Default here both map characters through an ANSI
-                ' code page. Characters outside ASCII come back unchanged only when the writing
+                ' Decoded with the current culture's ANSI code page, the one Asc in PackAndSave
+                ' wrote with. Characters outside ASCII come back unchanged only when the writing
                 ' and reading machines use the same code page.
-                strRestoreFileContent = System.Text.Encoding.Default.GetString(bytRestoreContent)
+                strRestoreFileContent = System.Text.Encoding.GetEncoding(System.Globalization.CultureInfo.CurrentCulture.TextInfo.ANSICodePage).GetString(bytRestoreContent)
                 If Trim(strRestoreFileContent) <> "" Then
                     'JUST IN CASE CORRUPT BACKUP FILE: CHECK FOR THE KEYWORD 'sec_log1'
                     If strRestoreFileContent.Substring(0, 8) = "sec_log1" Then
@@ -489,6 +491,7 @@ Abort_Backup:
                             dbRestoreCommand = New System.Data.Odbc.OdbcCommand(strRestoreSQL, oc1)
                             dbRestoreCommand.ExecuteNonQuery()
                         End Try
+                        blnRestoreTransactionOpen = True
                         'Restore Call Log Records
                         Dim arrRestoreLines() As String = strRestoreFileContent.Split(vbCr)
                         Dim arrTableNameAndCount() As String = arrRestoreLines(0).Split(",")
@@ -576,6 +579,7 @@ Abort_Backup:
                                     strRestoreSQL = "COMMIT"
                                     dbRestoreCommand = New System.Data.Odbc.OdbcCommand(strRestoreSQL, oc1)
                                     dbRestoreCommand.ExecuteNonQuery()
+                                    blnRestoreTransactionOpen = False
                                     GoTo Abort_Restore
                                 End If
                                 Application.DoEvents()
@@ -595,6 +599,7 @@ Abort_Backup:
                             dbRestoreCommand = New System.Data.Odbc.OdbcCommand(strRestoreSQL, oc1)
                             dbRestoreCommand.ExecuteNonQuery()
                         End Try
+                        blnRestoreTransactionOpen = True
                         'Choose Delete / Overwrite Condition
                         Select Case MessageBox.Show(Me, myDictionary("Do you want to overwrite the existing data?"), myDictionary("Warning!"), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Warning, MessageBoxDefaultButton.Button1)
                             Case Windows.Forms.DialogResult.Yes
@@ -754,6 +759,7 @@ Abort_Backup:
                                             strRestoreSQL = "COMMIT"
                                             dbRestoreCommand = New System.Data.Odbc.OdbcCommand(strRestoreSQL, oc1)
                                             dbRestoreCommand.ExecuteNonQuery()
+                                            blnRestoreTransactionOpen = False
                                             GoTo Abort_Restore
                                         End If
                                         Application.DoEvents()
@@ -779,12 +785,18 @@ Abort_Backup:
                     strRestoreSQL = "COMMIT"
                     dbRestoreCommand = New System.Data.Odbc.OdbcCommand(strRestoreSQL, oc1)
                     dbRestoreCommand.ExecuteNonQuery()
+                    blnRestoreTransactionOpen = False
                 End If
                 InitDataSets()
                 MessageBox.Show(Me, myDictionary("Backup file is successfuly restored"), myDictionary("Information"), MessageBoxButtons.OK, MessageBoxIcon.Information)
             End If
         End If
 Abort_Restore:
+        ' A restore that was cancelled or met an error undoes what it wrote.
+        If blnRestoreTransactionOpen Then
+            dbRestoreCommand = New System.Data.Odbc.OdbcCommand("ROLLBACK", oc1)
+            dbRestoreCommand.ExecuteNonQuery()
+        End If
         Me.Enabled = True
         Me.lbl_StatusBar.Text = myDictionary("Ready.")
         blnBackupProcess = False

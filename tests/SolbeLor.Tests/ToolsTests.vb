@@ -98,6 +98,13 @@ Public Class ToolsTests
         Assert.Equal("CEB", Text.Encoding.ASCII.GetString(IO.File.ReadAllBytes(strFile), 0, 3))
         Assert.Equal(1L, CLng(TestDb.Scalar("SELECT COUNT(*) FROM sec_log1")))
 
+        ' A restore answered No at "will be deleted, then restored?" changes nothing and leaves no
+        ' transaction open.
+        TestApp.WithDialogs(Sub() TestApp.CallMember(dlg, "btn_YedektenGeriYukle_Click", dlg.btn_YedektenGeriYukle, EventArgs.Empty), _
+            Sub(f As Form) AnswerFileDialogOr(dlg.ofd_BackupFile, f, strFile, DialogResult.No))
+        Assert.Equal(1L, CLng(TestDb.Scalar("SELECT COUNT(*) FROM sec_log1")))
+        AssertProgramWriteIsSeen("05320000001")
+
         ' Restore it.
         lstSeen = TestApp.WithDialogs(Sub() TestApp.CallMember(dlg, "btn_YedektenGeriYukle_Click", dlg.btn_YedektenGeriYukle, EventArgs.Empty), _
             Sub(f As Form) AnswerFileDialogOr(dlg.ofd_BackupFile, f, strFile, DialogResult.Yes))
@@ -115,11 +122,11 @@ Public Class ToolsTests
     Public Sub TableBackupThenRestoreOverwritesTheDefinitions()
         TestDb.Reset()
         TestDb.ExecuteScript("INSERT INTO dep_main (department) VALUES ('Sales');" & vbLf & _
-            "INSERT INTO usr_main (usr_name, usr_lastname, usr_email) VALUES ('Ada', 'Lovelace', 'ada@example.com');" & vbLf & _
+            "INSERT INTO usr_main (usr_name, usr_lastname, usr_email) VALUES ('Ada', 'Müller', 'ada@example.com');" & vbLf & _
             "INSERT INTO int_main (internal, int_typeid) VALUES ('201', 2);" & vbLf & _
             "INSERT INTO acc_main (accountcode) VALUES ('1234');" & vbLf & _
             "INSERT INTO tnk_main (tnk_trunk, tnk_name, tnk_minduration, tnk_typeid) VALUES ('T1', 'Main', 5, 2);" & vbLf & _
-            "INSERT INTO pb_item (pb_phonenumber, pb_name, pb_company) VALUES ('02161234567', 'Ali', 'Acme');" & vbLf)
+            "INSERT INTO pb_item (pb_phonenumber, pb_name, pb_company) VALUES ('02161234567', 'Ali', 'Café');" & vbLf)
         Dim strTables() As String = {"dep_main", "usr_main", "int_main", "acc_main", "tnk_main", "pb_item"}
         Dim lstBefore As New List(Of DataTable)
         For Each strTable As String In strTables
@@ -137,11 +144,16 @@ Public Class ToolsTests
         TestApp.WithDialogs(Sub() TestApp.CallMember(dlg, "btn_DigerYedekle_Click", dlg.btn_DigerYedekle, EventArgs.Empty), _
             Sub(f As Form) AnswerFileDialogOr(dlg.sfd_BackupFile, f, strFile, DialogResult.OK))
         TestDb.ExecuteScript("UPDATE usr_main SET usr_name = 'Eve';" & vbLf & "DELETE FROM int_main;" & vbLf & "DELETE FROM tnk_main;" & vbLf)
+        ' Cancel at "Do you want to overwrite the existing data?" leaves no transaction open.
+        TestApp.WithDialogs(Sub() TestApp.CallMember(dlg, "btn_YedektenGeriYukle_Click", dlg.btn_YedektenGeriYukle, EventArgs.Empty), _
+            Sub(f As Form) AnswerFileDialogOr(dlg.ofd_BackupFile, f, strFile, DialogResult.Cancel))
+        AssertProgramWriteIsSeen("05320000002")
         ' "Do you want to overwrite the existing data?" Yes.
         Dim lstSeen As List(Of String) = TestApp.WithDialogs(Sub() TestApp.CallMember(dlg, "btn_YedektenGeriYukle_Click", dlg.btn_YedektenGeriYukle, EventArgs.Empty), _
             Sub(f As Form) AnswerFileDialogOr(dlg.ofd_BackupFile, f, strFile, DialogResult.Yes))
 
         Assert.Equal("Information: Backup file is successfuly restored", lstSeen(lstSeen.Count - 1))
+        ' Letters outside ASCII come back as they were ("Müller", "Café").
         For i As Integer = 0 To strTables.Length - 1
             Dim dtAfter As DataTable = TestDb.Rows("SELECT * FROM " & strTables(i) & " ORDER BY id")
             Assert.Equal(lstBefore(i).Rows.Count, dtAfter.Rows.Count)
@@ -289,6 +301,18 @@ Public Class ToolsTests
         dlg.txt_YeniSifreTekrar.Text = strRepeat
         Return String.Join(" / ", TestApp.WithDialogs(Sub() TestApp.CallMember(dlg, "btn_Degistir_Click", dlg.btn_Onayla, EventArgs.Empty), TestApp.Answer(DialogResult.OK)).ToArray())
     End Function
+
+    ''' <summary>
+    ''' A write on the program's connection, as the next job makes one, is seen at once on another
+    ''' connection: it is not while a transaction is left open on oc1.
+    ''' </summary>
+    Private Sub AssertProgramWriteIsSeen(ByVal strMobileNumber As String)
+        Using cmd As New OdbcCommand("INSERT INTO mobile_number (number) VALUES (?)", oc1)
+            cmd.Parameters.Add(New OdbcParameter("", strMobileNumber))
+            cmd.ExecuteNonQuery()
+        End Using
+        Assert.Equal(1L, CLng(TestDb.Scalar("SELECT COUNT(*) FROM mobile_number WHERE number = ?", strMobileNumber)))
+    End Sub
 
     ''' <summary>
     ''' Answers the window of file dialog fd as a user does: the file name typed into its name box
