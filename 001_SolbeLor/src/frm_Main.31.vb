@@ -271,6 +271,10 @@ Partial Public Class frm_Main
         blnApplicationStarted = True
         pblnInitialized = True
         LoadSelectedItem()
+
+        'Full screen, as the maximise button gives it; restore gives the designed size back
+        blnFullScreen = True
+        WndFullScreen(True)
     End Sub
 
     ''' <summary>

@@ -128,6 +128,9 @@ Public Class ShellTests
         TestDb.Reset()
         Dim frm As frm_Main = TestApp.StartMainForm()
         Dim rctWindow As New Rectangle(50, 60, 800, 600)
+        ' The window starts full screen; restore gives the designed size.
+        TestApp.CallMember(frm, "lbl_WndMaximizeExSize_Click", frm.lbl_WndMaximizeExSize, EventArgs.Empty)
+        Assert.Equal(New Size(768, 876), frm.ClientSize)
         frm.Bounds = rctWindow
 
         TestApp.CallMember(frm, "lbl_WndMaximizeExSize_Click", frm.lbl_WndMaximizeExSize, EventArgs.Empty)

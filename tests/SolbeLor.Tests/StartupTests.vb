@@ -23,6 +23,7 @@ Public Class StartupTests
         Assert.Equal(32, frm.pnl_Rehber_LetterIndex.Controls.Count)
         Assert.Equal(ConnectionState.Open, oc3.State)
         Assert.True(blnApplicationStarted)
+        Assert.Equal(Screen.FromControl(frm).WorkingArea, frm.Bounds)
         frm.Dispose()
     End Sub
 
