@@ -100,14 +100,12 @@ Public Class ToolsTests
 
         ' A restore answered No at "will be deleted, then restored?" changes nothing and leaves no
         ' transaction open.
-        TestApp.WithDialogs(Sub() TestApp.CallMember(dlg, "btn_YedektenGeriYukle_Click", dlg.btn_YedektenGeriYukle, EventArgs.Empty), _
-            Sub(f As Form) AnswerFileDialogOr(dlg.ofd_BackupFile, f, strFile, DialogResult.No))
+        Restore(dlg, strFile, DialogResult.No)
         Assert.Equal(1L, CLng(TestDb.Scalar("SELECT COUNT(*) FROM sec_log1")))
         AssertProgramWriteIsSeen("05320000001")
 
         ' Restore it.
-        lstSeen = TestApp.WithDialogs(Sub() TestApp.CallMember(dlg, "btn_YedektenGeriYukle_Click", dlg.btn_YedektenGeriYukle, EventArgs.Empty), _
-            Sub(f As Form) AnswerFileDialogOr(dlg.ofd_BackupFile, f, strFile, DialogResult.Yes))
+        lstSeen = Restore(dlg, strFile, DialogResult.Yes)
         Assert.Equal("Information: Backup file is successfuly restored", lstSeen(lstSeen.Count - 1))
         Dim dtAfter As DataTable = TestDb.Rows(strColumns & "ORDER BY calldatetime")
         Assert.Equal(dtBefore.Rows.Count, dtAfter.Rows.Count)
@@ -145,12 +143,10 @@ Public Class ToolsTests
             Sub(f As Form) AnswerFileDialogOr(dlg.sfd_BackupFile, f, strFile, DialogResult.OK))
         TestDb.ExecuteScript("UPDATE usr_main SET usr_name = 'Eve';" & vbLf & "DELETE FROM int_main;" & vbLf & "DELETE FROM tnk_main;" & vbLf)
         ' Cancel at "Do you want to overwrite the existing data?" leaves no transaction open.
-        TestApp.WithDialogs(Sub() TestApp.CallMember(dlg, "btn_YedektenGeriYukle_Click", dlg.btn_YedektenGeriYukle, EventArgs.Empty), _
-            Sub(f As Form) AnswerFileDialogOr(dlg.ofd_BackupFile, f, strFile, DialogResult.Cancel))
+        Restore(dlg, strFile, DialogResult.Cancel)
         AssertProgramWriteIsSeen("05320000002")
         ' "Do you want to overwrite the existing data?" Yes.
-        Dim lstSeen As List(Of String) = TestApp.WithDialogs(Sub() TestApp.CallMember(dlg, "btn_YedektenGeriYukle_Click", dlg.btn_YedektenGeriYukle, EventArgs.Empty), _
-            Sub(f As Form) AnswerFileDialogOr(dlg.ofd_BackupFile, f, strFile, DialogResult.Yes))
+        Dim lstSeen As List(Of String) = Restore(dlg, strFile, DialogResult.Yes)
 
         Assert.Equal("Information: Backup file is successfuly restored", lstSeen(lstSeen.Count - 1))
         ' Letters outside ASCII come back as they were ("Müller", "Café").
@@ -300,6 +296,12 @@ Public Class ToolsTests
         dlg.txt_YeniSifre.Text = strNew
         dlg.txt_YeniSifreTekrar.Text = strRepeat
         Return String.Join(" / ", TestApp.WithDialogs(Sub() TestApp.CallMember(dlg, "btn_Degistir_Click", dlg.btn_Onayla, EventArgs.Empty), TestApp.Answer(DialogResult.OK)).ToArray())
+    End Function
+
+    ''' <summary>Restores strFile with the tool's button; its questions are answered drResult.</summary>
+    Private Function Restore(ByVal dlg As frm_YedeklemeAraci, ByVal strFile As String, ByVal drResult As DialogResult) As List(Of String)
+        Return TestApp.WithDialogs(Sub() TestApp.CallMember(dlg, "btn_YedektenGeriYukle_Click", dlg.btn_YedektenGeriYukle, EventArgs.Empty), _
+            Sub(f As Form) AnswerFileDialogOr(dlg.ofd_BackupFile, f, strFile, drResult))
     End Function
 
     ''' <summary>
