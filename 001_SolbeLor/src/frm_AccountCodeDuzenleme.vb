@@ -117,6 +117,7 @@ Public Class frm_AccountCodeDuzenleme
 
                 'Account Codelar tablosunu Update et
                 Call InitDataSet_AccountCodelar()
+                strAccountCode = Trim(txt_AccountCode.Text)
 
                 If intKullaniciID > 0 Then
                     'Eklenen yeni account code'un id'sini çek
@@ -206,8 +207,9 @@ Public Class frm_AccountCodeDuzenleme
         Dim intCurrentUserSelectedIndex As Integer = 0
 
         ' Tag must hold an acc_main id. The loop keeps the last matching row. With no match,
-        ' intUserID keeps its previous value, which is 0 on first load.
+        ' intUserID stays 0, which matches the -None- entry.
         intAccountCodeID = CType(Me.Tag, Integer)
+        intUserID = 0
 
         'kullanici id'sini al
         Dim intCounter As Integer
@@ -258,6 +260,8 @@ Public Class frm_AccountCodeDuzenleme
 
         dtvKullanicilar = New DataView(dtsKullanicilar.Tables(0))
 
+        Dim imgOld As Image = pic_KullaniciResmi.Image
+
         dtvKullanicilar.Sort = "id"
         ' Id 0 from -None-, or an unknown id, gives -1 and shows the placeholder.
         Dim intRow As Integer = dtvKullanicilar.Find(intKullaniciID)
@@ -280,6 +284,10 @@ Public Class frm_AccountCodeDuzenleme
             Else
                 pic_KullaniciResmi.Image = imgKullaniciNopic
             End If
+        End If
+
+        If Not imgOld Is Nothing AndAlso Not imgOld Is imgKullaniciNopic AndAlso Not imgOld Is pic_KullaniciResmi.Image Then
+            imgOld.Dispose()
         End If
 
         dtvKullanicilar = Nothing
