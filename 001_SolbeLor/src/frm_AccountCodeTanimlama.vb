@@ -114,6 +114,7 @@ Public Class frm_AccountCodeTanimlama
 
         ' Find returns -1 when no user has this id, for example for the "-None-" entry.
         Dim intRow As Integer = dvwKullanicilar.Find(intUser)
+        Dim imgOnceki As Image = pic_KullaniciResmi.Image
         If Not intRow = -1 Then
             ' An empty picture name, like a missing file, falls back to imgKullaniciNopic.
             If dvwKullanicilar.Item(intRow)("usr_picture") <> "" Then
@@ -128,6 +129,9 @@ Public Class frm_AccountCodeTanimlama
             End If
         Else
             pic_KullaniciResmi.Image = imgKullaniciNopic
+        End If
+        If Not imgOnceki Is Nothing AndAlso Not imgOnceki Is imgKullaniciNopic AndAlso Not imgOnceki Is pic_KullaniciResmi.Image Then
+            imgOnceki.Dispose()
         End If
         dvwKullanicilar = Nothing
     End Sub
