@@ -58,15 +58,19 @@ Public Class frm_AramaYonuAyarlari
         Dim CurrentSQLCommand As OdbcCommand
         Dim AcceptedView As DataView
         Dim RefusedView As DataView
+        Dim CurrentTransaction As OdbcTransaction = Nothing
 
         CurrentCallDirection = lsb_AramaTipleri.SelectedIndex
-        ' All patterns for the type are removed first and then rewritten from the grids. Each
-        ' statement runs on its own, so if an insert fails, only the rows inserted before it
-        ' remain.
+        ' All patterns for the type are removed first and then rewritten from the grids. All
+        ' statements run in one transaction, so if any of them fails, the stored patterns stay
+        ' as they were.
         CurrentSQLCommand = New OdbcCommand("DELETE FROM dir_pattern WHERE direction = " & CurrentCallDirection, oc1)
         Try
+            CurrentTransaction = oc1.BeginTransaction()
+            CurrentSQLCommand.Transaction = CurrentTransaction
             CurrentSQLCommand.ExecuteNonQuery()
         Catch ex As Exception
+            If Not CurrentTransaction Is Nothing Then CurrentTransaction.Rollback()
             ErrorHandler(ex, "frm_AramaYonuAyarlari->btn_Kaydet_Click")
             MessageBox.Show(myDictionary("An Error Occured While Deleting A Record") & ControlChars.CrLf & ControlChars.CrLf & myDictionary("Error Message:") & ControlChars.CrLf & ex.Message, myDictionary("Error!"), MessageBoxButtons.OK, MessageBoxIcon.Error)
             ' Jumping to RefreshList skips the success message and reloads the grids, so they show
@@ -79,9 +83,11 @@ Public Class frm_AramaYonuAyarlari
         If AcceptedView.Count > 0 Then
             For i = 0 To AcceptedView.Count - 1
                 CurrentSQLCommand = New OdbcCommand("INSERT INTO dir_pattern (direction, pattern, accepted) VALUES (" & CurrentCallDirection & ", '" & CleanPattern(CType(AcceptedView(i)(0), String)) & "', 1)", oc1)
+                CurrentSQLCommand.Transaction = CurrentTransaction
                 Try
                     CurrentSQLCommand.ExecuteNonQuery()
                 Catch ex As Exception
+                    CurrentTransaction.Rollback()
                     ErrorHandler(ex, "frm_AramaYonuAyarlari->btn_Kaydet_Click")
                     MessageBox.Show(myDictionary("An Error Occured While Inserting A Record") & ControlChars.CrLf & ControlChars.CrLf & myDictionary("Error Message:") & ControlChars.CrLf & ex.Message, myDictionary("Error!"), MessageBoxButtons.OK, MessageBoxIcon.Error)
                     GoTo RefreshList
@@ -93,15 +99,18 @@ Public Class frm_AramaYonuAyarlari
         If RefusedView.Count > 0 Then
             For i = 0 To RefusedView.Count - 1
                 CurrentSQLCommand = New OdbcCommand("INSERT INTO dir_pattern (direction, pattern, accepted) VALUES (" & CurrentCallDirection & ", '" & CleanPattern(CType(RefusedView(i)(0), String)) & "', 0)", oc1)
+                CurrentSQLCommand.Transaction = CurrentTransaction
                 Try
                     CurrentSQLCommand.ExecuteNonQuery()
                 Catch ex As Exception
+                    CurrentTransaction.Rollback()
                     ErrorHandler(ex, "frm_AramaYonuAyarlari->btn_Kaydet_Click")
                     MessageBox.Show(myDictionary("An Error Occured While Inserting A Record") & ControlChars.CrLf & ControlChars.CrLf & myDictionary("Error Message:") & ControlChars.CrLf & ex.Message, myDictionary("Error!"), MessageBoxButtons.OK, MessageBoxIcon.Error)
                     GoTo RefreshList
                 End Try
             Next
         End If
+        CurrentTransaction.Commit()
         MessageBox.Show(Me, myDictionary("Changes are successfully saved"), myDictionary("Information"), MessageBoxButtons.OK, MessageBoxIcon.Information)
 RefreshList:
         i = lsb_AramaTipleri.SelectedIndex
