@@ -6,6 +6,7 @@ Public Class frm_DahiliDuzenleme
     Dim intInternalID As Int32 = 0
     Dim intInternalTypeID As Int32 = 0
     Dim intUserID As Int32 = 0
+    Dim imgLoaded As Image = Nothing
 
     Dim strFirstInternal As String = ""
     Dim intFirstInternalTypeID As Int32 = 0
@@ -79,7 +80,7 @@ Public Class frm_DahiliDuzenleme
             dvDahililer = New DataView(dtsDahililer.Tables(0))
             dvDahililer.Sort = "internal"      'iç numara sıralamasına göre
             ' Rejects a number that already exists, unless it is this extension's own number as
-            ' loaded. Find is an exact match on the sorted internal column.
+            ' loaded or last saved. Find is an exact match on the sorted internal column.
             If (dvDahililer.Find(txt_DahiliNo.Text) >= 0) _
                 And (txt_DahiliNo.Text <> strInternal) = True Then
                 MessageBox.Show("""" & txt_DahiliNo.Text & """" & " " & myDictionary.Item("Extension already exists"), myDictionary.Item("Warning!"), MessageBoxButtons.OK, MessageBoxIcon.Warning)
@@ -109,6 +110,7 @@ Public Class frm_DahiliDuzenleme
 
                 'update init dtsDahililer to reflect changes
                 InitDataSet_Dahililer()
+                strInternal = Trim(txt_DahiliNo.Text)
 
                 'update  usr_internal
                 If NewUserId > 0 Then
@@ -208,9 +210,9 @@ EXITSUB:    'yukardaki if thenlerden geleir
         intInternalID = Me.Tag
 
         'fetch user id
+        intUserID = 0
         For count = 0 To dvKullaniciDahili.Count - 1
-            ' The last matching row wins. If no row matches, intUserID keeps its value, which is 0
-            ' on first load.
+            ' The last matching row wins. If no row matches, intUserID stays 0.
             If dvKullaniciDahili(count).Item("int_id") = intInternalID Then
                 intUserID = dvKullaniciDahili(count).Item("usr_id")
             End If
@@ -269,6 +271,8 @@ EXITSUB:    'yukardaki if thenlerden geleir
         Dim dvKullanicilar As New DataView(dtsKullanicilar.Tables(0))
         Dim strImagePath As String
         Dim row As Integer
+        Dim imgOld As Image = imgLoaded
+        imgLoaded = Nothing
         dvKullanicilar.Sort = "id"
         row = dvKullanicilar.Find(intKullaniciID)
         If row <> -1 Then
@@ -277,7 +281,8 @@ EXITSUB:    'yukardaki if thenlerden geleir
                 strImagePath = strPictureFolder & dvKullanicilar(row).Item("usr_picture")
                 If System.IO.File.Exists(strImagePath) = True Then
                     ' Image.FromFile keeps the file open until the image is disposed.
-                    pic_KullaniciResmi.Image = Image.FromFile(strImagePath)
+                    imgLoaded = Image.FromFile(strImagePath)
+                    pic_KullaniciResmi.Image = imgLoaded
                 Else
                     pic_KullaniciResmi.Image = imgKullaniciNopic
                 End If
@@ -287,6 +292,7 @@ EXITSUB:    'yukardaki if thenlerden geleir
         Else
             pic_KullaniciResmi.Image = imgKullaniciNopic
         End If
+        If Not imgOld Is Nothing Then imgOld.Dispose()
         dvKullanicilar = Nothing
     End Sub
 
