@@ -128,11 +128,11 @@ Public Class frm_DepartmanDuzenleme
         Dim strPictureFolder As String
         Dim strMsgDeptFull As String = ""
 
-        ' Counts other departments with the new name. The name loaded on open is excluded, so
+        ' Counts other departments with the new name. The name currently saved is excluded, so
         ' saving an unchanged name passes. Only a count of exactly 1 adds the message.
         objOdbcCommand = New Odbc.OdbcCommand("SELECT COUNT(*) FROM dep_main WHERE department = ? AND department <> ?", mdl_Globals.oc1)
         objOdbcCommand.Parameters.Add(New Odbc.OdbcParameter("department", Trim(txt_Departman.Text)))
-        objOdbcCommand.Parameters.Add(New Odbc.OdbcParameter("first_department", strFirstDepartmentName))
+        objOdbcCommand.Parameters.Add(New Odbc.OdbcParameter("first_department", strDepartmentName))
         If objOdbcCommand.ExecuteScalar = 1 Then strMsgDeptFull = strMsgDeptFull & myDictionary("Department name has been defined before") & vbCrLf
 
         ' Rejected when empty or when AlphanumericCheck fails; the message names the field.
@@ -173,10 +173,10 @@ Public Class frm_DepartmanDuzenleme
             strDepartmentPictureName = ""
         End If
 
-        ' With no new file, or the same file, the picture loaded on open is kept. After Delete
+        ' With no new file, or the same file, the picture currently loaded is kept. After Delete
         ' Picture that value is "", so the picture is cleared.
         If ofd_Resim.FileName.Length = 0 Or ofd_Resim.FileName.ToLower = strDepartmentPicture.ToLower Then
-            strDepartmentPictureName = strFirstDepartmentPicture
+            strDepartmentPictureName = strDepartmentPicture
         End If
 
         ' Only the file name is stored; DepartmanResmiDegistir prefixes
@@ -239,6 +239,7 @@ Public Class frm_DepartmanDuzenleme
 
     Private Sub btn_Temizle_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_Temizle.Click
 
+        ofd_Resim.FileName = ""
         InitForm()
 
     End Sub
@@ -267,7 +268,12 @@ Public Class frm_DepartmanDuzenleme
         If ofd_Resim.ShowDialog(Me) = DialogResult.OK Then
             Dim imgPicture As Image
             Try
-                imgPicture = Image.FromStream(ofd_Resim.OpenFile())
+                Dim objStream As System.IO.Stream = ofd_Resim.OpenFile()
+                Try
+                    imgPicture = Image.FromStream(New System.IO.MemoryStream(New System.IO.BinaryReader(objStream).ReadBytes(CInt(objStream.Length))))
+                Finally
+                    objStream.Close()
+                End Try
             Catch ex As Exception
                 mdl_Globals.ErrorHandler(ex, "frm_DepartmanDuzenleme->pic_DepartmanResmi_Click")
                 MessageBox.Show(myDictionary("An Error Occured While Loading The Picture") & vbCrLf & vbCrLf & myDictionary("Error Message:") & vbCrLf & ex.Message, myDictionary("Error!"), MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -284,6 +290,7 @@ Public Class frm_DepartmanDuzenleme
 
 
         clb_Sender = CType(sender, CheckedListBox)
+        If clb_Sender.SelectedItem Is Nothing Then Exit Sub
         intSelectedUserID = CType(clb_Sender.SelectedItem, clsItemData).ItemData
 
 
@@ -372,7 +379,14 @@ Public Class frm_DepartmanDuzenleme
             If Not dtsDepartmanlar(intDepartmanIndex).Item("dep_picture") = "" Then
                 Dim strPicture As String = mdl_Globals.strPictureFolder & dtsDepartmanlar(intDepartmanIndex).Item("dep_picture")
                 If System.IO.File.Exists(strPicture) Then
-                    pic_DepartmanResmi.Image = Image.FromFile(strPicture)
+                    Dim objPictureStream As System.IO.FileStream = New System.IO.FileStream(strPicture, System.IO.FileMode.Open, System.IO.FileAccess.Read)
+                    Try
+                        Dim imgLoaded As Image = Image.FromStream(objPictureStream)
+                        pic_DepartmanResmi.Image = New Bitmap(imgLoaded)
+                        imgLoaded.Dispose()
+                    Finally
+                        objPictureStream.Close()
+                    End Try
                     strDepartmentPicture = strPicture
                 Else
                     pic_DepartmanResmi.Image = mdl_Globals.imgDepartmanNopic
