@@ -41,6 +41,7 @@ Public Class frm_DepartmanTanimlama
         Dim i As Integer
         Dim selectedusr_id As Integer
         Dim selecteddep_id As Integer
+        Dim otrTransaction As OdbcTransaction
 
         'Departman adı kontrolü
         ocmOdbcCommand = New OdbcCommand("SELECT COUNT(*) FROM dep_main WHERE department = ?", oc1)
@@ -54,7 +55,7 @@ Public Class frm_DepartmanTanimlama
         End If
 
         'Departman adı AlphanumericCheck
-        If Not (AlphanumericCheck(txt_Departman.Text) And txt_Departman.Text <> "") Then
+        If Not (AlphanumericCheck(txt_Departman.Text) And Trim(txt_Departman.Text) <> "") Then
             'Departman adı yalnızca küçük/büyük harf, rakam ve boşuk karakteri içerebilir!
             strError &= myDictionary("Department") & vbNewLine
         End If
@@ -95,12 +96,14 @@ Public Class frm_DepartmanTanimlama
 
         'Departmant main kaydı insert ediliyor
         strSql = "INSERT INTO dep_main (department, dep_picture) VALUES (?, ?)"
-        ocmOdbcCommand = New OdbcCommand(strSql, oc1)
+        otrTransaction = oc1.BeginTransaction()
+        ocmOdbcCommand = New OdbcCommand(strSql, oc1, otrTransaction)
         ocmOdbcCommand.Parameters.Add(New OdbcParameter("@department", Trim(txt_Departman.Text)))
         ocmOdbcCommand.Parameters.Add(New OdbcParameter("@dep_picture", strFileName))
         Try
             ocmOdbcCommand.ExecuteNonQuery()
         Catch ioEx
+            otrTransaction.Rollback()
             Call ErrorHandler(ioEx, "frm_DepartmanTanimlama->btn_Kaydet_Click")
             MessageBox.Show(myDictionary("An Error Occured While Inserting A Record") & vbNewLine & vbNewLine & myDictionary("Error Message:") & vbNewLine & ioEx.Message, myDictionary("Error!"), MessageBoxButtons.OK, MessageBoxIcon.Error)
             ' Jumping to CleanUp skips the success message, the form reset and the two flags.
@@ -108,12 +111,11 @@ Public Class frm_DepartmanTanimlama
         End Try
 
         'Son insert edilen Department_ID's alınıyor
-        Call InitDataSet_Departmanlar()
-        ' The new department's id is taken as the highest id in the reloaded table. This relies on
-        ' the row just inserted having the largest id.
-        dtvDepartmentMain = New DataView(dtsDepartmanlar.Tables(0))
-        dtvDepartmentMain.Sort = "id DESC"
-        selecteddep_id = dtvDepartmentMain.Item(0)("id")
+        ' The new department's id is looked up by its name inside the same transaction, so rows
+        ' inserted meanwhile by other clients do not affect it.
+        ocmOdbcCommand = New OdbcCommand("SELECT MAX(id) FROM dep_main WHERE department = ?", oc1, otrTransaction)
+        ocmOdbcCommand.Parameters.Add(New OdbcParameter("@department", Trim(txt_Departman.Text)))
+        selecteddep_id = ocmOdbcCommand.ExecuteScalar()
 
         'Seçilmiş kullanıcılar kaydediliyor
         If clb_Kullanicilar.CheckedItems.Count > 0 Then
@@ -121,18 +123,24 @@ Public Class frm_DepartmanTanimlama
             For i = 0 To clb_Kullanicilar.CheckedItems.Count - 1
                 selectedusr_id = CType(clb_Kullanicilar.CheckedItems(i), clsItemData).ItemData
                 ' Both ids are Integers, so they are joined into the SQL text as digits only.
-                ocmOdbcCommand = New OdbcCommand("INSERT INTO usr_department (usr_id, dep_id) VALUES (" & selectedusr_id & ", " & selecteddep_id & ")", oc1)
+                ocmOdbcCommand = New OdbcCommand("INSERT INTO usr_department (usr_id, dep_id) VALUES (" & selectedusr_id & ", " & selecteddep_id & ")", oc1, otrTransaction)
                 Try
                     ocmOdbcCommand.ExecuteNonQuery()
                 Catch ioExUser
+                    otrTransaction.Rollback()
                     Call ErrorHandler(ioExUser, "frm_DepartmanTanimlama->btn_Kaydet_Click")
                     MessageBox.Show(myDictionary("An Error Occured While Inserting A Record") & vbNewLine & vbNewLine & myDictionary("Error Message:") & vbNewLine & ioExUser.Message, myDictionary("Error!"), MessageBoxButtons.OK, MessageBoxIcon.Error)
-                    ' A failure here leaves the department row, and any user rows already
-                    ' inserted, in the database.
+                    ' A failure here rolls back the department row and any user rows already
+                    ' inserted.
                     GoTo CleanUp
                 End Try
             Next
+        End If
 
+        otrTransaction.Commit()
+        Call InitDataSet_Departmanlar()
+
+        If clb_Kullanicilar.CheckedItems.Count > 0 Then
             ' The user-department data is reloaded only when at least one user was added.
             Call InitDataSet_KullaniciDepartman()
         End If
@@ -156,10 +164,25 @@ CleanUp:
     Private Sub pic_KullanıcıResmi_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pic_DepartmanResmi.Click
         Dim fromImage As Image
         Dim ioEx As System.Exception
+        Dim stmResim As Stream
+        Dim bytResim() As Byte
+        Dim intOkunan As Integer
+        Dim intToplam As Integer
 
         If ofd_Resim.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
             Try
-                fromImage = Image.FromStream(ofd_Resim.OpenFile())
+                stmResim = ofd_Resim.OpenFile()
+                Try
+                    ReDim bytResim(CInt(stmResim.Length) - 1)
+                    intToplam = 0
+                    Do
+                        intOkunan = stmResim.Read(bytResim, intToplam, bytResim.Length - intToplam)
+                        intToplam += intOkunan
+                    Loop While intOkunan > 0 AndAlso intToplam < bytResim.Length
+                Finally
+                    stmResim.Close()
+                End Try
+                fromImage = Image.FromStream(New MemoryStream(bytResim))
             Catch ioEx
                 Call ErrorHandler(ioEx, "frm_DepartmanTanimlama->pic_KullanıcıResmi_Click")
                 MessageBox.Show(myDictionary("An Error Occured While Loading The Picture") & vbNewLine & vbNewLine & myDictionary("Error Message:") & vbNewLine & ioEx.Message, myDictionary("Error!"), MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -179,6 +202,7 @@ CleanUp:
 
     Private Sub clb_Kullanicilar_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles clb_Kullanicilar.SelectedIndexChanged
         Dim clb_Kullanicilar As CheckedListBox = CType(sender, CheckedListBox)
+        If clb_Kullanicilar.SelectedItem Is Nothing Then Exit Sub
         Dim usr_id As Integer = CType(clb_Kullanicilar.SelectedItem, clsItemData).ItemData
     End Sub
 
