@@ -665,8 +665,8 @@ Public Class frm_GorusmeListeleme
         strRaporKriterleri = strRaporKriterleri & "'" & myDictionary("Time Interval") & ": " & Format(dtp_Saat1.Value, "HH:mm:ss") & " - " & Format(dtp_Saat2.Value, "HH:mm:ss") & "' & Chr(13) & "
         strRaporKriterleri = strRaporKriterleri & "'" & myDictionary("Duration Interval") & ": " & Format(dtp_Sure1.Value, "HH:mm:ss") & " - " & Format(dtp_Sure2.Value, "HH:mm:ss") & "' & Chr(13) & "
         strRaporKriterleri = strRaporKriterleri & "'" & myDictionary("Cost Interval") & ": " & strMinCost & " - " & strMaxCost & "' & Chr(13) & "
-        strRaporKriterleri = strRaporKriterleri & "'" & myDictionary("Departments") & ": " & strDisplayDepartmentsList & "' & Chr(13) & "
-        strRaporKriterleri = strRaporKriterleri & "'" & myDictionary("Users") & ": " & strDisplayUsersList & "' & Chr(13) & "
+        strRaporKriterleri = strRaporKriterleri & "'" & myDictionary("Departments") & ": " & strDisplayDepartmentsList.Replace("'", "''") & "' & Chr(13) & "
+        strRaporKriterleri = strRaporKriterleri & "'" & myDictionary("Users") & ": " & strDisplayUsersList.Replace("'", "''") & "' & Chr(13) & "
         strRaporKriterleri = strRaporKriterleri & "'" & myDictionary("Extensions") & ": " & strExtentionsList & "' & Chr(13) & "
 
         strRaporKriterleri = strRaporKriterleri & "'" & myDictionary("Accountcodes") & ": " & strDisplayAccountList & "' & Chr(13) & "
