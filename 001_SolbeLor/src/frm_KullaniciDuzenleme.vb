@@ -264,13 +264,13 @@ Public Class frm_KullaniciDuzenleme
 			strRecordPicture = ""
 		End If
 
-		' With no new file, or the same file, the stored name stays as it was at load. After
-		' "Delete Picture" that snapshot is "", which clears the column.
+		' With no new file, or the same file, the current picture name is kept. After
+		' "Delete Picture" that name is "", which clears the column.
 		If ofd_Resim.FileName.Length = 0 Or ofd_Resim.FileName.ToLower = strUserPicture.ToLower Then
-			strRecordPicture = strFirstUserPicture
+			strRecordPicture = strUserPicture
 		End If
 
-		' The column stores a bare file name, so any folder the snapshot path carries is stripped.
+		' The column stores a bare file name, so any folder the current path carries is stripped.
 		If strRecordPicture.LastIndexOf(IO.Path.DirectorySeparatorChar) >= 0 Then
 			strRecordPicture = strRecordPicture.Substring(strRecordPicture.LastIndexOf(IO.Path.DirectorySeparatorChar) + 1)
 		End If
@@ -372,6 +372,7 @@ Public Class frm_KullaniciDuzenleme
 		InitDataSet_KullaniciDepartman()
 
 		MessageBox.Show(CType(myDictionary("Changes are successfully saved"), String), CType(myDictionary("Information"), String), MessageBoxButtons.OK, MessageBoxIcon.Information)
+		ofd_Resim.FileName = ""
 
 		' Reloads the controls from the datasets just written. The load snapshot is not touched,
 		' so the close check still compares against the state at opening.
@@ -386,6 +387,7 @@ Public Class frm_KullaniciDuzenleme
 #Region " Private Sub btn_Temizle_Click "
 
 	Private Sub btn_Temizle_Click(sender As System.Object, e As System.EventArgs) Handles btn_Temizle.Click
+		ofd_Resim.FileName = ""
 		InitForm()
 
 	End Sub
@@ -395,8 +397,8 @@ Public Class frm_KullaniciDuzenleme
 #Region " Private Sub llb_DeletePicture_LinkClicked "
 
 	Private Sub llb_DeletePicture_LinkClicked(sender As System.Object, e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles llb_DeletePicture.LinkClicked
-		' Clears the snapshot too, so the next save writes an empty picture name. The update flag
-		' is raised at once rather than waiting for the close check.
+		' Clears the current name and the snapshot, so the next save writes an empty picture name.
+		' The update flag is raised at once rather than waiting for the close check.
 		pic_KullaniciResmi.Image = imgKullaniciNopic
 		ofd_Resim.FileName = ""
 		strUserPicture = ""
@@ -579,6 +581,7 @@ Public Class frm_KullaniciDuzenleme
 		Dim intKullanicilarIDX As Integer
 		Dim dvKullanicilar As New DataView(dtsKullanicilar.Tables(0))
 		Dim strUserPictureFilename As String
+		Dim objOldImage As System.Drawing.Image = pic_KullaniciResmi.Image
 
 		dvKullanicilar.Sort = "id"
 		intKullanicilarIDX = dvKullanicilar.Find(intKullaniciID)
@@ -603,6 +606,10 @@ Public Class frm_KullaniciDuzenleme
 		Else
 			pic_KullaniciResmi.Image = imgKullaniciNopic
 			strUserPicture = ""
+		End If
+
+		If Not objOldImage Is Nothing AndAlso Not objOldImage Is imgKullaniciNopic AndAlso Not objOldImage Is pic_KullaniciResmi.Image Then
+			objOldImage.Dispose()
 		End If
 
 		dvKullanicilar = Nothing

@@ -266,18 +266,18 @@ Public Class DefinitionTests
         Dim frm As frm_Main = TestApp.StartMainForm()
         IO.File.Copy(PictureFile("ada.png"), strPictureFolder & "ada.png")
         IO.File.Copy(PictureFile("sales2.png"), strPictureFolder & "sales2.png")
-        Dim imgUser As Image = Nothing, imgDepartment As Image = Nothing
+        Dim szUser As Size, szDepartment As Size
 
         TestApp.WithDialogs(Sub() ShowModal(New frm_KullaniciDuzenleme With {.Tag = 1}),
             Fill(Of frm_KullaniciDuzenleme)(Sub(dlg)
-                                                imgUser = dlg.pic_KullaniciResmi.Image
+                                                szUser = dlg.pic_KullaniciResmi.Image.Size
                                                 dlg.txt_Email.Text = "ada@engine.org"
                                                 dlg.cmb_Departman.SelectedIndex = 1
                                                 dlg.btn_Kaydet.PerformClick()
                                             End Sub))
         TestApp.WithDialogs(Sub() ShowModal(New frm_DepartmanDuzenleme With {.Tag = 1}),
             Fill(Of frm_DepartmanDuzenleme)(Sub(dlg)
-                                                imgDepartment = dlg.pic_DepartmanResmi.Image
+                                                szDepartment = dlg.pic_DepartmanResmi.Image.Size
                                                 dlg.txt_Departman.Text = "Marketing"
                                                 dlg.btn_Kaydet.PerformClick()
                                             End Sub))
@@ -288,8 +288,8 @@ Public Class DefinitionTests
                                           dlg.btn_Kaydet.PerformClick()
                                       End Sub))
 
-        Assert.Equal(New Size(4, 4), imgUser.Size)
-        Assert.Equal(New Size(4, 4), imgDepartment.Size)
+        Assert.Equal(New Size(4, 4), szUser)
+        Assert.Equal(New Size(4, 4), szDepartment)
         Assert.Equal("ada@engine.org|ada.png|1", TestDb.Scalar("SELECT usr_email || '|' || usr_picture || '|' || dep_id FROM usr_main JOIN usr_department ON usr_id = usr_main.id"))
         Assert.Equal("Marketing|sales2.png", TestDb.Scalar("SELECT department || '|' || dep_picture FROM dep_main"))
         Assert.Equal("New|1", TestDb.Scalar("SELECT tnk_name || '|' || billing_type FROM tnk_main"))
