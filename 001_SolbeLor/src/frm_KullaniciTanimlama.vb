@@ -313,7 +313,12 @@ Public Class frm_KullaniciTanimlama
         If ofd_Resim.ShowDialog(Me) = DialogResult.OK Then
 
             Try
-                imgSelected = Image.FromStream(ofd_Resim.OpenFile())
+                Dim stmResim As Stream = ofd_Resim.OpenFile()
+                Try
+                    imgSelected = Image.FromStream(New MemoryStream(New BinaryReader(stmResim).ReadBytes(CInt(stmResim.Length))))
+                Finally
+                    stmResim.Close()
+                End Try
             Catch ex As Exception
                 ErrorHandler(ex, "frm_KullaniciTanimlama->pic_KullanıcıResmi_Click")
                 MessageBox.Show(myDictionary("An Error Occured While Loading The Picture") & ControlChars.NewLine & ControlChars.NewLine & _
