@@ -92,6 +92,7 @@ Partial Public Class frm_Main
             sqlCommand = New Odbc.OdbcCommand("COMMIT", oc1)
             sqlCommand.ExecuteNonQuery()
         Catch excp As Exception
+            RollbackRehberTransaction()
             ErrorHandler(excp, "frm_Main->btn_Rehber_Kaydet_Click")
             MessageBox.Show(myDictionary("An Error Occured While Inserting A Record") & vbNewLine & vbNewLine & myDictionary("Error Message:") & vbNewLine & excp.Message, _
                             myDictionary("Error!"), MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -158,6 +159,7 @@ RefreshLists:
                     sqlCommand = New Odbc.OdbcCommand("COMMIT", oc1)
                     sqlCommand.ExecuteNonQuery()
                 Catch excp As Exception
+                    RollbackRehberTransaction()
                     ErrorHandler(excp, "frm_Main->btn_Rehber_Liste_Sil_Click")
                     MessageBox.Show(myDictionary("An Error Occured While Deleting A Record") & vbNewLine & vbNewLine & myDictionary("Error Message:") & vbNewLine & excp.Message, _
                                     myDictionary("Error!"), MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -240,6 +242,7 @@ RefreshLists:
                     sqlCommand = New Odbc.OdbcCommand("COMMIT", oc1)
                     sqlCommand.ExecuteNonQuery()
                 Catch excp As Exception
+                    RollbackRehberTransaction()
                     ErrorHandler(excp, "frm_Main->btn_Rehber_Arama_Sil_Click")
                     MessageBox.Show(myDictionary("An Error Occured While Deleting A Record") & vbNewLine & vbNewLine & myDictionary("Error Message:") & vbNewLine & excp.Message, _
                                     myDictionary("Error!"), MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -248,5 +251,14 @@ RefreshLists:
                 UpdateRehberArama()
             End If
         End If
+    End Sub
+
+    Private Sub RollbackRehberTransaction()
+        ' Ends an open transaction after a failed save or delete; a failing rollback is ignored.
+        Try
+            Dim rollbackCommand As New Odbc.OdbcCommand("ROLLBACK", oc1)
+            rollbackCommand.ExecuteNonQuery()
+        Catch
+        End Try
     End Sub
 End Class
