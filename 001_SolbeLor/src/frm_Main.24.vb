@@ -292,7 +292,7 @@ Partial Public Class frm_Main
         "dd/MM/yyyy") & "' & Chr(13) & "
         strRaporKriterleri = strRaporKriterleri & "'" & myDictionary("Call Direction") & ": " & strCallDirections & "' & Chr(13) & "
         strRaporKriterleri = strRaporKriterleri & "'" & myDictionary("Call Type") & ": " & strCallDirectionsSelectedDesc & "' & Chr(13) & "
-        strRaporKriterleri = strRaporKriterleri & "'" & myDictionary("Users") & ": " & strUsersSelectedDesc & "'"
+        strRaporKriterleri = strRaporKriterleri & "'" & myDictionary("Users") & ": " & strUsersSelectedDesc.Replace("'", "''") & "'"
 
         'arama sonuçlarının göserildiği frmRapor
         Me.Cursor = Cursors.Default
