@@ -23,8 +23,8 @@ Partial Public Class frm_Main
 			status2 = ""
 			strCallTypeText = ""
 			strIDText = ""
-			' The arrays have indices 0 to 1000, which gives room for 1001 distinct account codes
-			' per report.
+			' The arrays start with indices 0 to 1000 and are enlarged when more distinct account
+			' codes are read.
 			Dim intID(1000), intIDCounter(1000) As Integer
 			Dim intLastID As Integer = -1
 			Dim intIDRowCounter As Integer = -1
@@ -174,6 +174,10 @@ Partial Public Class frm_Main
 				If reader.Item(0) <> intLastID Then 'New ID
 					intLastID = CInt(reader.Item(0))
 					intIDRowCounter = intIDRowCounter + 1
+					If intIDRowCounter > UBound(intID) Then
+						ReDim Preserve intID(intIDRowCounter * 2)
+						ReDim Preserve intIDCounter(intIDRowCounter * 2)
+					End If
 					intID(intIDRowCounter) = intLastID
 					intIDCounter(intIDRowCounter) = 1
 				Else 'Same ID
