@@ -23,8 +23,8 @@ Partial Public Class frm_Main
         strAraOzeti = ""
         strCSDahili = ""
 
-        ' Holds at most 1001 extensions, indices 0 to 1000. More extensions with calls in the
-        ' range would overflow these arrays.
+        ' Starts with room for 1001 extensions, indices 0 to 1000. The read loop below grows
+        ' these arrays when more extensions have calls in the range.
         ReDim listem(1000)
         ReDim listee(1000)
         ' -1 marks that no id has been read yet, so the first row always opens slot 0.
@@ -160,6 +160,10 @@ Partial Public Class frm_Main
             If rdrSecLog(0) <> j Then
                 j = rdrSecLog(0)
                 liste_count_ekstra = liste_count_ekstra + 1
+                If liste_count_ekstra > UBound(listem) Then
+                    ReDim Preserve listem(liste_count_ekstra * 2)
+                    ReDim Preserve listee(liste_count_ekstra * 2)
+                End If
                 listem(liste_count_ekstra) = j
                 listee(liste_count_ekstra) = 1
             Else
@@ -225,7 +229,7 @@ Partial Public Class frm_Main
         strRaporKriterleri &= "'" & myDictionary("Date Interval") & ": " & Format(dtp_Dahililer_Rapor3_Tarih1.Value, "dd/MM/yyyy") & " - " & Format(dtp_Dahililer_Rapor3_Tarih2.Value, "dd/MM/yyyy") & "' & Chr(13) & "
         strRaporKriterleri &= "'" & myDictionary("Call Direction") & ": " & strCagriYonu & "' & Chr(13) & "
         strRaporKriterleri &= "'" & myDictionary("Call Type") & ": " & strAraOzeti & "' & Chr(13) & "
-        strRaporKriterleri &= "'" & myDictionary("Extensions") & ": " & strCSDahili & "'"
+        strRaporKriterleri &= "'" & myDictionary("Extensions") & ": " & strCSDahili.Replace("'", "''") & "'"
 
         Me.Cursor = System.Windows.Forms.Cursors.Default
 
