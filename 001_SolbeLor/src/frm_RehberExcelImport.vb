@@ -229,8 +229,8 @@ Public Class frm_RehberExcelImport
         'Tablo Mappingi yapılarak Dataset'e veri aktarılıyor
         daoAdapter.TableMappings.Add("Table", "ExcelSample")
 
-        ' A failed read returns before the list view is cleared, so the previous sheet's columns
-        ' and rows stay on screen.
+        ' A failed read clears the list view and returns, so no columns of the previous sheet stay
+        ' on screen.
         Try
             daoAdapter.Fill(dsDataSet)
         Catch Ex As Exception
@@ -238,6 +238,8 @@ Public Class frm_RehberExcelImport
             ErrorHandler(Ex, "frm_RehberExcelImport->ListSampleSheet")
 
             MessageBox.Show(myDictionary("An Error Occured While Reading From Excel File") & vbNewLine & vbNewLine & myDictionary("Error Message:") & vbNewLine & Ex.Message, myDictionary("Error!"), MessageBoxButtons.OK, MessageBoxIcon.Error)
+
+            lsv_ExcelSample.Clear()
 
             'Güvenli Çıkış
             Exit Sub
@@ -260,7 +262,7 @@ Public Class frm_RehberExcelImport
         Next
 
         'Satırlar Ekleniyor
-        If dvViewer.Count > 1 Then
+        If dvViewer.Count > 0 Then
 
             For I = 0 To dvViewer.Count - 1
 
