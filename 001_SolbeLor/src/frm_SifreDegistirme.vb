@@ -17,9 +17,9 @@ Public Class frm_SifreDegistirme
 
         ' Opened writable because the new hash is later written through this same key;
         ' CreateSubKey opens Prirara and ZalsalioEasy if present or creates them.
-        regKey = regKey.OpenSubKey("SOFTWARE", True)
-        regKey = regKey.CreateSubKey("Prirara")
-        regKey = regKey.CreateSubKey("ZalsalioEasy")
+        Dim softwareKey As RegistryKey = regKey.OpenSubKey("SOFTWARE", True)
+        Dim prariraKey As RegistryKey = softwareKey.CreateSubKey("Prirara")
+        regKey = prariraKey.CreateSubKey("ZalsalioEasy")
         ' When no Password value exists yet, the hash of the old password is compared with the
         ' default "x".
         Dim existingPassword As String = regKey.GetValue("Password", "x")
@@ -38,6 +38,9 @@ Public Class frm_SifreDegistirme
             End If
         End If
 
+        regKey.Close()
+        prariraKey.Close()
+        softwareKey.Close()
         regKey = Nothing
     End Sub
 

@@ -243,21 +243,22 @@ Public Class ToolsTests
     Public Sub PasswordChangeRefusesAWrongOldOrAnEmptyNewPasswordThenWritesTheNewHash()
         TestDb.Reset()
         Dim frm As frm_Main = TestApp.StartMainForm()
-        Dim regKey As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.LocalMachine.CreateSubKey("SOFTWARE\Prirara\ZalsalioEasy")
-        Dim objSaved As Object = regKey.GetValue("Password")
+        ' Mono gives every handle of a key one shared state and drops it when any handle closes,
+        ' as the dialog does with its own, so each step opens the key anew.
+        Dim regKey As Func(Of Microsoft.Win32.RegistryKey) = Function() Microsoft.Win32.Registry.LocalMachine.CreateSubKey("SOFTWARE\Prirara\ZalsalioEasy")
+        Dim objSaved As Object = regKey().GetValue("Password")
         Dim dlg As New frm_SifreDegistirme
         dlg.Show()
         Try
-            regKey.SetValue("Password", GenerateHash("zalsalio"))
+            regKey().SetValue("Password", GenerateHash("zalsalio"))
             Assert.Equal("Warning!: Old password is incorrect", Submit(dlg, "wrong", "s3cret", "s3cret"))
             Assert.Equal("Warning!: Re-enter 'New Password' and 'Repeat New Password' fields", Submit(dlg, "zalsalio", "", ""))
-            Assert.Equal(GenerateHash("zalsalio"), regKey.GetValue("Password"))
+            Assert.Equal(GenerateHash("zalsalio"), regKey().GetValue("Password"))
             Assert.Equal("Information: Password is successfully changed", Submit(dlg, "zalsalio", "s3cret", "s3cret"))
-            Assert.Equal(GenerateHash("s3cret"), regKey.GetValue("Password"))
+            Assert.Equal(GenerateHash("s3cret"), regKey().GetValue("Password"))
         Finally
             ' The registry value is put back as it was.
-            If objSaved Is Nothing Then regKey.DeleteValue("Password", False) Else regKey.SetValue("Password", objSaved)
-            regKey.Close()
+            If objSaved Is Nothing Then regKey().DeleteValue("Password", False) Else regKey().SetValue("Password", objSaved)
             dlg.Close()
             frm.Dispose()
         End Try
