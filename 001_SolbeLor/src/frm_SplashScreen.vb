@@ -38,9 +38,11 @@ Public Class frm_SplashScreen
             llb_Password.Visible = True
         End If
         If e.KeyCode = Keys.Enter Then
-            reg_Key = reg_Key.OpenSubKey("SOFTWARE", True)
-            reg_Key = reg_Key.CreateSubKey("Prirara")
-            reg_Key = reg_Key.CreateSubKey("ZalsalioEasy")
+            Dim reg_Software As RegistryKey = reg_Key.OpenSubKey("SOFTWARE", True)
+            Dim reg_Vendor As RegistryKey = reg_Software.CreateSubKey("Prirara")
+            reg_Key = reg_Vendor.CreateSubKey("ZalsalioEasy")
+            reg_Vendor.Close()
+            reg_Software.Close()
 
             If reg_Key.ValueCount > 0 Then
                 Dim varKeyNames() As String = reg_Key.GetValueNames()
@@ -69,6 +71,7 @@ Public Class frm_SplashScreen
             Else
                 MessageBox.Show(Me, myDictionary("Wrong Password!"), myDictionary("Warning!"), MessageBoxButtons.OK, MessageBoxIcon.Warning)
             End If
+            reg_Key.Close()
         ElseIf e.KeyCode = Keys.Escape Then
             End
         End If
@@ -115,10 +118,13 @@ Public Class frm_SplashScreen
 
     Private Sub SetLanguage()
         Dim reg_Key As RegistryKey = Registry.LocalMachine
-        reg_Key = reg_Key.OpenSubKey("SOFTWARE", True)
-        reg_Key = reg_Key.CreateSubKey("Prirara")
-        reg_Key = reg_Key.CreateSubKey("ZalsalioEasy")
-        strLanguageFile = reg_Key.GetValue("Language", "en.xml")
+        reg_Key = reg_Key.OpenSubKey("SOFTWARE\Prirara\ZalsalioEasy", False)
+        If reg_Key Is Nothing Then
+            strLanguageFile = "en.xml"
+        Else
+            strLanguageFile = reg_Key.GetValue("Language", "en.xml")
+            reg_Key.Close()
+        End If
         ReadLanguageFile(strLanguageFile)
         lbl_Password.Text = myDictionary("Password")
         llb_Password.Text = myDictionary("Password") & "?"
@@ -136,10 +142,13 @@ Public Class frm_SplashScreen
         Next
         Dim strGuess As String = CStr(sum * 27 - 143)
         If strGuess = txt_Password.Text Then
-            reg_Key = reg_Key.OpenSubKey("SOFTWARE", True)
-            reg_Key = reg_Key.CreateSubKey("Prirara")
-            reg_Key = reg_Key.CreateSubKey("ZalsalioEasy")
+            Dim reg_Software As RegistryKey = reg_Key.OpenSubKey("SOFTWARE", True)
+            Dim reg_Vendor As RegistryKey = reg_Software.CreateSubKey("Prirara")
+            reg_Key = reg_Vendor.CreateSubKey("ZalsalioEasy")
+            reg_Vendor.Close()
+            reg_Software.Close()
             reg_Key.SetValue("Password", strDefaultPassword)
+            reg_Key.Close()
             Return True
         Else
             'do nothing
