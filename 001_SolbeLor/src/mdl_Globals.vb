@@ -379,7 +379,9 @@ Module mdl_Globals
 
         ' default.xml must be embedded in the assembly that holds frm_Main. If it is not, the
         ' stream is Nothing and the reader constructor throws outside the Try.
-        objReader = New Xml.XmlTextReader(GetResource(New frm_Main, "default.xml"))
+        Dim frmResource As New frm_Main
+        objReader = New Xml.XmlTextReader(GetResource(frmResource, "default.xml"))
+        frmResource.Dispose()
         objReader.XmlResolver = Nothing
 
         myDictionary.Clear()
@@ -520,7 +522,7 @@ Module mdl_Globals
             If strDirectionSQL.Substring(0, 4) = " OR " Then
                 Return strDirectionSQL.Substring(4)
             Else
-                Return strDirectionSQL
+                Return "1=1" & strDirectionSQL
             End If
         Else
             Return "1=1"
