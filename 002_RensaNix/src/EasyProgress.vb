@@ -77,8 +77,8 @@ Partial Public Class EasyProgress
             ' current width.
             If intProgressMaximum - intProgressMinimum <> 0 Then
                 ' The bar width is the panel width times Value over the range, e.g. 384 * 25 / 100
-                ' = 96 pixels. Minimum is not subtracted from Value.
-                pic_Bar.Width = CInt((pnl_Progress.Width * intProgressValue) / (intProgressMaximum - intProgressMinimum))
+                ' = 96 pixels. Minimum is subtracted from Value first.
+                pic_Bar.Width = CInt((pnl_Progress.Width * (intProgressValue - intProgressMinimum)) / (intProgressMaximum - intProgressMinimum))
             End If
         End Set
     End Property
