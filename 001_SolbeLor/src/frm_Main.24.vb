@@ -197,6 +197,10 @@ Partial Public Class frm_Main
 
                 lngReflib = sdrDB1(0)
                 intKullanicilarSirasi = intKullanicilarSirasi + 1
+                If intKullanicilarSirasi > UBound(intKullanicilar) Then
+                    ReDim Preserve intKullanicilar(intKullanicilarSirasi * 2)
+                    ReDim Preserve intKullanicilarKayitSayisi(intKullanicilarSirasi * 2)
+                End If
                 intKullanicilar(intKullanicilarSirasi) = lngReflib
                 intKullanicilarKayitSayisi(intKullanicilarSirasi) = 1
 

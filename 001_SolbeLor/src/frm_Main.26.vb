@@ -33,8 +33,8 @@ Partial Public Class frm_Main
 
         Dim intCurrentDay, intCurrentMonth, intCurrentYear As Integer
         Dim intCurrentDayFinal, intCurrentMonthFinal, intCurrentYearFinal As Integer
-        ' Indexes 0 to 1000, so at most 1001 distinct lines can be counted. Index i in both arrays
-        ' refers to the same line.
+        ' Indexes 0 to 1000 at first; the read loop below grows both arrays when more lines have
+        ' calls. Index i in both arrays refers to the same line.
         ReDim intTankID(1000)
         ReDim intTankIDDayCount(1000)
         ' -1 makes the first row read always start a new line entry. intCurrentDailyRecord stays
@@ -147,6 +147,10 @@ Partial Public Class frm_Main
             If MyOdbcDataReader(0) <> intCurrentTankID Then
                 intCurrentTankID = MyOdbcDataReader(0)
                 intCurrentDailyRecord += 1
+                If intCurrentDailyRecord > UBound(intTankID) Then
+                    ReDim Preserve intTankID(intCurrentDailyRecord * 2)
+                    ReDim Preserve intTankIDDayCount(intCurrentDailyRecord * 2)
+                End If
                 intTankID(intCurrentDailyRecord) = intCurrentTankID
                 intTankIDDayCount(intCurrentDailyRecord) = 1
             Else
