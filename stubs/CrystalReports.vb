@@ -174,18 +174,18 @@ Namespace CrystalDecisions.Windows.Forms
 
         ''' <summary>
         ''' A formula made only of string literals and Chr(n) joined by &amp; is shown as the text
-        ''' it gives; any other formula as it is written.
+        ''' it gives, a doubled quote in a literal as one; any other formula as it is written.
         ''' </summary>
         Public Shared Function FormulaText(ByVal strFormula As String) As String
             Dim sbText As New System.Text.StringBuilder
             Dim intAt As Integer = 0
-            For Each m As System.Text.RegularExpressions.Match In System.Text.RegularExpressions.Regex.Matches(strFormula, "'([^']*)'|""([^""]*)""|Chr\((\d+)\)|&|\s+")
+            For Each m As System.Text.RegularExpressions.Match In System.Text.RegularExpressions.Regex.Matches(strFormula, "'((?:[^']|'')*)'|""((?:[^""]|"""")*)""|Chr\((\d+)\)|&|\s+")
                 If m.Index <> intAt Then Return strFormula
                 intAt = m.Index + m.Length
                 If m.Groups(3).Success Then
                     sbText.Append(ChrW(CInt(m.Groups(3).Value)))
                 Else
-                    sbText.Append(m.Groups(1).Value).Append(m.Groups(2).Value)
+                    sbText.Append(m.Groups(1).Value.Replace("''", "'")).Append(m.Groups(2).Value.Replace("""""", """"))
                 End If
             Next
             If intAt <> strFormula.Length Then Return strFormula

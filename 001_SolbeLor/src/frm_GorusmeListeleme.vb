@@ -667,7 +667,7 @@ Public Class frm_GorusmeListeleme
         strRaporKriterleri = strRaporKriterleri & "'" & myDictionary("Cost Interval") & ": " & strMinCost & " - " & strMaxCost & "' & Chr(13) & "
         strRaporKriterleri = strRaporKriterleri & "'" & myDictionary("Departments") & ": " & strDisplayDepartmentsList.Replace("'", "''") & "' & Chr(13) & "
         strRaporKriterleri = strRaporKriterleri & "'" & myDictionary("Users") & ": " & strDisplayUsersList.Replace("'", "''") & "' & Chr(13) & "
-        strRaporKriterleri = strRaporKriterleri & "'" & myDictionary("Extensions") & ": " & strExtentionsList & "' & Chr(13) & "
+        strRaporKriterleri = strRaporKriterleri & "'" & myDictionary("Extensions") & ": " & strExtentionsList.Replace("'", "''") & "' & Chr(13) & "
 
         strRaporKriterleri = strRaporKriterleri & "'" & myDictionary("Accountcodes") & ": " & strDisplayAccountList & "' & Chr(13) & "
 

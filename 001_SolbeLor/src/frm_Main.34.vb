@@ -195,7 +195,7 @@ Partial Public Class frm_Main
             strFilter &= " AND " & strIDColumn & " IN (" & strIDler.Substring(2) & ")"
             strIsimler = strIsimler.Substring(2)
         End If
-        strRaporKriterleri &= " & Chr(13) & '" & myDictionary(strListeKey) & ": " & strIsimler & "'"
+        strRaporKriterleri &= " & Chr(13) & '" & myDictionary(strListeKey) & ": " & strIsimler.Replace("'", "''") & "'"
 
         Return strFilter
     End Function
