@@ -106,7 +106,7 @@ Partial Public Class InternalCont
         Me.lbl_YuzdeSembolu.Name = "lbl_YuzdeSembolu"
         Me.lbl_YuzdeSembolu.Size = New System.Drawing.Size(16, 16)
         Me.lbl_YuzdeSembolu.TabIndex = 12
-        Me.lbl_YuzdeSembolu.Text = "%sdfgg"
+        Me.lbl_YuzdeSembolu.Text = "%"
         Me.lbl_YuzdeSembolu.TextAlign = System.Drawing.ContentAlignment.TopRight
         '
         'lbl_YuzdeOran
