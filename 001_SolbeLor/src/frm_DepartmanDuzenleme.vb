@@ -136,7 +136,7 @@ Public Class frm_DepartmanDuzenleme
         If objOdbcCommand.ExecuteScalar = 1 Then strMsgDeptFull = strMsgDeptFull & myDictionary("Department name has been defined before") & vbCrLf
 
         ' Rejected when empty or when AlphanumericCheck fails; the message names the field.
-        If Not (mdl_Globals.AlphanumericCheck(txt_Departman.Text) And Not txt_Departman.Text = "") Then strMsgDeptFull = strMsgDeptFull & myDictionary("Department") & vbCrLf
+        If Not (mdl_Globals.AlphanumericCheck(txt_Departman.Text) And Not Trim(txt_Departman.Text) = "") Then strMsgDeptFull = strMsgDeptFull & myDictionary("Department") & vbCrLf
 
         ' All problems are collected first and shown once; nothing has been written yet.
         If Not strMsgDeptFull = "" Then
@@ -230,6 +230,7 @@ Public Class frm_DepartmanDuzenleme
         InitDataSet_KullaniciDepartman()
 
         MessageBox.Show(myDictionary("Changes are successfully saved"), myDictionary("Information"), MessageBoxButtons.OK, MessageBoxIcon.Information)
+        ofd_Resim.FileName = ""
 
         InitForm()
 
