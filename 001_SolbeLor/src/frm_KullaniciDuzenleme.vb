@@ -415,7 +415,12 @@ Public Class frm_KullaniciDuzenleme
 
 		If ofd_Resim.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
 			Try
-				objImage = System.Drawing.Image.FromStream(ofd_Resim.OpenFile)
+				Dim stmResim As System.IO.Stream = ofd_Resim.OpenFile()
+				Try
+					objImage = System.Drawing.Image.FromStream(New System.IO.MemoryStream(New System.IO.BinaryReader(stmResim).ReadBytes(CInt(stmResim.Length))))
+				Finally
+					stmResim.Close()
+				End Try
 			Catch ErrorException As System.Exception
 				ErrorHandler(ErrorException, "frm_KullaniciDuzenleme->pic_KullanıcıResmi_Click")
 				MessageBox.Show(CType(myDictionary("An Error Occured While Loading The Picture"), String) & ControlChars.NewLine & ControlChars.NewLine & CType(myDictionary("Error Message:"), String) & ControlChars.NewLine & ErrorException.Message, CType(myDictionary("Error!"), String), MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -590,10 +595,12 @@ Public Class frm_KullaniciDuzenleme
 			If dvKullanicilar(intKullanicilarIDX)("usr_picture") <> "" Then
 				strUserPictureFilename = strPictureFolder & dvKullanicilar(intKullanicilarIDX)("usr_picture")
 				If System.IO.File.Exists(strUserPictureFilename) Then
-					' Image.FromFile keeps the file open while the image lives. strUserPicture
-					' gets the full path. A missing file, an empty name or an unknown user all
-					' give "" and the placeholder image.
-					pic_KullaniciResmi.Image = System.Drawing.Image.FromFile(strUserPictureFilename)
+					' A copy is shown, so the file is not kept open. strUserPicture gets the full
+					' path. A missing file, an empty name or an unknown user all give "" and the
+					' placeholder image.
+					Using objFileImage As System.Drawing.Image = System.Drawing.Image.FromFile(strUserPictureFilename)
+						pic_KullaniciResmi.Image = New System.Drawing.Bitmap(objFileImage)
+					End Using
 					strUserPicture = strUserPictureFilename
 				Else
 					pic_KullaniciResmi.Image = imgKullaniciNopic
