@@ -213,14 +213,17 @@ Public Class DefinitionTests
         Dim frm As frm_Main = TestApp.StartMainForm()
         Dim strShown As String = ""
 
-        TestApp.WithDialogs(Sub() TestApp.CallMember(frm.pnl_Dahililer_Top.Controls(0), "EditInternal_ButtonClick", Nothing, EventArgs.Empty),
+        ' Saved twice, as after a second edit: the new number is the extension's own.
+        Dim lstSaved = TestApp.WithDialogs(Sub() TestApp.CallMember(frm.pnl_Dahililer_Top.Controls(0), "EditInternal_ButtonClick", Nothing, EventArgs.Empty),
             Fill(Of frm_DahiliDuzenleme)(Sub(dlg)
                                              strShown = dlg.txt_DahiliNo.Text
                                              dlg.txt_DahiliNo.Text = "202"
                                              dlg.cmb_TelefonTipi.SelectedIndex = 2
                                              dlg.btn_Kaydet.PerformClick()
+                                             dlg.btn_Kaydet.PerformClick()
                                          End Sub))
         Assert.Equal("201", strShown)
+        Assert.Equal(2, lstSaved.FindAll(Function(s) s = "Information: Changes are successfully saved").Count)
         Assert.Equal("202", TestDb.Scalar("SELECT internal FROM int_main WHERE int_typeid = 2"))
         Assert.Equal("202", CType(frm.pnl_Dahililer_Top.Controls(0), RensaNix.InternalCont).Internal)
 
@@ -238,12 +241,14 @@ Public Class DefinitionTests
         TestDb.Execute("INSERT INTO acc_main (accountcode) VALUES ('7001')")
         Dim frm As frm_Main = TestApp.StartMainForm()
 
-        TestApp.WithDialogs(Sub() TestApp.CallMember(frm.pnl_KullaniciKodlari_Top.Controls(0), "EditAccountCode_ButtonClick", Nothing, EventArgs.Empty),
+        Dim lstSaved = TestApp.WithDialogs(Sub() TestApp.CallMember(frm.pnl_KullaniciKodlari_Top.Controls(0), "EditAccountCode_ButtonClick", Nothing, EventArgs.Empty),
             Fill(Of frm_AccountCodeDuzenleme)(Sub(dlg)
                                                   dlg.txt_AccountCode.Text = "7002"
                                                   dlg.cmb_Kullanici.SelectedIndex = 1
                                                   dlg.btn_Kaydet.PerformClick()
+                                                  dlg.btn_Kaydet.PerformClick()
                                               End Sub))
+        Assert.Equal(2, lstSaved.FindAll(Function(s) s = "Information: Changes are successfully saved").Count)
         Assert.Equal("7002", TestDb.Scalar("SELECT accountcode FROM acc_main JOIN usr_accountcode ON acc_id = acc_main.id"))
         Assert.Equal("Ada Lovelace", CType(frm.pnl_KullaniciKodlari_Top.Controls(0), RensaNix.AccountCodeCont).User)
 
@@ -275,10 +280,11 @@ Public Class DefinitionTests
                                                 dlg.cmb_Departman.SelectedIndex = 1
                                                 dlg.btn_Kaydet.PerformClick()
                                             End Sub))
-        TestApp.WithDialogs(Sub() ShowModal(New frm_DepartmanDuzenleme With {.Tag = 1}),
+        Dim lstSaved = TestApp.WithDialogs(Sub() ShowModal(New frm_DepartmanDuzenleme With {.Tag = 1}),
             Fill(Of frm_DepartmanDuzenleme)(Sub(dlg)
                                                 szDepartment = dlg.pic_DepartmanResmi.Image.Size
                                                 dlg.txt_Departman.Text = "Marketing"
+                                                dlg.btn_Kaydet.PerformClick()
                                                 dlg.btn_Kaydet.PerformClick()
                                             End Sub))
         TestApp.WithDialogs(Sub() ShowModal(New frm_HatDuzenleme With {.Tag = 1}),
@@ -290,6 +296,7 @@ Public Class DefinitionTests
 
         Assert.Equal(New Size(4, 4), szUser)
         Assert.Equal(New Size(4, 4), szDepartment)
+        Assert.Equal(2, lstSaved.FindAll(Function(s) s = "Information: Changes are successfully saved").Count)
         Assert.Equal("ada@engine.org|ada.png|1", TestDb.Scalar("SELECT usr_email || '|' || usr_picture || '|' || dep_id FROM usr_main JOIN usr_department ON usr_id = usr_main.id"))
         Assert.Equal("Marketing|sales2.png", TestDb.Scalar("SELECT department || '|' || dep_picture FROM dep_main"))
         Assert.Equal("New|1", TestDb.Scalar("SELECT tnk_name || '|' || billing_type FROM tnk_main"))

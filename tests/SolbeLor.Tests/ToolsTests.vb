@@ -208,6 +208,9 @@ Public Class ToolsTests
         Assert.Equal(New Object() {3, "05##*", 1}, dt.Rows(0).ItemArray)
         Assert.Equal(New Object() {3, "0500*", 0}, dt.Rows(1).ItemArray)
         Assert.Equal("05321234567", TestDb.Scalar("SELECT phonenumber FROM sec_log1 WHERE " & GetDirectionSQLEx(3)))
+        ' A type with refused patterns only takes every call that they do not refuse.
+        TestDb.Execute("INSERT INTO dir_pattern (direction, pattern, accepted) VALUES (4, '0500*', 0)")
+        Assert.Equal(2L, CLng(TestDb.Scalar("SELECT COUNT(*) FROM sec_log1 WHERE " & GetDirectionSQLEx(4))))
         Assert.Equal(1, dtsAccepted.Tables(0).Rows.Count)
         dlg.Close()
         frm.Dispose()
