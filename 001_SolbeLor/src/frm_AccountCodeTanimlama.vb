@@ -22,7 +22,7 @@ Public Class frm_AccountCodeTanimlama
     ''' <summary>
     ''' Texts are set first, then the user list and fields are filled.
     ''' </summary>
-    Private Sub frm_KullaniciTanimla_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frm_AccountCodeTanimlama_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         SetLanguage()
         InitForm()
     End Sub

@@ -15,7 +15,7 @@ Public Class frm_DepartmanTanimlama
 
 #Region " Event Procedures "
 
-    Private Sub frm_KullaniciTanimla_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frm_DepartmanTanimlama_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Labels are translated before InitForm fills the list and sets focus.
         Call SetLanguage()
         'Forma başlangıç değerlerini ver
@@ -161,7 +161,7 @@ CleanUp:
         InitForm()
     End Sub
 
-    Private Sub pic_KullanıcıResmi_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pic_DepartmanResmi.Click
+    Private Sub pic_DepartmanResmi_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pic_DepartmanResmi.Click
         Dim fromImage As Image
         Dim ioEx As System.Exception
         Dim stmResim As Stream
@@ -184,7 +184,7 @@ CleanUp:
                 End Try
                 fromImage = Image.FromStream(New MemoryStream(bytResim))
             Catch ioEx
-                Call ErrorHandler(ioEx, "frm_DepartmanTanimlama->pic_KullanıcıResmi_Click")
+                Call ErrorHandler(ioEx, "frm_DepartmanTanimlama->pic_DepartmanResmi_Click")
                 MessageBox.Show(myDictionary("An Error Occured While Loading The Picture") & vbNewLine & vbNewLine & myDictionary("Error Message:") & vbNewLine & ioEx.Message, myDictionary("Error!"), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Exit Sub
             End Try

@@ -19,7 +19,7 @@ Public Class frm_Edit
     ''' Properties are copied into the boxes at load, so ItemName and Description must be set before
     ''' the form is shown.
     ''' </summary>
-    Private Sub frm_SirketAyarlari_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frm_Edit_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         SetLanguage()
         InitForm()
     End Sub

@@ -28,7 +28,7 @@ Public Class frm_HatDuzenleme
     Private intFirstMinimumDuration As Integer = 0
     Private strPreviousTrunk As String = ""
 
-    Private Sub frm_DahiliTanimla_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frm_HatDuzenleme_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         ' Labels are set first. The snapshot below must follow InitForm, which fills the values it
         ' copies.

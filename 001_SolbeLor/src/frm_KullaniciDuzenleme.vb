@@ -43,9 +43,9 @@ Public Class frm_KullaniciDuzenleme
 
 #End Region
 
-#Region " Private Sub frm_KullaniciTanimla_Load "
+#Region " Private Sub frm_KullaniciDuzenleme_Load "
 
-	Private Sub frm_KullaniciTanimla_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+	Private Sub frm_KullaniciDuzenleme_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
 		' Labels are set first. InitForm then fills the controls and the fields that the snapshot
 		' below copies.
 		SetLanguage()
@@ -408,9 +408,9 @@ Public Class frm_KullaniciDuzenleme
 
 #End Region
 
-#Region " Private Sub pic_KullanıcıResmi_Click "
+#Region " Private Sub pic_KullaniciResmi_Click "
 
-	Private Sub pic_KullanıcıResmi_Click(sender As System.Object, e As System.EventArgs) Handles pic_KullaniciResmi.Click
+	Private Sub pic_KullaniciResmi_Click(sender As System.Object, e As System.EventArgs) Handles pic_KullaniciResmi.Click
 		Dim objImage As System.Drawing.Image
 
 		If ofd_Resim.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
@@ -422,7 +422,7 @@ Public Class frm_KullaniciDuzenleme
 					stmResim.Close()
 				End Try
 			Catch ErrorException As System.Exception
-				ErrorHandler(ErrorException, "frm_KullaniciDuzenleme->pic_KullanıcıResmi_Click")
+				ErrorHandler(ErrorException, "frm_KullaniciDuzenleme->pic_KullaniciResmi_Click")
 				MessageBox.Show(CType(myDictionary("An Error Occured While Loading The Picture"), String) & ControlChars.NewLine & ControlChars.NewLine & CType(myDictionary("Error Message:"), String) & ControlChars.NewLine & ErrorException.Message, CType(myDictionary("Error!"), String), MessageBoxButtons.OK, MessageBoxIcon.Error)
 				Exit Sub
 			End Try

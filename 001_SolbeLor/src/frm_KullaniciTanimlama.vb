@@ -306,7 +306,7 @@ Public Class frm_KullaniciTanimlama
     ''' This only loads the image into the picture box. The file is copied into the picture folder
     ''' when the user is saved.
     ''' </summary>
-    Private Sub pic_KullanıcıResmi_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pic_KullaniciResmi.Click
+    Private Sub pic_KullaniciResmi_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pic_KullaniciResmi.Click
 
         Dim imgSelected As Image
 
@@ -320,7 +320,7 @@ Public Class frm_KullaniciTanimlama
                     stmResim.Close()
                 End Try
             Catch ex As Exception
-                ErrorHandler(ex, "frm_KullaniciTanimlama->pic_KullanıcıResmi_Click")
+                ErrorHandler(ex, "frm_KullaniciTanimlama->pic_KullaniciResmi_Click")
                 MessageBox.Show(myDictionary("An Error Occured While Loading The Picture") & ControlChars.NewLine & ControlChars.NewLine & _
                     myDictionary("Error Message:") & ControlChars.NewLine & ex.Message, _
                     myDictionary("Error!"), MessageBoxButtons.OK, MessageBoxIcon.Error)

@@ -362,7 +362,7 @@ Partial Public Class frm_Main
     ''' clrTabHoverColor. A new tab must be added to all three handlers. The binding comes from
     ''' Handles, so the method name need not match the control.
     ''' </summary>
-    Private Sub lbl_Rebher_Tab_Listele_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lbl_Rehber_Tab_Listele.Click
+    Private Sub lbl_Rehber_Tab_Listele_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lbl_Rehber_Tab_Listele.Click
         pnl_Rehber_Listele.Show()
         pnl_Rehber_YeniKayit.Hide()
         pnl_Rehber_Arama.Hide()
@@ -373,7 +373,7 @@ Partial Public Class frm_Main
     ''' <summary>
     ''' This handler is the same as the list tab's, with the new record panel shown.
     ''' </summary>
-    Private Sub lbl_Rebher_Tab_YeniKayit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lbl_Rehber_Tab_YeniKayit.Click
+    Private Sub lbl_Rehber_Tab_YeniKayit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lbl_Rehber_Tab_YeniKayit.Click
         pnl_Rehber_Listele.Hide()
         pnl_Rehber_YeniKayit.Show()
         pnl_Rehber_Arama.Hide()
@@ -384,7 +384,7 @@ Partial Public Class frm_Main
     ''' <summary>
     ''' This handler is the same as the list tab's, with the search panel shown.
     ''' </summary>
-    Private Sub lbl_Rebher_Tab_Arama_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lbl_Rehber_Tab_Arama.Click
+    Private Sub lbl_Rehber_Tab_Arama_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lbl_Rehber_Tab_Arama.Click
         pnl_Rehber_Listele.Hide()
         pnl_Rehber_YeniKayit.Hide()
         pnl_Rehber_Arama.Show()

@@ -236,7 +236,7 @@ Partial Public Class frm_Main
         CType(pnl_Rehber_LetterIndex.Controls(0), RadioButton).Checked = True
         pnl_Rehber_YeniKayit.Location = pnl_Rehber_Listele.Location
         pnl_Rehber_Arama.Location = pnl_Rehber_Listele.Location
-        lbl_Rebher_Tab_Listele_Click(lbl_Rehber_Tab_Listele, EventArgs.Empty)
+        lbl_Rehber_Tab_Listele_Click(lbl_Rehber_Tab_Listele, EventArgs.Empty)
         dtg_Rehber_YeniKayit.DataSource = dtsRehber.Tables(0)
         UpdateRehberList()
 

@@ -20,7 +20,7 @@ Public Class frm_YedeklemeAraci
 #Region "Event Procedures"
 
     ' ----------------------------------------------------------------------------------------------------------------------------
-    Private Sub frm_TedeklemeAraci_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frm_YedeklemeAraci_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         SetLanguage()
         Me.clb_DigerTablolar.Items.Clear()
         ' The ItemData values are matched by the Case labels in btn_DigerYedekle_Click, and every

@@ -61,7 +61,7 @@ Public Class PhonebookTests
         Dim frm As frm_Main = TestApp.StartMainForm()
         Dim lblTabs() As Label = {frm.lbl_Rehber_Tab_Listele, frm.lbl_Rehber_Tab_YeniKayit, frm.lbl_Rehber_Tab_Arama}
         Dim pnlPages() As Panel = {frm.pnl_Rehber_Listele, frm.pnl_Rehber_YeniKayit, frm.pnl_Rehber_Arama}
-        Dim strHandlers() As String = {"lbl_Rebher_Tab_Listele_Click", "lbl_Rebher_Tab_YeniKayit_Click", "lbl_Rebher_Tab_Arama_Click"}
+        Dim strHandlers() As String = {"lbl_Rehber_Tab_Listele_Click", "lbl_Rehber_Tab_YeniKayit_Click", "lbl_Rehber_Tab_Arama_Click"}
         ' The start-up shows the list (-1); each tab then shows its own page, in the same spot,
         ' and is the one tab highlighted.
         For Each i As Integer In New Integer() {-1, 2, 1, 0}
