@@ -11,15 +11,15 @@ Public Class frm_SifreDegistirme
 
     End Sub
 
-    Private Sub btn_Degistir_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_Onayla.Click
+    Private Sub btn_Onayla_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_Onayla.Click
         Dim regKey As RegistryKey
         regKey = Registry.LocalMachine
 
         ' Opened writable because the new hash is later written through this same key;
         ' CreateSubKey opens Prirara and ZalsalioEasy if present or creates them.
         Dim softwareKey As RegistryKey = regKey.OpenSubKey("SOFTWARE", True)
-        Dim prariraKey As RegistryKey = softwareKey.CreateSubKey("Prirara")
-        regKey = prariraKey.CreateSubKey("ZalsalioEasy")
+        Dim vendorKey As RegistryKey = softwareKey.CreateSubKey("Prirara")
+        regKey = vendorKey.CreateSubKey("ZalsalioEasy")
         ' When no Password value exists yet, the hash of the old password is compared with the
         ' default "x".
         Dim existingPassword As String = regKey.GetValue("Password", "x")
@@ -39,7 +39,7 @@ Public Class frm_SifreDegistirme
         End If
 
         regKey.Close()
-        prariraKey.Close()
+        vendorKey.Close()
         softwareKey.Close()
         regKey = Nothing
     End Sub

@@ -299,7 +299,7 @@ Public Class ToolsTests
         dlg.txt_EskiSifre.Text = strOld
         dlg.txt_YeniSifre.Text = strNew
         dlg.txt_YeniSifreTekrar.Text = strRepeat
-        Return String.Join(" / ", TestApp.WithDialogs(Sub() TestApp.CallMember(dlg, "btn_Degistir_Click", dlg.btn_Onayla, EventArgs.Empty), TestApp.Answer(DialogResult.OK)).ToArray())
+        Return String.Join(" / ", TestApp.WithDialogs(Sub() TestApp.CallMember(dlg, "btn_Onayla_Click", dlg.btn_Onayla, EventArgs.Empty), TestApp.Answer(DialogResult.OK)).ToArray())
     End Function
 
     ''' <summary>Restores strFile with the tool's button; its questions are answered drResult.</summary>
