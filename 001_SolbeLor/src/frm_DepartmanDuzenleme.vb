@@ -43,24 +43,24 @@ Public Class frm_DepartmanDuzenleme
     ''' </summary>
     Private Sub frm_DepartmanDuzenleme_Closed(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Closed
         Dim drsDepartmanUsers As Object
-        Dim dtsKullanicilar As DataView = New DataView(mdl_InitDataSets.dtsKullanicilar.Tables(0))
-        Dim dtsKullaniciDepartman As DataView = New DataView(mdl_InitDataSets.dtsKullaniciDepartman.Tables(0))
-        Dim dtsDepartmanlar As DataView = New DataView(mdl_InitDataSets.dtsDepartmanlar.Tables(0))
+        Dim dtvKullanicilar As DataView = New DataView(mdl_InitDataSets.dtsKullanicilar.Tables(0))
+        Dim dtvKullaniciDepartman As DataView = New DataView(mdl_InitDataSets.dtsKullaniciDepartman.Tables(0))
+        Dim dtvDepartmanlar As DataView = New DataView(mdl_InitDataSets.dtsDepartmanlar.Tables(0))
 
-        dtsDepartmanlar.Sort = "id"
-        Dim intDepartmentIndex As Integer = dtsDepartmanlar.Find(intDepartmentID)
+        dtvDepartmanlar.Sort = "id"
+        Dim intDepartmentIndex As Integer = dtvDepartmanlar.Find(intDepartmentID)
 
         If intDepartmentIndex = -1 Then
             blnUpdateDepartment = True
         Else
-            If strFirstDepartmentName <> dtsDepartmanlar(intDepartmentIndex).Item("department") Then
+            If strFirstDepartmentName <> dtvDepartmanlar(intDepartmentIndex).Item("department") Then
                 blnUpdateDepartment = True
             ElseIf strFirstDepartmentPicture <> strDepartmentPicture Then
                 blnUpdateDepartment = True
             Else
-                dtsKullaniciDepartman.Sort = "dep_id"
-                If dtsKullaniciDepartman.Find(intDepartmentID) <> -1 Then
-                    drsDepartmanUsers = dtsKullaniciDepartman.FindRows(intDepartmentID)
+                dtvKullaniciDepartman.Sort = "dep_id"
+                If dtvKullaniciDepartman.Find(intDepartmentID) <> -1 Then
+                    drsDepartmanUsers = dtvKullaniciDepartman.FindRows(intDepartmentID)
                 End If
                 ' And binds tighter than Or, so this reads (rows found And no snapshot) Or (no
                 ' rows And snapshot): one side empty, the other not.
@@ -95,9 +95,9 @@ Public Class frm_DepartmanDuzenleme
                         Next
                     End If
 
-                    dtsDepartmanlar = Nothing
-                    dtsKullaniciDepartman = Nothing
-                    dtsKullanicilar = Nothing
+                    dtvDepartmanlar = Nothing
+                    dtvKullaniciDepartman = Nothing
+                    dtvKullanicilar = Nothing
                 End If
 
             End If
@@ -123,7 +123,7 @@ Public Class frm_DepartmanDuzenleme
         Dim intUserCursor As Integer
         Dim intClbUserID As Integer
         Dim objOdbcCommand As Odbc.OdbcCommand
-        Dim dtsDepartmanlar As DataView
+        Dim dtvDepartmanlar As DataView
         Dim strDepartmentPictureName As String
         Dim strPictureFolder As String
         Dim strMsgDeptFull As String = ""
@@ -234,7 +234,7 @@ Public Class frm_DepartmanDuzenleme
 
         InitForm()
 
-        dtsDepartmanlar = Nothing
+        dtvDepartmanlar = Nothing
 
     End Sub
 
@@ -305,23 +305,23 @@ Public Class frm_DepartmanDuzenleme
         Dim intIndex As Integer
         Dim intDepartmentIndex As Integer
         Dim intUserIndex As Integer
-        Dim dtsKullanicilar As DataView = New DataView(mdl_InitDataSets.dtsKullanicilar.Tables(0))
-        Dim dtsKullaniciDepartman As DataView = New DataView(mdl_InitDataSets.dtsKullaniciDepartman.Tables(0))
-        Dim dtsDepartmanlar As DataView = New DataView(mdl_InitDataSets.dtsDepartmanlar.Tables(0))
+        Dim dtvKullanicilar As DataView = New DataView(mdl_InitDataSets.dtsKullanicilar.Tables(0))
+        Dim dtvKullaniciDepartman As DataView = New DataView(mdl_InitDataSets.dtsKullaniciDepartman.Tables(0))
+        Dim dtvDepartmanlar As DataView = New DataView(mdl_InitDataSets.dtsDepartmanlar.Tables(0))
 
         intDepartmentID = Me.Tag
 
         DepartmanResmiDegistir(intDepartmentID)
 
-        dtsDepartmanlar.Sort = "id"
-        intDepartmentIndex = dtsDepartmanlar.Find(intDepartmentID)
+        dtvDepartmanlar.Sort = "id"
+        intDepartmentIndex = dtvDepartmanlar.Find(intDepartmentID)
 
-        txt_Departman.Text = dtsDepartmanlar(intDepartmentIndex).Item("department")
+        txt_Departman.Text = dtvDepartmanlar(intDepartmentIndex).Item("department")
         strDepartmentName = txt_Departman.Text
 
         Dim drsDepartmanUsers As Object
         Dim clb_Sender As CheckedListBox = clb_Kullanicilar
-        Dim oc1 As Odbc.OdbcCommand
+        Dim ocmKullanicilar As Odbc.OdbcCommand
         Dim dr1 As Odbc.OdbcDataReader
         Dim strUserName As String
         Dim intCurrentUserIndex As Integer
@@ -329,17 +329,17 @@ Public Class frm_DepartmanDuzenleme
         ' The list holds current members, checked, followed by users in no department, unchecked.
         ' Users belonging to other departments are not shown.
         clb_Sender.Items.Clear()
-        dtsKullaniciDepartman.Sort = "dep_id"
-        intDepartmentIndex = dtsKullaniciDepartman.Find(intDepartmentID)
+        dtvKullaniciDepartman.Sort = "dep_id"
+        intDepartmentIndex = dtvKullaniciDepartman.Find(intDepartmentID)
         If intDepartmentIndex <> -1 Then
-            drsDepartmanUsers = dtsKullaniciDepartman.FindRows(intDepartmentID)
+            drsDepartmanUsers = dtvKullaniciDepartman.FindRows(intDepartmentID)
 
             ' One slot per member row; with no members the array is not resized.
             ReDim intDepartmentUserID(UBound(drsDepartmanUsers, 1))
-            dtsKullanicilar.Sort = "id"
+            dtvKullanicilar.Sort = "id"
             For intIndex = 0 To UBound(drsDepartmanUsers, 1)
-                intCurrentUserIndex = dtsKullanicilar.Find(drsDepartmanUsers(intIndex).Item("usr_id"))
-                strUserName = dtsKullanicilar(intCurrentUserIndex).Item("usr_name") & " " & dtsKullanicilar(intCurrentUserIndex).Item("usr_lastname")
+                intCurrentUserIndex = dtvKullanicilar.Find(drsDepartmanUsers(intIndex).Item("usr_id"))
+                strUserName = dtvKullanicilar(intCurrentUserIndex).Item("usr_name") & " " & dtvKullanicilar(intCurrentUserIndex).Item("usr_lastname")
                 clb_Sender.Items.Add(New clsItemData(strUserName, drsDepartmanUsers(intIndex).Item("usr_id")))
                 ' intIndex matches the item just added because the list was cleared and members
                 ' are added first.
@@ -350,8 +350,8 @@ Public Class frm_DepartmanDuzenleme
 
         ' LEFT JOIN with IS NULL keeps only users that have no usr_department row. This reads the
         ' database directly, not the cache.
-        oc1 = New Odbc.OdbcCommand("SELECT usr_main.id, usr_main.usr_name, usr_main.usr_lastname FROM usr_main LEFT JOIN usr_department ON usr_main.id = usr_department.usr_id WHERE usr_department.usr_id IS NULL ORDER BY usr_main.usr_name, usr_main.usr_lastname", mdl_Globals.oc1)
-        dr1 = oc1.ExecuteReader()
+        ocmKullanicilar = New Odbc.OdbcCommand("SELECT usr_main.id, usr_main.usr_name, usr_main.usr_lastname FROM usr_main LEFT JOIN usr_department ON usr_main.id = usr_department.usr_id WHERE usr_department.usr_id IS NULL ORDER BY usr_main.usr_name, usr_main.usr_lastname", mdl_Globals.oc1)
+        dr1 = ocmKullanicilar.ExecuteReader()
         While dr1.Read()
             clb_Sender.Items.Add(New clsItemData(dr1.Item("usr_name") & " " & dr1.Item("usr_lastname"), dr1.Item("id")))
         End While
@@ -360,9 +360,9 @@ Public Class frm_DepartmanDuzenleme
 
         txt_Departman.Focus()
 
-        dtsDepartmanlar = Nothing
-        dtsKullaniciDepartman = Nothing
-        dtsKullanicilar = Nothing
+        dtvDepartmanlar = Nothing
+        dtvKullaniciDepartman = Nothing
+        dtvKullanicilar = Nothing
 
     End Sub
 
@@ -371,14 +371,14 @@ Public Class frm_DepartmanDuzenleme
     ''' an empty name or a missing file all give the default image and "".
     ''' </summary>
     Private Sub DepartmanResmiDegistir(ByVal intDepartmanID As Integer)
-        Dim dtsDepartmanlar As DataView = New DataView(mdl_InitDataSets.dtsDepartmanlar.Tables(0))
+        Dim dtvDepartmanlar As DataView = New DataView(mdl_InitDataSets.dtsDepartmanlar.Tables(0))
         Dim intDepartmanIndex As Integer
 
-        dtsDepartmanlar.Sort = "id"
-        intDepartmanIndex = dtsDepartmanlar.Find(intDepartmanID)
+        dtvDepartmanlar.Sort = "id"
+        intDepartmanIndex = dtvDepartmanlar.Find(intDepartmanID)
         If Not intDepartmanIndex = -1 Then
-            If Not dtsDepartmanlar(intDepartmanIndex).Item("dep_picture") = "" Then
-                Dim strPicture As String = mdl_Globals.strPictureFolder & dtsDepartmanlar(intDepartmanIndex).Item("dep_picture")
+            If Not dtvDepartmanlar(intDepartmanIndex).Item("dep_picture") = "" Then
+                Dim strPicture As String = mdl_Globals.strPictureFolder & dtvDepartmanlar(intDepartmanIndex).Item("dep_picture")
                 If System.IO.File.Exists(strPicture) Then
                     Dim objPictureStream As System.IO.FileStream = New System.IO.FileStream(strPicture, System.IO.FileMode.Open, System.IO.FileAccess.Read)
                     Try
@@ -402,7 +402,7 @@ Public Class frm_DepartmanDuzenleme
             strDepartmentPicture = ""
         End If
 
-        dtsDepartmanlar = Nothing
+        dtvDepartmanlar = Nothing
 
     End Sub
 
