@@ -3,7 +3,7 @@
 # from config/schema.sql when there is none. The three DSNs of config/odbc.ini name that file.
 set -e
 cd "$(dirname "$0")"
-[ -f 001_SolbeLor/src/bin/Debug/net48/SolbeLor.exe ] || dotnet build SolbeLor.sln
-cd 001_SolbeLor/src/bin/Debug/net48
+[ -f SolbeLor/src/bin/Debug/net48/SolbeLor.exe ] || dotnet build SolbeLor.sln
+cd SolbeLor/src/bin/Debug/net48
 [ -f zalsalio.db ] || sqlite3 zalsalio.db < config/schema.sql
 ODBCINI="$PWD/config/odbc.ini" MONO_IOMAP=all exec mono SolbeLor.exe "$@"
