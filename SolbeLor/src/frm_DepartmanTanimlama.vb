@@ -28,7 +28,6 @@ Public Class frm_DepartmanTanimlama
 
     Private Sub btn_Kaydet_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_Kaydet.Click
 
-        Dim dtvDepartmentMain As DataView
         Dim ocmOdbcCommand As OdbcCommand
         Dim strSql As String
         Dim strSelectedFolder As String
@@ -153,7 +152,6 @@ Public Class frm_DepartmanTanimlama
         blnInsertUser = True
 
 CleanUp:
-        dtvDepartmentMain = Nothing
     End Sub
 
     Private Sub btn_Temizle_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_Temizle.Click
