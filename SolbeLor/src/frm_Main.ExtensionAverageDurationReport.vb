@@ -8,11 +8,11 @@ Partial Public Class frm_Main
     Private Sub btn_Dahililer_Rapor3_RaporAl_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_Dahililer_Rapor3_RaporAl.Click
         Dim fRaporGoster As New frm_Rapor
 
-        Dim i, j, liste_count_ekstra, y1, y2, m1, m2, d1, d2 As Integer
+        Dim i, j, intInternalIndex, y1, y2, m1, m2, d1, d2 As Integer
         Dim cmd1 As OdbcCommand
         Dim rdrSecLog As OdbcDataReader
         Dim extSelection, strAraOzeti, strCagriYonu, strCSDahili As String
-        Dim listem(), listee() As Integer
+        Dim intInternalID(), intInternalDayCount() As Integer
 
         Dim sqlIArama1, sqlIArama2 As String
         sqlIArama1 = ""
@@ -25,12 +25,12 @@ Partial Public Class frm_Main
 
         ' Starts with room for 1001 extensions, indices 0 to 1000. The read loop below grows
         ' these arrays when more extensions have calls in the range.
-        ReDim listem(1000)
-        ReDim listee(1000)
+        ReDim intInternalID(1000)
+        ReDim intInternalDayCount(1000)
         ' -1 marks that no id has been read yet, so the first row always opens slot 0.
-        ' liste_count_ekstra stays -1 when no rows match, and the UPDATE loop then does nothing.
+        ' intInternalIndex stays -1 when no rows match, and the UPDATE loop then does nothing.
         j = -1
-        liste_count_ekstra = -1
+        intInternalIndex = -1
         'Dizgi tarih secimleri sorgu icin
         d1 = dtp_Dahililer_Rapor3_Tarih1.Value.Day
         m1 = dtp_Dahililer_Rapor3_Tarih1.Value.Month
@@ -154,20 +154,20 @@ Partial Public Class frm_Main
 
         Do While rdrSecLog.Read()
             ' Rows arrive sorted by int_main.id, so each extension's rows are contiguous and a
-            ' change of id starts a new slot. Each row is one distinct day, so listee ends up as
-            ' the count of active days. Example: id 7 with calls on 3 different days gives
-            ' listem(k) = 7 and listee(k) = 3.
+            ' change of id starts a new slot. Each row is one distinct day, so intInternalDayCount
+            ' ends up as the count of active days. Example: id 7 with calls on 3 different days
+            ' gives intInternalID(k) = 7 and intInternalDayCount(k) = 3.
             If rdrSecLog(0) <> j Then
                 j = rdrSecLog(0)
-                liste_count_ekstra = liste_count_ekstra + 1
-                If liste_count_ekstra > UBound(listem) Then
-                    ReDim Preserve listem(liste_count_ekstra * 2)
-                    ReDim Preserve listee(liste_count_ekstra * 2)
+                intInternalIndex = intInternalIndex + 1
+                If intInternalIndex > UBound(intInternalID) Then
+                    ReDim Preserve intInternalID(intInternalIndex * 2)
+                    ReDim Preserve intInternalDayCount(intInternalIndex * 2)
                 End If
-                listem(liste_count_ekstra) = j
-                listee(liste_count_ekstra) = 1
+                intInternalID(intInternalIndex) = j
+                intInternalDayCount(intInternalIndex) = 1
             Else
-                listee(liste_count_ekstra) += 1
+                intInternalDayCount(intInternalIndex) += 1
             End If
         Loop
         rdrSecLog.Close()
@@ -202,12 +202,12 @@ Partial Public Class frm_Main
         rdrSecLog.Close()
 
         'fld3 bolumu
-        For i = 0 To liste_count_ekstra
+        For i = 0 To intInternalIndex
             ' Turns the total seconds in fld3 into an average per active day, matching rows by
-            ' fld4 (the extension id). Example: 900 seconds over 3 days gives 300. listee is at
-            ' least 1 for every filled slot, so the divisor is never zero.
+            ' fld4 (the extension id). Example: 900 seconds over 3 days gives 300.
+            ' intInternalDayCount is at least 1 for every filled slot, so the divisor is never zero.
             cmd1 = New OdbcCommand("UPDATE report_table1 SET fld3 = fld3 / " & _
-                listee(i) & " WHERE fld4 = " & listem(i), oc3)
+                intInternalDayCount(i) & " WHERE fld4 = " & intInternalID(i), oc3)
             Try
                 cmd1.ExecuteNonQuery()
             Catch ex As System.Exception
