@@ -286,9 +286,7 @@ Public Class frm_AccountCodeDuzenleme
             End If
         End If
 
-        If Not imgOld Is Nothing AndAlso Not imgOld Is imgKullaniciNopic AndAlso Not imgOld Is pic_KullaniciResmi.Image Then
-            imgOld.Dispose()
-        End If
+        DisposeReplacedPicture(imgOld, pic_KullaniciResmi)
 
         dtvKullanicilar = Nothing
     End Sub

@@ -130,9 +130,7 @@ Public Class frm_AccountCodeTanimlama
         Else
             pic_KullaniciResmi.Image = imgKullaniciNopic
         End If
-        If Not imgOnceki Is Nothing AndAlso Not imgOnceki Is imgKullaniciNopic AndAlso Not imgOnceki Is pic_KullaniciResmi.Image Then
-            imgOnceki.Dispose()
-        End If
+        DisposeReplacedPicture(imgOnceki, pic_KullaniciResmi)
         dvwKullanicilar = Nothing
     End Sub
 

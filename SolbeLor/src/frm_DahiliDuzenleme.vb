@@ -6,7 +6,6 @@ Public Class frm_DahiliDuzenleme
     Dim intInternalID As Int32 = 0
     Dim intInternalTypeID As Int32 = 0
     Dim intUserID As Int32 = 0
-    Dim imgLoaded As Image = Nothing
 
     Dim strFirstInternal As String = ""
     Dim intFirstInternalTypeID As Int32 = 0
@@ -271,8 +270,7 @@ EXITSUB:    'yukardaki if thenlerden geleir
         Dim dvKullanicilar As New DataView(dtsKullanicilar.Tables(0))
         Dim strImagePath As String
         Dim row As Integer
-        Dim imgOld As Image = imgLoaded
-        imgLoaded = Nothing
+        Dim imgOld As Image = pic_KullaniciResmi.Image
         dvKullanicilar.Sort = "id"
         row = dvKullanicilar.Find(intKullaniciID)
         If row <> -1 Then
@@ -281,8 +279,7 @@ EXITSUB:    'yukardaki if thenlerden geleir
                 strImagePath = strPictureFolder & dvKullanicilar(row).Item("usr_picture")
                 If System.IO.File.Exists(strImagePath) = True Then
                     ' Image.FromFile keeps the file open until the image is disposed.
-                    imgLoaded = Image.FromFile(strImagePath)
-                    pic_KullaniciResmi.Image = imgLoaded
+                    pic_KullaniciResmi.Image = Image.FromFile(strImagePath)
                 Else
                     pic_KullaniciResmi.Image = imgKullaniciNopic
                 End If
@@ -292,7 +289,7 @@ EXITSUB:    'yukardaki if thenlerden geleir
         Else
             pic_KullaniciResmi.Image = imgKullaniciNopic
         End If
-        If Not imgOld Is Nothing Then imgOld.Dispose()
+        DisposeReplacedPicture(imgOld, pic_KullaniciResmi)
         dvKullanicilar = Nothing
     End Sub
 

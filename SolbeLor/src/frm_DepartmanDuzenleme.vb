@@ -269,12 +269,7 @@ Public Class frm_DepartmanDuzenleme
         If ofd_Resim.ShowDialog(Me) = DialogResult.OK Then
             Dim imgPicture As Image
             Try
-                Dim objStream As System.IO.Stream = ofd_Resim.OpenFile()
-                Try
-                    imgPicture = Image.FromStream(New System.IO.MemoryStream(New System.IO.BinaryReader(objStream).ReadBytes(CInt(objStream.Length))))
-                Finally
-                    objStream.Close()
-                End Try
+                imgPicture = LoadPictureFile(ofd_Resim.FileName)
             Catch ex As Exception
                 mdl_Globals.ErrorHandler(ex, "frm_DepartmanDuzenleme->pic_DepartmanResmi_Click")
                 MessageBox.Show(myDictionary("An Error Occured While Loading The Picture") & vbCrLf & vbCrLf & myDictionary("Error Message:") & vbCrLf & ex.Message, myDictionary("Error!"), MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -380,14 +375,7 @@ Public Class frm_DepartmanDuzenleme
             If Not dtvDepartmanlar(intDepartmanIndex).Item("dep_picture") = "" Then
                 Dim strPicture As String = mdl_Globals.strPictureFolder & dtvDepartmanlar(intDepartmanIndex).Item("dep_picture")
                 If System.IO.File.Exists(strPicture) Then
-                    Dim objPictureStream As System.IO.FileStream = New System.IO.FileStream(strPicture, System.IO.FileMode.Open, System.IO.FileAccess.Read)
-                    Try
-                        Dim imgLoaded As Image = Image.FromStream(objPictureStream)
-                        pic_DepartmanResmi.Image = New Bitmap(imgLoaded)
-                        imgLoaded.Dispose()
-                    Finally
-                        objPictureStream.Close()
-                    End Try
+                    pic_DepartmanResmi.Image = LoadPictureFile(strPicture)
                     strDepartmentPicture = strPicture
                 Else
                     pic_DepartmanResmi.Image = mdl_Globals.imgDepartmanNopic

@@ -162,25 +162,10 @@ CleanUp:
     Private Sub pic_DepartmanResmi_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pic_DepartmanResmi.Click
         Dim fromImage As Image
         Dim ioEx As System.Exception
-        Dim stmResim As Stream
-        Dim bytResim() As Byte
-        Dim intOkunan As Integer
-        Dim intToplam As Integer
 
         If ofd_Resim.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
             Try
-                stmResim = ofd_Resim.OpenFile()
-                Try
-                    ReDim bytResim(CInt(stmResim.Length) - 1)
-                    intToplam = 0
-                    Do
-                        intOkunan = stmResim.Read(bytResim, intToplam, bytResim.Length - intToplam)
-                        intToplam += intOkunan
-                    Loop While intOkunan > 0 AndAlso intToplam < bytResim.Length
-                Finally
-                    stmResim.Close()
-                End Try
-                fromImage = Image.FromStream(New MemoryStream(bytResim))
+                fromImage = LoadPictureFile(ofd_Resim.FileName)
             Catch ioEx
                 Call ErrorHandler(ioEx, "frm_DepartmanTanimlama->pic_DepartmanResmi_Click")
                 MessageBox.Show(myDictionary("An Error Occured While Loading The Picture") & vbNewLine & vbNewLine & myDictionary("Error Message:") & vbNewLine & ioEx.Message, myDictionary("Error!"), MessageBoxButtons.OK, MessageBoxIcon.Error)

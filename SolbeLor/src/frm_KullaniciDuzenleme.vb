@@ -415,12 +415,7 @@ Public Class frm_KullaniciDuzenleme
 
 		If ofd_Resim.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
 			Try
-				Dim stmResim As System.IO.Stream = ofd_Resim.OpenFile()
-				Try
-					objImage = System.Drawing.Image.FromStream(New System.IO.MemoryStream(New System.IO.BinaryReader(stmResim).ReadBytes(CInt(stmResim.Length))))
-				Finally
-					stmResim.Close()
-				End Try
+				objImage = LoadPictureFile(ofd_Resim.FileName)
 			Catch ErrorException As System.Exception
 				ErrorHandler(ErrorException, "frm_KullaniciDuzenleme->pic_KullaniciResmi_Click")
 				MessageBox.Show(CType(myDictionary("An Error Occured While Loading The Picture"), String) & ControlChars.NewLine & ControlChars.NewLine & CType(myDictionary("Error Message:"), String) & ControlChars.NewLine & ErrorException.Message, CType(myDictionary("Error!"), String), MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -595,12 +590,9 @@ Public Class frm_KullaniciDuzenleme
 			If dvKullanicilar(intKullanicilarIDX)("usr_picture") <> "" Then
 				strUserPictureFilename = strPictureFolder & dvKullanicilar(intKullanicilarIDX)("usr_picture")
 				If System.IO.File.Exists(strUserPictureFilename) Then
-					' A copy is shown, so the file is not kept open. strUserPicture gets the full
-					' path. A missing file, an empty name or an unknown user all give "" and the
-					' placeholder image.
-					Using objFileImage As System.Drawing.Image = System.Drawing.Image.FromFile(strUserPictureFilename)
-						pic_KullaniciResmi.Image = New System.Drawing.Bitmap(objFileImage)
-					End Using
+					' The file is not kept open. strUserPicture gets the full path. A missing
+					' file, an empty name or an unknown user all give "" and the placeholder image.
+					pic_KullaniciResmi.Image = LoadPictureFile(strUserPictureFilename)
 					strUserPicture = strUserPictureFilename
 				Else
 					pic_KullaniciResmi.Image = imgKullaniciNopic
@@ -615,9 +607,7 @@ Public Class frm_KullaniciDuzenleme
 			strUserPicture = ""
 		End If
 
-		If Not objOldImage Is Nothing AndAlso Not objOldImage Is imgKullaniciNopic AndAlso Not objOldImage Is pic_KullaniciResmi.Image Then
-			objOldImage.Dispose()
-		End If
+		DisposeReplacedPicture(objOldImage, pic_KullaniciResmi)
 
 		dvKullanicilar = Nothing
 	End Sub

@@ -313,12 +313,7 @@ Public Class frm_KullaniciTanimlama
         If ofd_Resim.ShowDialog(Me) = DialogResult.OK Then
 
             Try
-                Dim stmResim As Stream = ofd_Resim.OpenFile()
-                Try
-                    imgSelected = Image.FromStream(New MemoryStream(New BinaryReader(stmResim).ReadBytes(CInt(stmResim.Length))))
-                Finally
-                    stmResim.Close()
-                End Try
+                imgSelected = LoadPictureFile(ofd_Resim.FileName)
             Catch ex As Exception
                 ErrorHandler(ex, "frm_KullaniciTanimlama->pic_KullaniciResmi_Click")
                 MessageBox.Show(myDictionary("An Error Occured While Loading The Picture") & ControlChars.NewLine & ControlChars.NewLine & _

@@ -224,6 +224,24 @@ Module mdl_Globals
         Return strPattern
     End Function
 
+    ''' <summary>
+    ''' Loads a picture from the file's bytes, so the file is not kept open while the picture is
+    ''' shown and can be written over.
+    ''' </summary>
+    Public Function LoadPictureFile(ByVal strFile As String) As System.Drawing.Image
+        Return System.Drawing.Image.FromStream(New System.IO.MemoryStream(System.IO.File.ReadAllBytes(strFile)))
+    End Function
+
+    ''' <summary>
+    ''' Disposes the picture a box showed before a new one was set, unless it is still shown or is
+    ''' the shared user placeholder.
+    ''' </summary>
+    Public Sub DisposeReplacedPicture(ByVal imgOld As System.Drawing.Image, ByVal picBox As PictureBox)
+        If Not imgOld Is Nothing AndAlso Not imgOld Is imgKullaniciNopic AndAlso Not imgOld Is picBox.Image Then
+            imgOld.Dispose()
+        End If
+    End Sub
+
     Public Function AlphanumericCheck(ByVal strString As String) As Boolean
         Dim I As Integer
         Dim strChar As String
