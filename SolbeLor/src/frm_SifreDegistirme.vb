@@ -17,9 +17,7 @@ Public Class frm_SifreDegistirme
 
         ' Opened writable because the new hash is later written through this same key;
         ' CreateSubKey opens Prirara and ZalsalioEasy if present or creates them.
-        Dim softwareKey As RegistryKey = regKey.OpenSubKey("SOFTWARE", True)
-        Dim vendorKey As RegistryKey = softwareKey.CreateSubKey("Prirara")
-        regKey = vendorKey.CreateSubKey("ZalsalioEasy")
+        regKey = regKey.CreateSubKey("SOFTWARE\Prirara\ZalsalioEasy")
         ' When no Password value exists yet, the hash of the old password is compared with the
         ' default "x".
         Dim existingPassword As String = regKey.GetValue("Password", "x")
@@ -39,8 +37,6 @@ Public Class frm_SifreDegistirme
         End If
 
         regKey.Close()
-        vendorKey.Close()
-        softwareKey.Close()
         regKey = Nothing
     End Sub
 

@@ -38,11 +38,7 @@ Public Class frm_SplashScreen
             llb_Password.Visible = True
         End If
         If e.KeyCode = Keys.Enter Then
-            Dim reg_Software As RegistryKey = reg_Key.OpenSubKey("SOFTWARE", True)
-            Dim reg_Vendor As RegistryKey = reg_Software.CreateSubKey("Prirara")
-            reg_Key = reg_Vendor.CreateSubKey("ZalsalioEasy")
-            reg_Vendor.Close()
-            reg_Software.Close()
+            reg_Key = reg_Key.CreateSubKey("SOFTWARE\Prirara\ZalsalioEasy")
 
             If reg_Key.ValueCount > 0 Then
                 Dim varKeyNames() As String = reg_Key.GetValueNames()
@@ -142,11 +138,7 @@ Public Class frm_SplashScreen
         Next
         Dim strGuess As String = CStr(sum * 27 - 143)
         If strGuess = txt_Password.Text Then
-            Dim reg_Software As RegistryKey = reg_Key.OpenSubKey("SOFTWARE", True)
-            Dim reg_Vendor As RegistryKey = reg_Software.CreateSubKey("Prirara")
-            reg_Key = reg_Vendor.CreateSubKey("ZalsalioEasy")
-            reg_Vendor.Close()
-            reg_Software.Close()
+            reg_Key = reg_Key.CreateSubKey("SOFTWARE\Prirara\ZalsalioEasy")
             reg_Key.SetValue("Password", strDefaultPassword)
             reg_Key.Close()
             Return True
