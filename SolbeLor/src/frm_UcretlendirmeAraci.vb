@@ -85,9 +85,9 @@ Public Class frm_UcretlendirmeAraci
         Dim blnTransaction As Boolean
         Dim strQuery As String
 
-        ' The disabled form blocks other clicks while DoEvents runs in the loop, so the filters
+        ' The disabled controls block other clicks while DoEvents runs in the loop, so the filters
         ' cannot change and a second pass cannot start mid-run.
-        Me.Enabled = False
+        EnableFormControls(Me, False)
         lbl_StatusBar.Text = myDictionary("Calculating costs...")
         blnBillingProcess = True
 
@@ -222,7 +222,7 @@ Public Class frm_UcretlendirmeAraci
         ocCommand = New OdbcCommand(strQuery, oc4)
         ocCommand.ExecuteNonQuery()
 
-        Me.Enabled = True
+        EnableFormControls(Me, True)
         lbl_StatusBar.Text = myDictionary("Ready.")
         blnBillingProcess = False
     End Sub

@@ -55,9 +55,9 @@ Public Class frm_YedeklemeAraci
 
     ' ----------------------------------------------------------------------------------------------------------------------------
     Private Sub btn_GorusmeYedekle_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_GorusmeYedekle.Click
-        ' Every exit path jumps to Abort_Backup, which enables the form again and resets the
+        ' Every exit path jumps to Abort_Backup, which enables the controls again and resets the
         ' status and flag.
-        Me.Enabled = False
+        EnableFormControls(Me, False)
         Me.lbl_StatusBar.Text = myDictionary("Backup in progress...")
         blnBackupProcess = True
         Dim intErrorLine As Integer
@@ -188,7 +188,7 @@ Public Class frm_YedeklemeAraci
                     GoTo Abort_Backup
                 End If
                 ' DoEvents lets the status text repaint and lets the Escape key reach KeyDown. The
-                ' form stays disabled, so the buttons cannot start a second run.
+                ' form's controls stay disabled, so the buttons cannot start a second run.
                 Application.DoEvents()
             End While
         Catch err As Exception
@@ -223,7 +223,7 @@ Public Class frm_YedeklemeAraci
             MessageBox.Show(Me, myDictionary("Backup file is successfuly created"), myDictionary("Information"), MessageBoxButtons.OK, MessageBoxIcon.Information)
         End If
 Abort_Backup:
-        Me.Enabled = True
+        EnableFormControls(Me, True)
         Me.lbl_StatusBar.Text = myDictionary("Ready.")
         blnBackupProcess = False
         dbDataReader = Nothing
@@ -238,7 +238,7 @@ Abort_Backup:
         If Me.clb_DigerTablolar.CheckedItems.Count = 0 Then
             MessageBox.Show(myDictionary("No tables are selected"), myDictionary("Warning!"), MessageBoxButtons.OK, MessageBoxIcon.Warning)
         Else
-            Me.Enabled = False
+            EnableFormControls(Me, False)
             Me.lbl_StatusBar.Text = myDictionary("Backup in progress...")
             blnBackupProcess = True
             'Construct the SQL Statement Criteria
@@ -389,7 +389,9 @@ Abort_Backup:
                     ErrorHandler(err, "frm_YedeklemeAraci->btn_DigerYedekle_Click")
                     MessageBox.Show(myDictionary("An Error Occured While Creating A Backup File") & vbCrLf & vbCrLf & _
                         myDictionary("Error Message:") & vbCrLf & err.Message, myDictionary("Error!"), MessageBoxButtons.OK, MessageBoxIcon.Error)
-                    Continue For
+                    ' A table cut off in the middle would leave a broken backup, so none is saved.
+                    sw_TableRecords.Close()
+                    GoTo Abort_Backup
                 Finally
                     dbDataReader.Close()
                 End Try
@@ -407,7 +409,7 @@ Abort_Backup:
             MessageBox.Show(Me, myDictionary("Backup file is successfuly created"), myDictionary("Information"), MessageBoxButtons.OK, MessageBoxIcon.Information)
         End If
 Abort_Backup:
-        Me.Enabled = True
+        EnableFormControls(Me, True)
         Me.lbl_StatusBar.Text = myDictionary("Ready.")
         blnBackupProcess = False
         dbDataReader = Nothing
@@ -427,7 +429,7 @@ Abort_Backup:
         End If
         Dim strBackupFileName As String
         If ofd_BackupFile.FileName <> "" Then strBackupFileName = ofd_BackupFile.FileName
-        Me.Enabled = False
+        EnableFormControls(Me, False)
         Me.lbl_StatusBar.Text = myDictionary("Restore in progress...")
         blnBackupProcess = True
 
@@ -445,262 +447,243 @@ Abort_Backup:
         Dim fs As System.IO.FileStream
         Dim bytFileHeader(6) As Byte
 
-        fs = File.Open(strBackupFileName, FileMode.Open)
-        intLength = fs.Length
-        ' Anything shorter than the 7-byte header plus 5 bytes is rejected before reading.
-        If intLength < (bytFileHeader.Length + 5) Then
-            fs.Close()
-            MsgBox(myDictionary("Invalid File!"))
-        Else
-            ReDim bytBinaryData(intLength)
-            fs.Read(bytFileHeader, 0, bytFileHeader.Length)
-            fs.Read(bytBinaryData, 0, (intLength - bytFileHeader.Length))
-            fs.Close()
-            ' The first three bytes must be the ASCII letters written by PackAndSave.
-            If Chr(CInt(bytFileHeader(0).ToString)) & Chr(CInt(bytFileHeader(1).ToString)) & Chr(CInt(bytFileHeader(2).ToString)) <> "CEB" Then
+        Try
+            fs = File.Open(strBackupFileName, FileMode.Open)
+            intLength = fs.Length
+            ' Anything shorter than the 7-byte header plus 5 bytes is rejected before reading.
+            If intLength < (bytFileHeader.Length + 5) Then
+                fs.Close()
                 MsgBox(myDictionary("Invalid File!"))
             Else
-                ' This reads the uncompressed length as big-endian. Example: bytes 0,0,1,44 give
-                ' 1*256+44 = 300. The decompressor takes it as the expected output size.
-                intLength = (Val(bytFileHeader(3).ToString) << 24) Or _
-                    (Val(bytFileHeader(4).ToString) << 16) Or _
-                    (Val(bytFileHeader(5).ToString) << 8) Or _
-                    Val(bytFileHeader(6).ToString)
-                arrRestoreResult = zlibFiles.funcDecompByteArray(bytBinaryData, intLength)
-                bytRestoreContent = CType(arrRestoreResult.byteResult, Byte())
-                ' Decoded with the current culture's ANSI code page, the one Asc in PackAndSave
-                ' wrote with. Characters outside ASCII come back unchanged only when the writing
-                ' and reading machines use the same code page.
-                strRestoreFileContent = System.Text.Encoding.GetEncoding(System.Globalization.CultureInfo.CurrentCulture.TextInfo.ANSICodePage).GetString(bytRestoreContent)
-                If Trim(strRestoreFileContent) <> "" Then
-                    'JUST IN CASE CORRUPT BACKUP FILE: CHECK FOR THE KEYWORD 'sec_log1'
-                    If strRestoreFileContent.Substring(0, 8) = "sec_log1" Then
-                        'Begin Transaction
-                        strRestoreSQL = "BEGIN TRANSACTION"
-                        ' BEGIN TRANSACTION is tried first. If it fails, a COMMIT is sent and a
-                        ' new transaction is begun, and this second attempt has no error handling
-                        ' of its own.
-                        dbRestoreCommand = New System.Data.Odbc.OdbcCommand(strRestoreSQL, oc1)
-                        Try
-                            dbRestoreCommand.ExecuteNonQuery()
-                        Catch err As Exception
-                            strRestoreSQL = "COMMIT"
-                            dbRestoreCommand = New System.Data.Odbc.OdbcCommand(strRestoreSQL, oc1)
-                            dbRestoreCommand.ExecuteNonQuery()
+                ReDim bytBinaryData(intLength)
+                fs.Read(bytFileHeader, 0, bytFileHeader.Length)
+                fs.Read(bytBinaryData, 0, (intLength - bytFileHeader.Length))
+                fs.Close()
+                ' The first three bytes must be the ASCII letters written by PackAndSave.
+                If Chr(CInt(bytFileHeader(0).ToString)) & Chr(CInt(bytFileHeader(1).ToString)) & Chr(CInt(bytFileHeader(2).ToString)) <> "CEB" Then
+                    MsgBox(myDictionary("Invalid File!"))
+                Else
+                    ' This reads the uncompressed length as big-endian. Example: bytes 0,0,1,44 give
+                    ' 1*256+44 = 300. The decompressor takes it as the expected output size.
+                    intLength = (Val(bytFileHeader(3).ToString) << 24) Or _
+                        (Val(bytFileHeader(4).ToString) << 16) Or _
+                        (Val(bytFileHeader(5).ToString) << 8) Or _
+                        Val(bytFileHeader(6).ToString)
+                    arrRestoreResult = zlibFiles.funcDecompByteArray(bytBinaryData, intLength)
+                    bytRestoreContent = CType(arrRestoreResult.byteResult, Byte())
+                    ' Decoded with the current culture's ANSI code page, the one Asc in PackAndSave
+                    ' wrote with. Characters outside ASCII come back unchanged only when the writing
+                    ' and reading machines use the same code page.
+                    strRestoreFileContent = System.Text.Encoding.GetEncoding(System.Globalization.CultureInfo.CurrentCulture.TextInfo.ANSICodePage).GetString(bytRestoreContent)
+                    If Trim(strRestoreFileContent) <> "" Then
+                        'JUST IN CASE CORRUPT BACKUP FILE: CHECK FOR THE KEYWORD 'sec_log1'
+                        If strRestoreFileContent.Substring(0, 8) = "sec_log1" Then
+                            'Begin Transaction
                             strRestoreSQL = "BEGIN TRANSACTION"
+                            ' BEGIN TRANSACTION is tried first. If it fails, a COMMIT is sent and a
+                            ' new transaction is begun, and this second attempt has no error handling
+                            ' of its own.
                             dbRestoreCommand = New System.Data.Odbc.OdbcCommand(strRestoreSQL, oc1)
-                            dbRestoreCommand.ExecuteNonQuery()
-                        End Try
-                        blnRestoreTransactionOpen = True
-                        'Restore Call Log Records
-                        Dim arrRestoreLines() As String = strRestoreFileContent.Split(vbCr)
-                        Dim arrTableNameAndCount() As String = arrRestoreLines(0).Split(",")
-                        Dim strTableName As String = arrTableNameAndCount(0)
-                        Dim strStartDate As String = arrTableNameAndCount(1)
-                        Dim strEndDate As String = arrTableNameAndCount(2)
-                        ' The four comma fields come from the first line: table, start date, end
-                        ' date and record count.
-                        Dim intRecordCount As Integer = CInt(arrTableNameAndCount(3))
-                        Dim strFields As String = arrRestoreLines(1)
-                        ' The table name and column list come from the file and are put straight
-                        ' into the INSERT text, so both are checked before anything is deleted.
-                        If strTableName <> "sec_log1" OrElse Not IsFieldList(strFields) Then
-                            MsgBox(myDictionary("Invalid File!"))
-                            GoTo Abort_Restore
-                        End If
-                        ' The dates are shown as dd/MM/yyyy by slicing the "yyyy-MM-dd" text, so
-                        ' the header dates must be in exactly that form. Yes is the default button
-                        ' here.
-                        If MessageBox.Show(Me, strStartDate.Substring(8, 2) & "/" & strStartDate.Substring(5, 2) & "/" & strStartDate.Substring(0, 4) & "-" & _
-                        strEndDate.Substring(8, 2) & "/" & strEndDate.Substring(5, 2) & "/" & strEndDate.Substring(0, 4) & " " & _
-                        myDictionary("date interval will be deleted, then restored. Are you sure to continue?"), myDictionary("Warning!"), MessageBoxButtons.YesNo, MessageBoxIcon.Warning, MessageBoxDefaultButton.Button1) = Windows.Forms.DialogResult.No Then
-                            GoTo Abort_Restore
-                        End If
-                        ' The whole saved date range is deleted before inserting, using the same
-                        ' date expressions as the backup filter. Rows added to that range after
-                        ' the backup are removed as well.
-                        Select Case cfgDatabaseType
-                            Case DatabaseType.SQLite
-                                strRestoreSQL = "DELETE FROM " & strTableName & " WHERE SUBSTR(calldatetime, 1, 10) BETWEEN ? AND ?"
-                            Case DatabaseType.SQLServer
-                                strRestoreSQL = "DELETE FROM " & strTableName & " WHERE CONVERT(VARCHAR(10), sec_log1.calldatetime, 120) BETWEEN ? AND ?"
-                        End Select
-                        dbRestoreCommand = New System.Data.Odbc.OdbcCommand(strRestoreSQL, oc1)
-                        dbRestoreCommand.Parameters.Add(New System.Data.Odbc.OdbcParameter("", strStartDate))
-                        dbRestoreCommand.Parameters.Add(New System.Data.Odbc.OdbcParameter("", strEndDate))
-                        Try
-                            dbRestoreCommand.ExecuteNonQuery()
-                        Catch err As Exception
-                            ErrorHandler(err, "frm_YedeklemeAraci->btn_YedektenGeriYukle_Click")
-                            MessageBox.Show(strRestoreSQL & vbCrLf & myDictionary("An Error Occured While Deleting A Record") & vbCrLf & vbCrLf & _
-                                myDictionary("Error Message:") & vbCrLf & err.Message, myDictionary("Error!"), MessageBoxButtons.OK, MessageBoxIcon.Error)
-                            GoTo Abort_Restore
-                        End Try
-                        Dim intProcessedRecords As Integer = 0
-                        epr_Backup.Value = 0
-                        epr_Backup.Minimum = 0
-                        epr_Backup.Maximum = intRecordCount
-                        If UBound(arrRestoreLines) >= 2 Then
-                            ' Rows start at index 2, after the header and column lines. The last
-                            ' element is the empty piece after the final vbCr, so it is skipped. A
-                            ' file with only the two header lines inserts nothing.
-                            For i As Integer = 2 To UBound(arrRestoreLines) - 1
-                                ' One "?" is added per field in the row. The field count must
-                                ' equal the number of columns in strFields, or the INSERT fails
-                                ' and the restore aborts.
-                                Dim arrRestoreFields() As String = arrRestoreLines(i).Split("|")
-                                For j As Integer = 0 To UBound(arrRestoreFields)
-                                    If j = 0 Then
-                                        strRestoreSQL = "?"
-                                    Else
-                                        strRestoreSQL = strRestoreSQL & ",?"
-                                    End If
-                                Next
-                                strRestoreSQL = "INSERT INTO " & strTableName & " (" & strFields & ") VALUES (" & strRestoreSQL & ")"
+                            Try
+                                dbRestoreCommand.ExecuteNonQuery()
+                            Catch err As Exception
+                                strRestoreSQL = "COMMIT"
                                 dbRestoreCommand = New System.Data.Odbc.OdbcCommand(strRestoreSQL, oc1)
-                                For Each strRestoreValue As String In arrRestoreFields
-                                    dbRestoreCommand.Parameters.Add(New System.Data.Odbc.OdbcParameter("", strRestoreValue))
-                                Next
-                                Try
-                                    dbRestoreCommand.ExecuteNonQuery()
-                                Catch err As Exception
-                                    ErrorHandler(err, "frm_YedeklemeAraci->btn_YedektenGeriYukle_Click")
-                                    MessageBox.Show(strRestoreSQL & vbCrLf & myDictionary("An Error Occured While Inserting A Record") & vbCrLf & vbCrLf & _
-                                        myDictionary("Error Message:") & vbCrLf & err.Message, myDictionary("Error!"), MessageBoxButtons.OK, MessageBoxIcon.Error)
-                                    GoTo Abort_Restore
-                                End Try
-                                intProcessedRecords += 1
-                                epr_Backup.Value += 1
-                                lbl_StatusBar.Text = myDictionary("Restore in progress...") & " " & intProcessedRecords & "/" & intRecordCount
-                                ' Escape commits instead of rolling back. The deleted date range
-                                ' stays deleted, and only the rows inserted so far are kept.
-                                If blnEscapePressed Then
-                                    blnEscapePressed = False
-                                    strRestoreSQL = "COMMIT"
-                                    dbRestoreCommand = New System.Data.Odbc.OdbcCommand(strRestoreSQL, oc1)
-                                    dbRestoreCommand.ExecuteNonQuery()
-                                    blnRestoreTransactionOpen = False
-                                    GoTo Abort_Restore
-                                End If
-                                Application.DoEvents()
-                            Next
-                        End If
-                    Else
-                        Dim strOverWrite As String = ""
-                        strRestoreSQL = "BEGIN TRANSACTION"
-                        dbRestoreCommand = New System.Data.Odbc.OdbcCommand(strRestoreSQL, oc1)
-                        Try
-                            dbRestoreCommand.ExecuteNonQuery()
-                        Catch err As Exception
-                            strRestoreSQL = "COMMIT"
+                                dbRestoreCommand.ExecuteNonQuery()
+                                strRestoreSQL = "BEGIN TRANSACTION"
+                                dbRestoreCommand = New System.Data.Odbc.OdbcCommand(strRestoreSQL, oc1)
+                                dbRestoreCommand.ExecuteNonQuery()
+                            End Try
+                            blnRestoreTransactionOpen = True
+                            'Restore Call Log Records
+                            Dim arrRestoreLines() As String = strRestoreFileContent.Split(vbCr)
+                            Dim arrTableNameAndCount() As String = arrRestoreLines(0).Split(",")
+                            Dim strTableName As String = arrTableNameAndCount(0)
+                            Dim strStartDate As String = arrTableNameAndCount(1)
+                            Dim strEndDate As String = arrTableNameAndCount(2)
+                            ' The four comma fields come from the first line: table, start date, end
+                            ' date and record count.
+                            Dim intRecordCount As Integer = CInt(arrTableNameAndCount(3))
+                            Dim strFields As String = arrRestoreLines(1)
+                            ' The table name and column list come from the file and are put straight
+                            ' into the INSERT text, so both are checked before anything is deleted.
+                            If strTableName <> "sec_log1" OrElse Not IsFieldList(strFields) Then
+                                MsgBox(myDictionary("Invalid File!"))
+                                GoTo Abort_Restore
+                            End If
+                            ' The dates are shown as dd/MM/yyyy by slicing the "yyyy-MM-dd" text, so
+                            ' the header dates must be in exactly that form. Yes is the default button
+                            ' here.
+                            If MessageBox.Show(Me, strStartDate.Substring(8, 2) & "/" & strStartDate.Substring(5, 2) & "/" & strStartDate.Substring(0, 4) & "-" & _
+                            strEndDate.Substring(8, 2) & "/" & strEndDate.Substring(5, 2) & "/" & strEndDate.Substring(0, 4) & " " & _
+                            myDictionary("date interval will be deleted, then restored. Are you sure to continue?"), myDictionary("Warning!"), MessageBoxButtons.YesNo, MessageBoxIcon.Warning, MessageBoxDefaultButton.Button1) = Windows.Forms.DialogResult.No Then
+                                GoTo Abort_Restore
+                            End If
+                            ' The whole saved date range is deleted before inserting, using the same
+                            ' date expressions as the backup filter. Rows added to that range after
+                            ' the backup are removed as well.
+                            Select Case cfgDatabaseType
+                                Case DatabaseType.SQLite
+                                    strRestoreSQL = "DELETE FROM " & strTableName & " WHERE SUBSTR(calldatetime, 1, 10) BETWEEN ? AND ?"
+                                Case DatabaseType.SQLServer
+                                    strRestoreSQL = "DELETE FROM " & strTableName & " WHERE CONVERT(VARCHAR(10), sec_log1.calldatetime, 120) BETWEEN ? AND ?"
+                            End Select
                             dbRestoreCommand = New System.Data.Odbc.OdbcCommand(strRestoreSQL, oc1)
-                            dbRestoreCommand.ExecuteNonQuery()
+                            dbRestoreCommand.Parameters.Add(New System.Data.Odbc.OdbcParameter("", strStartDate))
+                            dbRestoreCommand.Parameters.Add(New System.Data.Odbc.OdbcParameter("", strEndDate))
+                            Try
+                                dbRestoreCommand.ExecuteNonQuery()
+                            Catch err As Exception
+                                ErrorHandler(err, "frm_YedeklemeAraci->btn_YedektenGeriYukle_Click")
+                                MessageBox.Show(strRestoreSQL & vbCrLf & myDictionary("An Error Occured While Deleting A Record") & vbCrLf & vbCrLf & _
+                                    myDictionary("Error Message:") & vbCrLf & err.Message, myDictionary("Error!"), MessageBoxButtons.OK, MessageBoxIcon.Error)
+                                GoTo Abort_Restore
+                            End Try
+                            Dim intProcessedRecords As Integer = 0
+                            epr_Backup.Value = 0
+                            epr_Backup.Minimum = 0
+                            epr_Backup.Maximum = intRecordCount
+                            If UBound(arrRestoreLines) >= 2 Then
+                                ' Rows start at index 2, after the header and column lines. The last
+                                ' element is the empty piece after the final vbCr, so it is skipped. A
+                                ' file with only the two header lines inserts nothing.
+                                For i As Integer = 2 To UBound(arrRestoreLines) - 1
+                                    ' One "?" is added per field in the row. The field count must
+                                    ' equal the number of columns in strFields, or the INSERT fails
+                                    ' and the restore aborts.
+                                    Dim arrRestoreFields() As String = arrRestoreLines(i).Split("|")
+                                    For j As Integer = 0 To UBound(arrRestoreFields)
+                                        If j = 0 Then
+                                            strRestoreSQL = "?"
+                                        Else
+                                            strRestoreSQL = strRestoreSQL & ",?"
+                                        End If
+                                    Next
+                                    strRestoreSQL = "INSERT INTO " & strTableName & " (" & strFields & ") VALUES (" & strRestoreSQL & ")"
+                                    dbRestoreCommand = New System.Data.Odbc.OdbcCommand(strRestoreSQL, oc1)
+                                    For Each strRestoreValue As String In arrRestoreFields
+                                        dbRestoreCommand.Parameters.Add(New System.Data.Odbc.OdbcParameter("", strRestoreValue))
+                                    Next
+                                    Try
+                                        dbRestoreCommand.ExecuteNonQuery()
+                                    Catch err As Exception
+                                        ErrorHandler(err, "frm_YedeklemeAraci->btn_YedektenGeriYukle_Click")
+                                        MessageBox.Show(strRestoreSQL & vbCrLf & myDictionary("An Error Occured While Inserting A Record") & vbCrLf & vbCrLf & _
+                                            myDictionary("Error Message:") & vbCrLf & err.Message, myDictionary("Error!"), MessageBoxButtons.OK, MessageBoxIcon.Error)
+                                        GoTo Abort_Restore
+                                    End Try
+                                    intProcessedRecords += 1
+                                    epr_Backup.Value += 1
+                                    lbl_StatusBar.Text = myDictionary("Restore in progress...") & " " & intProcessedRecords & "/" & intRecordCount
+                                    ' Escape commits instead of rolling back. The deleted date range
+                                    ' stays deleted, and only the rows inserted so far are kept.
+                                    If blnEscapePressed Then
+                                        blnEscapePressed = False
+                                        strRestoreSQL = "COMMIT"
+                                        dbRestoreCommand = New System.Data.Odbc.OdbcCommand(strRestoreSQL, oc1)
+                                        dbRestoreCommand.ExecuteNonQuery()
+                                        blnRestoreTransactionOpen = False
+                                        GoTo Abort_Restore
+                                    End If
+                                    Application.DoEvents()
+                                Next
+                            End If
+                        Else
+                            Dim strOverWrite As String = ""
                             strRestoreSQL = "BEGIN TRANSACTION"
                             dbRestoreCommand = New System.Data.Odbc.OdbcCommand(strRestoreSQL, oc1)
-                            dbRestoreCommand.ExecuteNonQuery()
-                        End Try
-                        blnRestoreTransactionOpen = True
-                        'Choose Delete / Overwrite Condition
-                        Select Case MessageBox.Show(Me, myDictionary("Do you want to overwrite the existing data?"), myDictionary("Warning!"), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Warning, MessageBoxDefaultButton.Button1)
-                            Case Windows.Forms.DialogResult.Yes
-                                strOverWrite = "REPLACE"
-                            Case Windows.Forms.DialogResult.No
-                                strOverWrite = "IGNORE"
-                            Case Windows.Forms.DialogResult.Cancel
-                                GoTo Abort_Restore
-                        End Select
-
-                        'Restore Other Records
-                        Dim arrRestoreTables() As String = strRestoreFileContent.Split(vbTab)
-                        For i As Integer = 0 To UBound(arrRestoreTables)
-                            ' Empty sections are skipped. One appears when the last selected table
-                            ' was empty, because a tab was already written after the previous
-                            ' section.
-                            If Trim(arrRestoreTables(i)) <> "" Then
-                                Dim arrRestoreLines() As String = arrRestoreTables(i).Split(vbCr)
-                                Dim arrTableNameAndCount() As String = arrRestoreLines(0).Split(",")
-                                Dim strTableName As String = arrTableNameAndCount(0)
-                                Dim intRecordCount As Integer = CInt(arrTableNameAndCount(1))
-                                Dim strFields As String = arrRestoreLines(1)
-                                ' Each section's table name and column list are checked before
-                                ' they are put into SQL text. A bad section aborts the rest of the
-                                ' restore.
-                                If Not IsOtherTableName(strTableName) OrElse Not IsFieldList(strFields) Then
-                                    MsgBox(myDictionary("Invalid File!"))
+                            Try
+                                dbRestoreCommand.ExecuteNonQuery()
+                            Catch err As Exception
+                                strRestoreSQL = "COMMIT"
+                                dbRestoreCommand = New System.Data.Odbc.OdbcCommand(strRestoreSQL, oc1)
+                                dbRestoreCommand.ExecuteNonQuery()
+                                strRestoreSQL = "BEGIN TRANSACTION"
+                                dbRestoreCommand = New System.Data.Odbc.OdbcCommand(strRestoreSQL, oc1)
+                                dbRestoreCommand.ExecuteNonQuery()
+                            End Try
+                            blnRestoreTransactionOpen = True
+                            'Choose Delete / Overwrite Condition
+                            Select Case MessageBox.Show(Me, myDictionary("Do you want to overwrite the existing data?"), myDictionary("Warning!"), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Warning, MessageBoxDefaultButton.Button1)
+                                Case Windows.Forms.DialogResult.Yes
+                                    strOverWrite = "REPLACE"
+                                Case Windows.Forms.DialogResult.No
+                                    strOverWrite = "IGNORE"
+                                Case Windows.Forms.DialogResult.Cancel
                                     GoTo Abort_Restore
-                                End If
-                                Dim intProcessedRecords As Integer = 0
-                                epr_Backup.Value = 0
-                                epr_Backup.Minimum = 0
-                                epr_Backup.Maximum = intRecordCount
-                                If UBound(arrRestoreLines) >= 2 Then
-                                    ' IDENTITY_INSERT is turned on so the saved id values can be
-                                    ' inserted. SQL Server allows it on for only one table per
-                                    ' session at a time, so it is turned off again after each
-                                    ' table.
-                                    If cfgDatabaseType = DatabaseType.SQLServer Then
-                                        strRestoreSQL = "SET IDENTITY_INSERT " & strTableName & " ON"
-                                        dbRestoreCommand = New System.Data.Odbc.OdbcCommand(strRestoreSQL, oc1)
-                                        Try
-                                            dbRestoreCommand.ExecuteNonQuery()
-                                        Catch err As Exception
-                                            ErrorHandler(err, "frm_YedeklemeAraci->btn_YedektenGeriYukle_Click")
-                                            MessageBox.Show(strRestoreSQL & vbCrLf & myDictionary("An Error Occured While Inserting A Record") & vbCrLf & vbCrLf & _
-                                                myDictionary("Error Message:") & vbCrLf & err.Message, myDictionary("Error!"), MessageBoxButtons.OK, MessageBoxIcon.Error)
-                                            GoTo Abort_Restore
-                                        End Try
+                            End Select
+
+                            'Restore Other Records
+                            Dim arrRestoreTables() As String = strRestoreFileContent.Split(vbTab)
+                            For i As Integer = 0 To UBound(arrRestoreTables)
+                                ' Empty sections are skipped. One appears when the last selected table
+                                ' was empty, because a tab was already written after the previous
+                                ' section.
+                                If Trim(arrRestoreTables(i)) <> "" Then
+                                    Dim arrRestoreLines() As String = arrRestoreTables(i).Split(vbCr)
+                                    Dim arrTableNameAndCount() As String = arrRestoreLines(0).Split(",")
+                                    Dim strTableName As String = arrTableNameAndCount(0)
+                                    Dim intRecordCount As Integer = CInt(arrTableNameAndCount(1))
+                                    Dim strFields As String = arrRestoreLines(1)
+                                    ' Each section's table name and column list are checked before
+                                    ' they are put into SQL text. A bad section aborts the rest of the
+                                    ' restore.
+                                    If Not IsOtherTableName(strTableName) OrElse Not IsFieldList(strFields) Then
+                                        MsgBox(myDictionary("Invalid File!"))
+                                        GoTo Abort_Restore
                                     End If
-                                    For j As Integer = 2 To UBound(arrRestoreLines) - 1
-                                        Dim arrRestoreFields() As String = arrRestoreLines(j).Split("|")
-                                        Dim lstRestoreValues As New List(Of String)
-                                        For k As Integer = 0 To UBound(arrRestoreFields)
-                                            If k = 0 Then
-                                                strRestoreSQL = "?"
-                                                lstRestoreValues.Add(arrRestoreFields(k))
-                                            ElseIf strTableName = "tnk_main" And k = 6 Then
-                                                ' Only the seventh field of tnk_main (tariff_key in
-                                                ' the backup column order) turns an empty value into
-                                                ' a NULL literal with no parameter. Placeholders and
-                                                ' values stay aligned because nothing is added to
-                                                ' lstRestoreValues here. Empty fields elsewhere are
-                                                ' bound as empty strings.
-                                                If arrRestoreFields(k) = "" Then
-                                                    strRestoreSQL = strRestoreSQL & ",NULL"
+                                    Dim intProcessedRecords As Integer = 0
+                                    epr_Backup.Value = 0
+                                    epr_Backup.Minimum = 0
+                                    epr_Backup.Maximum = intRecordCount
+                                    If UBound(arrRestoreLines) >= 2 Then
+                                        ' IDENTITY_INSERT is turned on so the saved id values can be
+                                        ' inserted. SQL Server allows it on for only one table per
+                                        ' session at a time, so it is turned off again after each
+                                        ' table.
+                                        If cfgDatabaseType = DatabaseType.SQLServer Then
+                                            strRestoreSQL = "SET IDENTITY_INSERT " & strTableName & " ON"
+                                            dbRestoreCommand = New System.Data.Odbc.OdbcCommand(strRestoreSQL, oc1)
+                                            Try
+                                                dbRestoreCommand.ExecuteNonQuery()
+                                            Catch err As Exception
+                                                ErrorHandler(err, "frm_YedeklemeAraci->btn_YedektenGeriYukle_Click")
+                                                MessageBox.Show(strRestoreSQL & vbCrLf & myDictionary("An Error Occured While Inserting A Record") & vbCrLf & vbCrLf & _
+                                                    myDictionary("Error Message:") & vbCrLf & err.Message, myDictionary("Error!"), MessageBoxButtons.OK, MessageBoxIcon.Error)
+                                                GoTo Abort_Restore
+                                            End Try
+                                        End If
+                                        For j As Integer = 2 To UBound(arrRestoreLines) - 1
+                                            Dim arrRestoreFields() As String = arrRestoreLines(j).Split("|")
+                                            Dim lstRestoreValues As New List(Of String)
+                                            For k As Integer = 0 To UBound(arrRestoreFields)
+                                                If k = 0 Then
+                                                    strRestoreSQL = "?"
+                                                    lstRestoreValues.Add(arrRestoreFields(k))
+                                                ElseIf strTableName = "tnk_main" And k = 6 Then
+                                                    ' Only the seventh field of tnk_main (tariff_key in
+                                                    ' the backup column order) turns an empty value into
+                                                    ' a NULL literal with no parameter. Placeholders and
+                                                    ' values stay aligned because nothing is added to
+                                                    ' lstRestoreValues here. Empty fields elsewhere are
+                                                    ' bound as empty strings.
+                                                    If arrRestoreFields(k) = "" Then
+                                                        strRestoreSQL = strRestoreSQL & ",NULL"
+                                                    Else
+                                                        strRestoreSQL = strRestoreSQL & ",?"
+                                                        lstRestoreValues.Add(arrRestoreFields(k))
+                                                    End If
                                                 Else
                                                     strRestoreSQL = strRestoreSQL & ",?"
                                                     lstRestoreValues.Add(arrRestoreFields(k))
                                                 End If
-                                            Else
-                                                strRestoreSQL = strRestoreSQL & ",?"
-                                                lstRestoreValues.Add(arrRestoreFields(k))
-                                            End If
-                                        Next
-                                        Select Case cfgDatabaseType
-                                            Case DatabaseType.SQLite ' Insert or Replace Into Table Values (....)
-                                                ' strOverWrite is spliced in as "INSERT OR REPLACE"
-                                                ' or "INSERT OR IGNORE", so it must stay one of
-                                                ' those two words.
-                                                strRestoreSQL = "INSERT OR " & strOverWrite & " INTO " & strTableName & " (" & strFields & ") VALUES (" & strRestoreSQL & ")"
-                                                dbRestoreCommand = New System.Data.Odbc.OdbcCommand(strRestoreSQL, oc1)
-                                                For Each strRestoreValue As String In lstRestoreValues
-                                                    dbRestoreCommand.Parameters.Add(New System.Data.Odbc.OdbcParameter("", strRestoreValue))
-                                                Next
-                                                Try
-                                                    dbRestoreCommand.ExecuteNonQuery()
-                                                Catch err As Exception
-                                                    ErrorHandler(err, "frm_YedeklemeAraci->btn_YedektenGeriYukle_Click")
-                                                    MessageBox.Show(strRestoreSQL & vbCrLf & myDictionary("An Error Occured While Inserting A Record") & vbCrLf & vbCrLf & _
-                                                        myDictionary("Error Message:") & vbCrLf & err.Message, myDictionary("Error!"), MessageBoxButtons.OK, MessageBoxIcon.Error)
-                                                    GoTo Abort_Restore
-                                                End Try
-                                            Case DatabaseType.SQLServer 'IF EXISTS Update REPLACE ELSE Insert
-                                                ' On SQL Server the first field (id) decides between
-                                                ' INSERT and UPDATE. When the user chose No
-                                                ' (IGNORE), an existing row is left as it is.
-                                                dbRestoreCommand = New System.Data.Odbc.OdbcCommand("SELECT COUNT(*) FROM " & strTableName & " WHERE id = ?", oc1)
-                                                dbRestoreCommand.Parameters.Add(New System.Data.Odbc.OdbcParameter("", arrRestoreFields(0)))
-                                                If dbRestoreCommand.ExecuteScalar = 0 Then 'RECORD DOESNT EXISTS, DO INSERT
-                                                    strRestoreSQL = "INSERT INTO " & strTableName & " (" & strFields & ") VALUES (" & strRestoreSQL & ")"
+                                            Next
+                                            Select Case cfgDatabaseType
+                                                Case DatabaseType.SQLite ' Insert or Replace Into Table Values (....)
+                                                    ' strOverWrite is spliced in as "INSERT OR REPLACE"
+                                                    ' or "INSERT OR IGNORE", so it must stay one of
+                                                    ' those two words.
+                                                    strRestoreSQL = "INSERT OR " & strOverWrite & " INTO " & strTableName & " (" & strFields & ") VALUES (" & strRestoreSQL & ")"
                                                     dbRestoreCommand = New System.Data.Odbc.OdbcCommand(strRestoreSQL, oc1)
                                                     For Each strRestoreValue As String In lstRestoreValues
                                                         dbRestoreCommand.Parameters.Add(New System.Data.Odbc.OdbcParameter("", strRestoreValue))
@@ -713,91 +696,118 @@ Abort_Backup:
                                                             myDictionary("Error Message:") & vbCrLf & err.Message, myDictionary("Error!"), MessageBoxButtons.OK, MessageBoxIcon.Error)
                                                         GoTo Abort_Restore
                                                     End Try
-                                                Else
-                                                    If strOverWrite = "REPLACE" Then 'RECORD EXISTS, DO UPDATE
-                                                        ' This builds the SET list by pairing column k with
-                                                        ' placeholder token k, starting at 1 so id is not
-                                                        ' updated. Example: "id,a,b" with "?,NULL,?" gives
-                                                        ' "a=NULL,b=?".
-                                                        Dim arrFields As String() = strFields.Split(",")
-                                                        Dim arrValues As String() = strRestoreSQL.Split(",")
-                                                        Dim strUpdateCriteria
-                                                        For k As Integer = 1 To UBound(arrFields)
-                                                            If k = 1 Then
-                                                                strUpdateCriteria = arrFields(k) & "=" & arrValues(k)
-                                                            Else
-                                                                strUpdateCriteria = strUpdateCriteria & "," & arrFields(k) & "=" & arrValues(k)
-                                                            End If
-                                                        Next
-                                                        strRestoreSQL = "UPDATE " & strTableName & " SET " & strUpdateCriteria & " WHERE id = ?"
+                                                Case DatabaseType.SQLServer 'IF EXISTS Update REPLACE ELSE Insert
+                                                    ' On SQL Server the first field (id) decides between
+                                                    ' INSERT and UPDATE. When the user chose No
+                                                    ' (IGNORE), an existing row is left as it is.
+                                                    dbRestoreCommand = New System.Data.Odbc.OdbcCommand("SELECT COUNT(*) FROM " & strTableName & " WHERE id = ?", oc1)
+                                                    dbRestoreCommand.Parameters.Add(New System.Data.Odbc.OdbcParameter("", arrRestoreFields(0)))
+                                                    If dbRestoreCommand.ExecuteScalar = 0 Then 'RECORD DOESNT EXISTS, DO INSERT
+                                                        strRestoreSQL = "INSERT INTO " & strTableName & " (" & strFields & ") VALUES (" & strRestoreSQL & ")"
                                                         dbRestoreCommand = New System.Data.Odbc.OdbcCommand(strRestoreSQL, oc1)
-                                                        ' Parameters are added only for "?" tokens, in the
-                                                        ' same order as the SET list. The id is added last,
-                                                        ' for the WHERE clause.
-                                                        For k As Integer = 1 To UBound(arrFields)
-                                                            If arrValues(k) = "?" Then dbRestoreCommand.Parameters.Add(New System.Data.Odbc.OdbcParameter("", arrRestoreFields(k)))
+                                                        For Each strRestoreValue As String In lstRestoreValues
+                                                            dbRestoreCommand.Parameters.Add(New System.Data.Odbc.OdbcParameter("", strRestoreValue))
                                                         Next
-                                                        dbRestoreCommand.Parameters.Add(New System.Data.Odbc.OdbcParameter("", arrRestoreFields(0)))
                                                         Try
                                                             dbRestoreCommand.ExecuteNonQuery()
                                                         Catch err As Exception
                                                             ErrorHandler(err, "frm_YedeklemeAraci->btn_YedektenGeriYukle_Click")
-                                                            MessageBox.Show(strRestoreSQL & vbCrLf & myDictionary("An Error Occured While Updating A Record") & vbCrLf & vbCrLf & _
+                                                            MessageBox.Show(strRestoreSQL & vbCrLf & myDictionary("An Error Occured While Inserting A Record") & vbCrLf & vbCrLf & _
                                                                 myDictionary("Error Message:") & vbCrLf & err.Message, myDictionary("Error!"), MessageBoxButtons.OK, MessageBoxIcon.Error)
                                                             GoTo Abort_Restore
                                                         End Try
+                                                    Else
+                                                        If strOverWrite = "REPLACE" Then 'RECORD EXISTS, DO UPDATE
+                                                            ' This builds the SET list by pairing column k with
+                                                            ' placeholder token k, starting at 1 so id is not
+                                                            ' updated. Example: "id,a,b" with "?,NULL,?" gives
+                                                            ' "a=NULL,b=?".
+                                                            Dim arrFields As String() = strFields.Split(",")
+                                                            Dim arrValues As String() = strRestoreSQL.Split(",")
+                                                            Dim strUpdateCriteria
+                                                            For k As Integer = 1 To UBound(arrFields)
+                                                                If k = 1 Then
+                                                                    strUpdateCriteria = arrFields(k) & "=" & arrValues(k)
+                                                                Else
+                                                                    strUpdateCriteria = strUpdateCriteria & "," & arrFields(k) & "=" & arrValues(k)
+                                                                End If
+                                                            Next
+                                                            strRestoreSQL = "UPDATE " & strTableName & " SET " & strUpdateCriteria & " WHERE id = ?"
+                                                            dbRestoreCommand = New System.Data.Odbc.OdbcCommand(strRestoreSQL, oc1)
+                                                            ' Parameters are added only for "?" tokens, in the
+                                                            ' same order as the SET list. The id is added last,
+                                                            ' for the WHERE clause.
+                                                            For k As Integer = 1 To UBound(arrFields)
+                                                                If arrValues(k) = "?" Then dbRestoreCommand.Parameters.Add(New System.Data.Odbc.OdbcParameter("", arrRestoreFields(k)))
+                                                            Next
+                                                            dbRestoreCommand.Parameters.Add(New System.Data.Odbc.OdbcParameter("", arrRestoreFields(0)))
+                                                            Try
+                                                                dbRestoreCommand.ExecuteNonQuery()
+                                                            Catch err As Exception
+                                                                ErrorHandler(err, "frm_YedeklemeAraci->btn_YedektenGeriYukle_Click")
+                                                                MessageBox.Show(strRestoreSQL & vbCrLf & myDictionary("An Error Occured While Updating A Record") & vbCrLf & vbCrLf & _
+                                                                    myDictionary("Error Message:") & vbCrLf & err.Message, myDictionary("Error!"), MessageBoxButtons.OK, MessageBoxIcon.Error)
+                                                                GoTo Abort_Restore
+                                                            End Try
+                                                        End If
                                                     End If
-                                                End If
-                                        End Select
-                                        intProcessedRecords += 1
-                                        epr_Backup.Value += 1
-                                        lbl_StatusBar.Text = myDictionary("Restore in progress...") & " " & intProcessedRecords & "/" & intRecordCount
-                                        ' Escape commits the rows written so far, including those
-                                        ' from earlier table sections.
-                                        If blnEscapePressed Then
-                                            blnEscapePressed = False
-                                            strRestoreSQL = "COMMIT"
+                                            End Select
+                                            intProcessedRecords += 1
+                                            epr_Backup.Value += 1
+                                            lbl_StatusBar.Text = myDictionary("Restore in progress...") & " " & intProcessedRecords & "/" & intRecordCount
+                                            ' Escape commits the rows written so far, including those
+                                            ' from earlier table sections.
+                                            If blnEscapePressed Then
+                                                blnEscapePressed = False
+                                                strRestoreSQL = "COMMIT"
+                                                dbRestoreCommand = New System.Data.Odbc.OdbcCommand(strRestoreSQL, oc1)
+                                                dbRestoreCommand.ExecuteNonQuery()
+                                                blnRestoreTransactionOpen = False
+                                                GoTo Abort_Restore
+                                            End If
+                                            Application.DoEvents()
+                                        Next
+                                        If cfgDatabaseType = DatabaseType.SQLServer Then
+                                            strRestoreSQL = "SET IDENTITY_INSERT " & strTableName & " OFF"
                                             dbRestoreCommand = New System.Data.Odbc.OdbcCommand(strRestoreSQL, oc1)
-                                            dbRestoreCommand.ExecuteNonQuery()
-                                            blnRestoreTransactionOpen = False
-                                            GoTo Abort_Restore
+                                            Try
+                                                dbRestoreCommand.ExecuteNonQuery()
+                                            Catch err As Exception
+                                                ErrorHandler(err, "frm_YedeklemeAraci->btn_YedektenGeriYukle_Click")
+                                                MessageBox.Show(strRestoreSQL & vbCrLf & myDictionary("An Error Occured While Inserting A Record") & vbCrLf & vbCrLf & _
+                                                    myDictionary("Error Message:") & vbCrLf & err.Message, myDictionary("Error!"), MessageBoxButtons.OK, MessageBoxIcon.Error)
+                                                GoTo Abort_Restore
+                                            End Try
                                         End If
-                                        Application.DoEvents()
-                                    Next
-                                    If cfgDatabaseType = DatabaseType.SQLServer Then
-                                        strRestoreSQL = "SET IDENTITY_INSERT " & strTableName & " OFF"
-                                        dbRestoreCommand = New System.Data.Odbc.OdbcCommand(strRestoreSQL, oc1)
-                                        Try
-                                            dbRestoreCommand.ExecuteNonQuery()
-                                        Catch err As Exception
-                                            ErrorHandler(err, "frm_YedeklemeAraci->btn_YedektenGeriYukle_Click")
-                                            MessageBox.Show(strRestoreSQL & vbCrLf & myDictionary("An Error Occured While Inserting A Record") & vbCrLf & vbCrLf & _
-                                                myDictionary("Error Message:") & vbCrLf & err.Message, myDictionary("Error!"), MessageBoxButtons.OK, MessageBoxIcon.Error)
-                                            GoTo Abort_Restore
-                                        End Try
                                     End If
                                 End If
-                            End If
-                        Next
+                            Next
+                        End If
+                        ' One COMMIT ends the transaction for both the call-record and the table
+                        ' branches.
+                        strRestoreSQL = "COMMIT"
+                        dbRestoreCommand = New System.Data.Odbc.OdbcCommand(strRestoreSQL, oc1)
+                        dbRestoreCommand.ExecuteNonQuery()
+                        blnRestoreTransactionOpen = False
                     End If
-                    ' One COMMIT ends the transaction for both the call-record and the table
-                    ' branches.
-                    strRestoreSQL = "COMMIT"
-                    dbRestoreCommand = New System.Data.Odbc.OdbcCommand(strRestoreSQL, oc1)
-                    dbRestoreCommand.ExecuteNonQuery()
-                    blnRestoreTransactionOpen = False
+                    InitDataSets()
+                    MessageBox.Show(Me, myDictionary("Backup file is successfuly restored"), myDictionary("Information"), MessageBoxButtons.OK, MessageBoxIcon.Information)
                 End If
-                InitDataSets()
-                MessageBox.Show(Me, myDictionary("Backup file is successfuly restored"), myDictionary("Information"), MessageBoxButtons.OK, MessageBoxIcon.Information)
             End If
-        End If
+        Catch err As Exception
+            ' A file that cannot be opened or read, or whose content is damaged, ends the restore here
+            ' with a message; Abort_Restore below undoes what was written and enables the controls again.
+            ErrorHandler(err, "frm_YedeklemeAraci->btn_YedektenGeriYukle_Click")
+            MessageBox.Show(myDictionary("An Error Occured While Opening A File") & vbCrLf & vbCrLf & _
+                myDictionary("Error Message:") & vbCrLf & err.Message, myDictionary("Error!"), MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
 Abort_Restore:
         ' A restore that was cancelled or met an error undoes what it wrote.
         If blnRestoreTransactionOpen Then
             dbRestoreCommand = New System.Data.Odbc.OdbcCommand("ROLLBACK", oc1)
             dbRestoreCommand.ExecuteNonQuery()
         End If
-        Me.Enabled = True
+        EnableFormControls(Me, True)
         Me.lbl_StatusBar.Text = myDictionary("Ready.")
         blnBackupProcess = False
         fs = Nothing

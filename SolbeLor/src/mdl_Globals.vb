@@ -233,6 +233,18 @@ Module mdl_Globals
     End Function
 
     ''' <summary>
+    ''' Enables or disables the controls of a tool window but not the window itself, which then
+    ''' holds the focus: a disabled window gets no key, and Escape must reach its KeyDown to stop a
+    ''' run.
+    ''' </summary>
+    Public Sub EnableFormControls(ByVal frmForm As Form, ByVal blnEnabled As Boolean)
+        For Each ctlItem As Control In frmForm.Controls
+            ctlItem.Enabled = blnEnabled
+        Next
+        If Not blnEnabled Then frmForm.Focus()
+    End Sub
+
+    ''' <summary>
     ''' Disposes the picture a box showed before a new one was set, unless it is still shown or is
     ''' the shared user placeholder.
     ''' </summary>

@@ -155,6 +155,13 @@ Public Class ToolsTests
             Assert.Equal(lstBefore(i).Rows.Count, dtAfter.Rows.Count)
             Assert.Equal(lstBefore(i).Rows(0).ItemArray, dtAfter.Rows(0).ItemArray)
         Next
+
+        ' A damaged backup file ends in an error message, and the tool can be used again.
+        Dim strDamaged As String = IO.Path.Combine(TestDb.Folder, "damaged.ceb")
+        IO.File.WriteAllBytes(strDamaged, Text.Encoding.ASCII.GetBytes("CEB" & New String(Chr(0), 3) & "dnot zlib data"))
+        lstSeen = Restore(dlg, strDamaged, DialogResult.OK)
+        Assert.StartsWith("Error!: An Error Occured While Opening A File", lstSeen(lstSeen.Count - 1))
+        Assert.True(dlg.btn_YedektenGeriYukle.Enabled)
         dlg.Close()
         frm.Dispose()
     End Sub
