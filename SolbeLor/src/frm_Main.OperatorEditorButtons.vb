@@ -10,12 +10,13 @@ Partial Public Class frm_Main
         InsertRowsToPrefixTable()
     End Sub
     ''' <summary>
-    ''' Only Yes saves. No and Cancel both leave the prefix list and the edit flags as they are.
+    ''' Only Yes saves. No and Cancel, or a save that fails, leave the prefix list and the edit flags
+    ''' as they are.
     ''' </summary>
     Private Sub cmdSave_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdSave.Click
         Dim strPrefixDestination As String
         If MessageBox.Show(myDictionary("SaveChanges"), "", MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
-            SavePrefixList()
+            If Not SavePrefixList() Then Exit Sub
             mblnGridEditMode = False
             mblnOperatorEditMode = False
             mblnCellEditMode = False

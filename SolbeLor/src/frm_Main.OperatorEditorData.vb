@@ -241,7 +241,8 @@ NextPrefix:
                 ' columns defined by GridHeader1.
                 strPrefixHeader = Join(s, vbTab)
                 .AddItem(strPrefixHeader)
-                .RowData(intRow) = PrefixListView.Item(intRow).Item("id")
+                ' Data rows start at grid row 1, below the header row 0.
+                .RowData(intRow + 1) = PrefixListView.Item(intRow).Item("id")
             Next
             .Redraw = True
         End With
@@ -288,7 +289,11 @@ NextPrefix:
         End With
     End Sub
 
-    Private Sub SavePrefixList()
+    ''' <summary>
+    ''' Returns False when the delete or an insert fails, after telling the user; the grid keeps its
+    ''' rows, so that they can be saved again.
+    ''' </summary>
+    Private Function SavePrefixList() As Boolean
         Dim strCommand As String
         Dim oc1Command As OdbcCommand
         Dim intRowNum As Long
@@ -307,6 +312,10 @@ NextPrefix:
                 Try
                     oc1Command.ExecuteNonQuery()
                 Catch ex As Exception
+                    ErrorHandler(ex, "frm_Main->SavePrefixList")
+                    MessageBox.Show(myDictionary("An Error Occured While Deleting A Record") & vbNewLine & vbNewLine & myDictionary("Error Message:") & vbNewLine & ex.Message, _
+                        myDictionary("Error!"), MessageBoxButtons.OK, MessageBoxIcon.Error)
+                    Return False
                 End Try
 
                 For intRowNum = 1 To grdPrefix.Rows - 1
@@ -344,6 +353,10 @@ NextPrefix:
                         Try
                             oc1Command.ExecuteNonQuery()
                         Catch ex As Exception
+                            ErrorHandler(ex, "frm_Main->SavePrefixList")
+                            MessageBox.Show(myDictionary("An Error Occured While Inserting A Record") & vbNewLine & vbNewLine & myDictionary("Error Message:") & vbNewLine & ex.Message, _
+                                myDictionary("Error!"), MessageBoxButtons.OK, MessageBoxIcon.Error)
+                            Return False
                         End Try
                     End If
                 Next
@@ -366,7 +379,8 @@ NextPrefix:
 
         myAdapter = Nothing
         oc1Command = Nothing
-    End Sub
+        Return True
+    End Function
 
     Private Sub LoadChargingTable(Optional ByVal SelectedRow As Integer = -1, Optional ByVal SelectedCol As Integer = -1)
         Dim dtsPrefixView As New DataView(dtsPrefix.Tables(0))

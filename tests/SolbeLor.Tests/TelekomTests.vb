@@ -116,6 +116,19 @@ Public Class TelekomTests
         ' The grid is reloaded from the database.
         Assert.Equal(3, frm.grdPrefix.Rows)
         Assert.Equal("0.25", Cell(frm.grdPrefix, 1, 5))
+        ' Each data row carries its own id, from grid row 1 on.
+        Assert.Equal(CLng(TestDb.Scalar("SELECT id FROM blPrefix WHERE prefix = '0212'")), CLng(frm.grdPrefix.RowData(1)))
+
+        ' A save that the database refuses, first at the delete of the old rows, then at the insert
+        ' of a row, is reported and not called successful.
+        For Each strTrigger As String In New String() {"BEFORE DELETE ON blPrefix", "BEFORE INSERT ON blPrefix WHEN NEW.prefix = '0312'"}
+            TestDb.Execute("CREATE TRIGGER refuse " & strTrigger & " BEGIN SELECT RAISE(ABORT, 'refused'); END")
+            lstSeen = TestApp.WithDialogs(Sub() TestApp.CallMember(frm, "cmdSave_Click", frm.cmdSave, EventArgs.Empty), TestApp.Answer(DialogResult.Yes))
+            TestDb.Execute("DROP TRIGGER refuse")
+            Assert.Equal(2, lstSeen.Count)
+            Assert.StartsWith("Error!: An Error Occured While", lstSeen(1))
+        Next
+        Assert.Equal(1L, CLng(TestDb.Scalar("SELECT COUNT(*) FROM blPrefix")))
         frm.Dispose()
     End Sub
 
