@@ -144,18 +144,20 @@ Partial Public Class frm_Main
          For intIDX = 0 To UBound(strIDs)
             If strIDs(intIDX) = resultReader(0) Then Exit For
          Next
-         ' Appending "" turns a DBNull into an empty string, which Val reads as 0.
+         ' Appending "" (Convert.ToString for the cost) turns a DBNull into an empty string, which
+         ' Val reads as 0. The cost's text has a dot, the only decimal separator that Val reads.
          strAllDirection(intIDX, 0, 0) = Val((resultReader(1) & ""))
-         strAllDirection(intIDX, 0, 1) = Val((resultReader(2) & ""))
+         strAllDirection(intIDX, 0, 1) = Val(Convert.ToString(resultReader(2), System.Globalization.CultureInfo.InvariantCulture))
          ' The cost is written into the SQL text as a literal, so a comma decimal separator from
          ' the current culture is switched to a dot. For example, 12,5 becomes 12.5; without the
          ' switch, the comma would split the value into two columns.
          strAllDirection(intIDX, 0, 1) = strAllDirection(intIDX, 0, 1).Replace(",", ".")
          strAllDirection(intIDX, 0, 2) = Val((resultReader(3) & ""))
          ' Running totals build up across all four category queries and feed the totals slot 4.
-         intToplams(intIDX) += resultReader(1)
-         dblToplams(intIDX) += resultReader(2)
-         intTSurelers(intIDX) += resultReader(3)
+         ' They add the values read above, so a NULL sum adds 0.
+         intToplams(intIDX) += Val(strAllDirection(intIDX, 0, 0))
+         dblToplams(intIDX) += Val(strAllDirection(intIDX, 0, 1))
+         intTSurelers(intIDX) += Val(strAllDirection(intIDX, 0, 2))
       Loop
       resultReader.Close()
 
@@ -180,12 +182,12 @@ Partial Public Class frm_Main
             If strIDs(intIDX) = resultReader(0) Then Exit For
          Next
          strAllDirection(intIDX, 1, 0) = Val((resultReader(1) & ""))
-         strAllDirection(intIDX, 1, 1) = Val((resultReader(2) & ""))
+         strAllDirection(intIDX, 1, 1) = Val(Convert.ToString(resultReader(2), System.Globalization.CultureInfo.InvariantCulture))
          strAllDirection(intIDX, 1, 1) = strAllDirection(intIDX, 1, 1).Replace(",", ".")
          strAllDirection(intIDX, 1, 2) = Val((resultReader(3) & ""))
-         intToplams(intIDX) += resultReader(1)
-         dblToplams(intIDX) += resultReader(2)
-         intTSurelers(intIDX) += resultReader(3)
+         intToplams(intIDX) += Val(strAllDirection(intIDX, 1, 0))
+         dblToplams(intIDX) += Val(strAllDirection(intIDX, 1, 1))
+         intTSurelers(intIDX) += Val(strAllDirection(intIDX, 1, 2))
       Loop
       resultReader.Close()
 
@@ -210,12 +212,12 @@ Partial Public Class frm_Main
             If strIDs(intIDX) = resultReader(0) Then Exit For
          Next
          strAllDirection(intIDX, 2, 0) = Val((resultReader(1) & ""))
-         strAllDirection(intIDX, 2, 1) = Val((resultReader(2) & ""))
+         strAllDirection(intIDX, 2, 1) = Val(Convert.ToString(resultReader(2), System.Globalization.CultureInfo.InvariantCulture))
          strAllDirection(intIDX, 2, 1) = strAllDirection(intIDX, 2, 1).Replace(",", ".")
          strAllDirection(intIDX, 2, 2) = Val((resultReader(3) & ""))
-         intToplams(intIDX) += resultReader(1)
-         dblToplams(intIDX) += resultReader(2)
-         intTSurelers(intIDX) += resultReader(3)
+         intToplams(intIDX) += Val(strAllDirection(intIDX, 2, 0))
+         dblToplams(intIDX) += Val(strAllDirection(intIDX, 2, 1))
+         intTSurelers(intIDX) += Val(strAllDirection(intIDX, 2, 2))
       Loop
       resultReader.Close()
 
@@ -240,12 +242,12 @@ Partial Public Class frm_Main
             If strIDs(intIDX) = resultReader(0) Then Exit For
          Next
          strAllDirection(intIDX, 3, 0) = Val((resultReader(1) & ""))
-         strAllDirection(intIDX, 3, 1) = Val((resultReader(2) & ""))
+         strAllDirection(intIDX, 3, 1) = Val(Convert.ToString(resultReader(2), System.Globalization.CultureInfo.InvariantCulture))
          strAllDirection(intIDX, 3, 1) = strAllDirection(intIDX, 3, 1).Replace(",", ".")
          strAllDirection(intIDX, 3, 2) = Val((resultReader(3) & ""))
-         intToplams(intIDX) += resultReader(1)
-         dblToplams(intIDX) += resultReader(2)
-         intTSurelers(intIDX) += resultReader(3)
+         intToplams(intIDX) += Val(strAllDirection(intIDX, 3, 0))
+         dblToplams(intIDX) += Val(strAllDirection(intIDX, 3, 1))
+         intTSurelers(intIDX) += Val(strAllDirection(intIDX, 3, 2))
       Loop
       resultReader.Close()
 

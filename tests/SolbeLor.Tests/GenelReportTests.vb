@@ -159,7 +159,7 @@ Public Class GenelReportTests
     Public Sub CallTypeRatiosCountEachType()
         Dim frm As frm_Main = StartCompany()
         SetMarch(frm.dtp_Rapor8_Tarih1, frm.dtp_Rapor8_Tarih2)
-        Dim dtRows As DataTable = RunReport(frm, frm.btn_Genel_Rapor8_RaporAl, "Call Ratios By Call Type", "Call Direction: Incoming+Outgoing")
+        Dim dtRows As DataTable = TestApp.WithDecimalComma(Function() RunReport(frm, frm.btn_Genel_Rapor8_RaporAl, "Call Ratios By Call Type", "Call Direction: Incoming+Outgoing"))
         Assert.IsType(Of rpt_Genel_AramaYonuOranRaporu)(rptGlobalReport)
         Assert.Equal(8, dtRows.Rows.Count)
         dtRows.DefaultView.Sort = "isimsoyad"
@@ -185,7 +185,7 @@ Public Class GenelReportTests
     Public Sub BriefReportGivesEachUserTheCategoriesAndTotals()
         Dim frm As frm_Main = StartCompany()
         SetMarch(frm.dtp_Rapor11_Tarih1, frm.dtp_Rapor11_Tarih2)
-        Dim dtRows As DataTable = RunReport(frm, frm.btn_Genel_Rapor11_RaporAl, "Brief Report", "Call Direction: Incoming+Outgoing")
+        Dim dtRows As DataTable = TestApp.WithDecimalComma(Function() RunReport(frm, frm.btn_Genel_Rapor11_RaporAl, "Brief Report", "Call Direction: Incoming+Outgoing"))
         Assert.IsType(Of rpt_Genel_OzetRapor)(rptGlobalReport)
         ' Local, long distance, international, mobile, total: number, cost, seconds each.
         Assert.Equal("Departman Harici Kullanıcılar|Bob Byte|0|0|0|0|0|0|1|7.25|30|1|3|120|2|10.25|150 / " & _

@@ -63,6 +63,17 @@ Public Module TestApp
         Return lstSeen
     End Function
 
+    ''' <summary>Runs a job as on a machine whose decimal separator is a comma (German).</summary>
+    Public Function WithDecimalComma(Of T)(ByVal fnJob As Func(Of T)) As T
+        Dim ciBefore As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("de-DE")
+        Try
+            Return fnJob()
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = ciBefore
+        End Try
+    End Function
+
     ''' <summary>The title of a window, and the message of a message box.</summary>
     Public Function DialogText(ByVal frm As Form) As String
         Dim fi As Reflection.FieldInfo = frm.GetType().GetField("msgbox_text", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
