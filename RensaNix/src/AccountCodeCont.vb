@@ -7,9 +7,12 @@ Public Class AccountCodeCont
         InitializeComponent()
     End Sub
 
+    Private intBar As Integer = 0
+
     Private Sub AccountCodeCont_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        ' Load runs when the tile is first shown, so a Bar width set before that is reset to zero.
-        pic_Bar.Width = 0
+        ' Load runs when the tile is first shown; the bar takes the width that Bar set before, or
+        ' none.
+        pic_Bar.Width = intBar
     End Sub
 
 #Region "Custom Events"
@@ -70,9 +73,7 @@ Public Class AccountCodeCont
 
     Public Property Percent() As String
         Get
-            ' Returns the label text without its first character, so it does not echo what the
-            ' setter stored; an empty label makes Substring(1) throw.
-            Return lbl_YuzdeOran.Text.Substring(1)
+            Return lbl_YuzdeOran.Text
         End Get
         Set(ByVal Value As String)
             lbl_YuzdeOran.Text = Value
@@ -98,6 +99,7 @@ Public Class AccountCodeCont
             Return pic_Bar.Width
         End Get
         Set(ByVal Value As Integer)
+            intBar = Value
             pic_Bar.Width = Value
         End Set
     End Property

@@ -11,10 +11,11 @@ Partial Public Class InternalCont
     End Sub
 
     Public intCount As Integer = 0
+    Private intBar As Integer = 0
 
     Private Sub InternalCont_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        ' Any Bar width set before the control loads is reset to empty here.
-        pic_Bar.Width = 0
+        ' The bar takes the width that Bar set before the control loaded, or none.
+        pic_Bar.Width = intBar
     End Sub
 
     Public Property PhoneIcon() As System.Drawing.Image
@@ -60,9 +61,7 @@ Partial Public Class InternalCont
 
     Public Property Percent() As String
         Get
-            ' The setter stores the text unchanged, so reading it drops the first character, e.g.
-            ' "0,00" reads as ",00".
-            Return lbl_YuzdeOran.Text.Substring(1)
+            Return lbl_YuzdeOran.Text
         End Get
         Set(ByVal Value As String)
             lbl_YuzdeOran.Text = Value
@@ -84,6 +83,7 @@ Partial Public Class InternalCont
     ''' </summary>
     Public Property Bar() As Integer
         Set(ByVal Value As Integer)
+            intBar = Value
             pic_Bar.Width = Value
         End Set
         Get

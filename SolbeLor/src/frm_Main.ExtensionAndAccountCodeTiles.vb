@@ -174,8 +174,6 @@ Partial Public Class frm_Main
         ctlTile.Counter = intCalls
         ctlTile.Percent = Format(dblPercent, "0.00")
         ctlTile.Bar = CInt(dblPercent)
-        ' The tile empties its bar when it loads, that is when its panel is first shown.
-        AddHandler CType(ctlTile, UserControl).Load, Sub(sender As Object, e As EventArgs) sender.Bar = CInt(dblPercent)
         ctlTile.StatusIcon = IIf(intCalls > 0, imgDahiliYesil, imgDahiliKırmızı)
         ctlTile.Location = New Point(10 + (intIndex Mod 4) * 170, 10 + (intIndex \ 4) * 100)
         pnlTiles.Controls.Add(ctlTile)

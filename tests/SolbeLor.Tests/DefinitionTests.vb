@@ -239,7 +239,12 @@ Public Class DefinitionTests
         TestDb.Reset()
         TestDb.Execute("INSERT INTO usr_main (usr_name, usr_lastname) VALUES ('Ada', 'Lovelace')")
         TestDb.Execute("INSERT INTO acc_main (accountcode) VALUES ('7001')")
+        TestDb.AddCall(Today, "00:01:00", "201", "T1", "02161234567", 1, 0, "7001")
         Dim frm As frm_Main = TestApp.StartMainForm()
+        ' The tile's bar keeps its width when the tile loads, and its percent reads as it was set.
+        Dim ctlTile As RensaNix.AccountCodeCont = frm.pnl_KullaniciKodlari_Top.Controls(0)
+        TestApp.CallMember(ctlTile, "OnLoad", EventArgs.Empty)
+        Assert.Equal("100|" & Format(100, "0.00"), ctlTile.Bar & "|" & ctlTile.Percent)
 
         Dim lstSaved = TestApp.WithDialogs(Sub() TestApp.CallMember(frm.pnl_KullaniciKodlari_Top.Controls(0), "EditAccountCode_ButtonClick", Nothing, EventArgs.Empty),
             Fill(Of frm_AccountCodeDuzenleme)(Sub(dlg)
@@ -323,7 +328,7 @@ Public Class DefinitionTests
         frm.pnl_Dahililer_Top.Controls.CopyTo(ctlTiles, 0)
         Assert.Equal(3, frm.pnl_Dahililer_Top.Controls.Count)
         Assert.Equal({"201|Ada Lovelace|3|75|2", "202|-None-|0|0|3", "203|-None-|1|25|1"}, Array.ConvertAll(ctlTiles, Function(c) c.Internal & "|" & c.User & "|" & c.Counter & "|" & c.Bar & "|" & CStr(c.Tag)))
-        Assert.Equal(Format(75, "0.00"), CType(TestApp.GetField(ctlTiles(0), "_lbl_YuzdeOran"), Label).Text)
+        Assert.Equal(Format(75, "0.00"), ctlTiles(0).Percent)
         Assert.Same(imgDahiliAnalog, ctlTiles(0).PhoneIcon)
         Assert.Same(imgDahiliTelsiz, ctlTiles(2).PhoneIcon)
         Assert.Same(imgDahiliYesil, ctlTiles(0).StatusIcon)
