@@ -48,8 +48,8 @@ Public Class MultiChart
         Public ColorOfPoints As Color = Drawing.Color.Blue
         ''' <summary>
         ''' The upper bound is 256, so there are 257 slots. The constructor fills 0 to 255 and
-        ''' leaves slot 256 unset. OnPaint indexes this array by point position when MultiColor is
-        ''' on.
+        ''' leaves slot 256 unset. OnPaint indexes this array by point position modulo 256 when
+        ''' MultiColor is on, so the colours repeat after 256 points.
         ''' </summary>
         Public ColorOfElement(256) As Color
         Public ColorOfLine As Color = Drawing.Color.Red
@@ -84,7 +84,7 @@ Public Class MultiChart
         End Sub
 
         Public Sub AddPoint(ByVal x As Integer, ByVal y As Integer)
-            Me.Points.Add(New MultiChart.clsPoint2d(x, y))
+            Me.Points.Add(New MultiChart.clsPoint2d(x, y), , InsertIndex(x))
             Me.SortPoints()
             Me.CalculateBounds()
         End Sub
@@ -93,25 +93,25 @@ Public Class MultiChart
             ' Collection.Add throws when the key is already used. The point is then added without
             ' a key, so a duplicate id still adds the point.
             Try
-                Me.Points.Add(New MultiChart.clsPoint2d(x, y), id)
+                Me.Points.Add(New MultiChart.clsPoint2d(x, y), id, InsertIndex(x))
             Catch ex As Exception
-                Me.Points.Add(New MultiChart.clsPoint2d(x, y))
+                Me.Points.Add(New MultiChart.clsPoint2d(x, y), , InsertIndex(x))
             End Try
             Me.SortPoints()
             Me.CalculateBounds()
         End Sub
 
         Public Sub AddPoint(ByVal x As Integer, ByVal y As Integer, ByVal lblX As String, ByVal lblY As String)
-            Me.Points.Add(New MultiChart.clsPoint2d(x, y, lblX, lblY))
+            Me.Points.Add(New MultiChart.clsPoint2d(x, y, lblX, lblY), , InsertIndex(x))
             Me.SortPoints()
             Me.CalculateBounds()
         End Sub
 
         Public Sub AddPoint(ByVal x As Integer, ByVal y As Integer, ByVal lblX As String, ByVal lblY As String, ByVal id As String)
             Try
-                Me.Points.Add(New MultiChart.clsPoint2d(x, y, lblX, lblY), id)
+                Me.Points.Add(New MultiChart.clsPoint2d(x, y, lblX, lblY), id, InsertIndex(x))
             Catch ex As Exception
-                Me.Points.Add(New MultiChart.clsPoint2d(x, y, lblX, lblY))
+                Me.Points.Add(New MultiChart.clsPoint2d(x, y, lblX, lblY), , InsertIndex(x))
             End Try
             Me.SortPoints()
             Me.CalculateBounds()
@@ -127,8 +127,7 @@ Public Class MultiChart
         End Sub
 
         ''' <summary>
-        ''' The given objects are added without keys and are not copied. SortPoints may then swap
-        ''' values inside them.
+        ''' The given objects are added without keys and are not copied, each in its place by X.
         ''' </summary>
         Public Sub AddPoints(ByVal pnts As Collection)
             Dim i As Integer
@@ -136,7 +135,7 @@ Public Class MultiChart
             If (pnts.Count <> 0) Then
                 For i = 1 To pnts.Count()
                     p = CType(pnts(i), MultiChart.clsPoint2d)
-                    Me.Points.Add(p)
+                    Me.Points.Add(p, , InsertIndex(p.X))
                 Next
                 Me.SortPoints()
                 Me.CalculateBounds()
@@ -145,20 +144,33 @@ Public Class MultiChart
 
         ''' <summary>
         ''' Copies the bounds computed from the current points into the visible range and replaces
-        ''' any range set by hand.
+        ''' any range set by hand. Where all points share one X or one Y, the range reaches one
+        ''' below it, so that OnPaint does not divide by zero.
         ''' </summary>
         Public Sub SetDefaultBounds()
             Me.MinX = Me.OrgMinX
             Me.MaxX = Me.OrgMaxX
             Me.MinY = Me.OrgMinY
             Me.MaxY = Me.OrgMaxY
+            If Me.MinX = Me.MaxX Then Me.MinX = Me.MaxX - 1
+            If Me.MinY = Me.MaxY Then Me.MinY = Me.MaxY - 1
         End Sub
 
         ''' <summary>
+        ''' The position of the first point with an X greater than x, where a point at x goes to
+        ''' keep the points sorted by X; Nothing, which adds it at the end, when there is none.
+        ''' </summary>
+        Private Function InsertIndex(ByVal x As Long) As Object
+            For i As Integer = 1 To Me.Points.Count
+                If CType(Me.Points(i), MultiChart.clsPoint2d).X > x Then Return i
+            Next
+            Return Nothing
+        End Function
+
+        ''' <summary>
         ''' Bubble sort by X, ascending. A swap exchanges the X, Y and label values between the two
-        ''' point objects and leaves the objects where they are. A key given to AddPoint therefore
-        ''' finds whatever values were moved into that object, and objects passed to AddPoints can
-        ''' have their values rewritten.
+        ''' point objects and leaves the objects where they are. The adds put each point in its
+        ''' place by X, so nothing is swapped unless a point's X was changed afterwards.
         ''' </summary>
         Private Sub SortPoints()
             Dim i As Integer
@@ -195,7 +207,7 @@ Public Class MultiChart
         ''' <summary>
         ''' Only the Org* bounds are updated here. MinX, MaxX, MinY and MaxY change only through
         ''' SetDefaultBounds or direct assignment. OnPaint divides by MaxX - MinX and MaxY - MinY,
-        ''' so those pairs must differ before painting.
+        ''' so those pairs must differ before painting; SetDefaultBounds makes them differ.
         ''' </summary>
         Private Sub CalculateBounds()
             If (Me.Points.Count <> 0) Then
@@ -317,11 +329,11 @@ Public Class MultiChart
                                 For i = CInt(curChart.MinX) To CInt(curChart.MaxX) Step CInt(curChart.StepX) 'drawing X axis numbering
                                     ' Font size is 1/30 of the plot height in points. Height 400
                                     ' with PercentOfPaddingV 10 gives 12.
-                                    e.Graphics.DrawString(CInt(i).ToString, New Font("Times New Roman", ctrV * (100 - curChart.PercentOfPaddingV) / 3000), New SolidBrush(curChart.ColorOfNumbers), CSng(ctrH * (curChart.PercentOfPaddingH / 100) + (i / (curChart.MaxX - curChart.MinX) * ctrH * (100 - (curChart.PercentOfPaddingH * 1.5)) / 100) - CInt(i).ToString.Length * (ctrV * (100 - curChart.PercentOfPaddingV) / 3000) / 2), CSng(ctrV * (100 - curChart.PercentOfPaddingV / 1.5) / 100))
+                                    e.Graphics.DrawString(CInt(i).ToString, New Font("Times New Roman", ctrV * (100 - curChart.PercentOfPaddingV) / 3000), New SolidBrush(curChart.ColorOfNumbers), CSng(ctrH * (curChart.PercentOfPaddingH / 100) + ((i - curChart.MinX) / (curChart.MaxX - curChart.MinX) * ctrH * (100 - (curChart.PercentOfPaddingH * 1.5)) / 100) - CInt(i).ToString.Length * (ctrV * (100 - curChart.PercentOfPaddingV) / 3000) / 2), CSng(ctrV * (100 - curChart.PercentOfPaddingV / 1.5) / 100))
                                     ' The line at MinX is skipped because the axis already
                                     ' occupies it.
                                     If curChart.ShowGrid And i > curChart.MinX Then
-                                        e.Graphics.DrawLine(New Pen(curChart.ColorOfGrid), New Point(CInt(ctrH * (curChart.PercentOfPaddingH / 100) + (i / (curChart.MaxX - curChart.MinX) * ctrH * (100 - (curChart.PercentOfPaddingH * 1.5)) / 100)), CInt(ctrV * curChart.PercentOfPaddingV / 1.5 / 100)), New Point(CInt(ctrH * (curChart.PercentOfPaddingH / 100) + (i / (curChart.MaxX - curChart.MinX) * ctrH * (100 - (curChart.PercentOfPaddingH * 1.5)) / 100)), CInt(ctrV * (100 - curChart.PercentOfPaddingV) / 100)))
+                                        e.Graphics.DrawLine(New Pen(curChart.ColorOfGrid), New Point(CInt(ctrH * (curChart.PercentOfPaddingH / 100) + ((i - curChart.MinX) / (curChart.MaxX - curChart.MinX) * ctrH * (100 - (curChart.PercentOfPaddingH * 1.5)) / 100)), CInt(ctrV * curChart.PercentOfPaddingV / 1.5 / 100)), New Point(CInt(ctrH * (curChart.PercentOfPaddingH / 100) + ((i - curChart.MinX) / (curChart.MaxX - curChart.MinX) * ctrH * (100 - (curChart.PercentOfPaddingH * 1.5)) / 100)), CInt(ctrV * (100 - curChart.PercentOfPaddingV) / 100)))
                                     End If
                                 Next
 
@@ -341,10 +353,10 @@ Public Class MultiChart
                                     ' a bar chart with the same point count and padding.
                                     curvePoints(i - 1).X = CSng(ctrH * (curChart.PercentOfPaddingH / 100) + (((i - 1) / curChart.Points.Count()) * ctrH * (100 - curChart.PercentOfPaddingH * 1.5) / 100) + ctrH * (100 - curChart.PercentOfPaddingH) / 100 / curChart.Points.Count / 4 + 1)
                                 Else
-                                    ' Uses X itself, not X - MinX, as the fraction of the range.
-                                    ' For example, width 400, PercentOfPaddingH 5, MinX 0, MaxX 10
-                                    ' and X = 5 give 20 + 0.5 * 370 + 1 = 206.
-                                    curvePoints(i - 1).X = CSng(ctrH * (curChart.PercentOfPaddingH / 100) + ((points(0).X / (curChart.MaxX - curChart.MinX)) * ctrH * ((100 - curChart.PercentOfPaddingH * 1.5) / 100)) + 1)
+                                    ' Uses X - MinX as the fraction of the range. For example,
+                                    ' width 400, PercentOfPaddingH 5, MinX 0, MaxX 10 and X = 5
+                                    ' give 20 + 0.5 * 370 + 1 = 206.
+                                    curvePoints(i - 1).X = CSng(ctrH * (curChart.PercentOfPaddingH / 100) + (((points(0).X - curChart.MinX) / (curChart.MaxX - curChart.MinX)) * ctrH * ((100 - curChart.PercentOfPaddingH * 1.5) / 100)) + 1)
                                 End If
                                 curvePoints(i - 1).Y = CSng(ctrV * (curChart.PercentOfPaddingV / 1.4 / 100) + ((curChart.MaxY - points(0).Y) / (curChart.MaxY - curChart.MinY) * ctrV * (100 - curChart.PercentOfPaddingV * 1.7) / 100) - 1)
                             Next
@@ -355,7 +367,7 @@ Public Class MultiChart
                             If curChart.ShowPoints Then
                                 For i = 0 To UBound(curvePoints)
                                     If curChart.MultiColor Then
-                                        p = curChart.ColorOfElement(i)
+                                        p = curChart.ColorOfElement(i Mod 256)
                                     Else
                                         p = curChart.ColorOfPoints
                                     End If
@@ -367,7 +379,7 @@ Public Class MultiChart
                                     e.Graphics.DrawLine(New Pen(curChart.ColorOfLine, pth), New Point(CInt(curvePoints(i).X), CInt(curvePoints(i).Y)), New Point(CInt(curvePoints(i + 1).X), CInt(curvePoints(i + 1).Y)))
                                 Next
                             End If
-                            If curChart.ShowCurves Then
+                            If curChart.ShowCurves And UBound(curvePoints) > 0 Then
                                 e.Graphics.DrawCurve(New Pen(curChart.ColorOfCurve, pth), curvePoints)
                             End If
 
@@ -417,7 +429,7 @@ Public Class MultiChart
                             End If
                             For i = 0 To UBound(curvePoints)
                                 If curChart.MultiColor Then
-                                    p = curChart.ColorOfElement(i)
+                                    p = curChart.ColorOfElement(i Mod 256)
                                 Else
                                     p = curChart.ColorOfPoints
                                 End If
@@ -492,7 +504,7 @@ Public Class MultiChart
         Next
         For i = 0 To intCount - 1
             If curChart.MultiColor Then
-                p = curChart.ColorOfElement(i)
+                p = curChart.ColorOfElement(i Mod 256)
             Else
                 p = curChart.ColorOfPoints
             End If
@@ -551,7 +563,7 @@ Public Class MultiChart
             sngStart = -90
             For i = 1 To curChart.Points.Count
                 If curChart.MultiColor Then
-                    p = curChart.ColorOfElement(i - 1)
+                    p = curChart.ColorOfElement((i - 1) Mod 256)
                 Else
                     p = curChart.ColorOfPoints
                 End If

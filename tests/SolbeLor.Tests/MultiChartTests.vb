@@ -58,6 +58,55 @@ Public Class MultiChartTests
         Assert.True(Has(bmp, Element(mct, 2)))
     End Sub
 
+    ''' <summary>
+    ''' X runs from 100 to 110, the points added out of order: each keeps its own values under its
+    ''' key and in the caller's objects, and the points and the grid line at X = 105 (halfway, at
+    ''' 20 + 0.5 * 370) stand inside the plot.
+    ''' </summary>
+    <Fact>
+    Public Sub LineChartPlacesItsPointsAndGridByXFromMinX()
+        Dim mct As New MultiChart.MultiChart
+        mct.Size = New Size(400, 300)
+        Dim c As New MultiChart.MultiChart.clsChart
+        Dim pnts As New Collection
+        pnts.Add(New MultiChart.MultiChart.clsPoint2d(110, 20))
+        pnts.Add(New MultiChart.MultiChart.clsPoint2d(100, 10))
+        c.AddPoints(pnts)
+        c.AddPoint(105, 15, "middle")
+        c.AddPoint(102, 12, "early")
+        Assert.Equal(110L, CType(pnts(1), MultiChart.MultiChart.clsPoint2d).X)
+        Assert.Equal(15L, CType(c.Points("middle"), MultiChart.MultiChart.clsPoint2d).Y)
+        c.SetDefaultBounds()
+        c.MinY = 0
+        mct.Chart.Add(c)
+        Dim bmp As Bitmap = Draw(mct)
+        For i As Integer = 0 To 3
+            Assert.True(Has(bmp, Element(mct, i)))
+        Next
+        Dim intGrid As Integer = 0
+        For y As Integer = 0 To bmp.Height - 1
+            If bmp.GetPixel(205, y).ToArgb = c.ColorOfGrid.ToArgb Then intGrid += 1
+        Next
+        Assert.True(intGrid > 100)
+    End Sub
+
+    ''' <summary>
+    ''' A line chart of one point (one X and one Y value), and a bar chart of more points than there
+    ''' are colours, which then repeat.
+    ''' </summary>
+    <Fact>
+    Public Sub ChartsOfOnePointOrOfMoreThan256PointsAreDrawn()
+        Dim mct As MultiChart.MultiChart = NewChart(MultiChart.MultiChart.clsChart.ChartTypes.Line, 7)
+        CType(mct.Chart(1), MultiChart.MultiChart.clsChart).SetDefaultBounds()
+        Assert.True(Has(Draw(mct), Element(mct, 0)))
+        Dim intValues(257) As Integer
+        For i As Integer = 0 To 257
+            intValues(i) = 10
+        Next
+        mct = NewChart(MultiChart.MultiChart.clsChart.ChartTypes.Bar, intValues)
+        Assert.True(Has(Draw(mct), Element(mct, 1)))
+    End Sub
+
     <Fact>
     Public Sub AreaChartFillsASliceOfEachPointInItsColour()
         Dim mct As MultiChart.MultiChart = NewChart(MultiChart.MultiChart.clsChart.ChartTypes.Area, 10, 40, 20)
