@@ -10,8 +10,8 @@ Partial Public Class frm_Main
         InsertRowsToPrefixTable()
     End Sub
     ''' <summary>
-    ''' Only Yes saves. No and Cancel, or a save that fails, leave the prefix list and the edit flags
-    ''' as they are.
+    ''' Only Yes saves. No and Cancel, or a save that fails, leave the prefix list and the edit
+    ''' flags as they are.
     ''' </summary>
     Private Sub cmdSave_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdSave.Click
         Dim strPrefixDestination As String

@@ -795,8 +795,9 @@ Abort_Backup:
                 End If
             End If
         Catch err As Exception
-            ' A file that cannot be opened or read, or whose content is damaged, ends the restore here
-            ' with a message; Abort_Restore below undoes what was written and enables the controls again.
+            ' A file that cannot be opened or read, or whose content is damaged, ends the restore
+            ' here with a message; Abort_Restore below undoes what was written and enables the
+            ' controls again.
             ErrorHandler(err, "frm_YedeklemeAraci->btn_YedektenGeriYukle_Click")
             MessageBox.Show(myDictionary("An Error Occured While Opening A File") & vbCrLf & vbCrLf & _
                 myDictionary("Error Message:") & vbCrLf & err.Message, myDictionary("Error!"), MessageBoxButtons.OK, MessageBoxIcon.Error)
