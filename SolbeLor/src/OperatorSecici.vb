@@ -432,12 +432,12 @@ Public Class OperatorSecici
                 odr = odc.ExecuteReader
 
                 If odr.Read Then
-                    ' Concatenating with Nothing (Convert.ToString for the cost) turns the DBNull
-                    ' that SUM returns for no matching rows into "", which Val reads as 0. Val
-                    ' always uses "." as the decimal separator, which the cost's text has.
-                    CType(colDirections.Item(k), clsDirections).Mevcut = FormatNumber(Val(Convert.ToString(odr.Item("sumCost"), System.Globalization.CultureInfo.InvariantCulture)), 2, TriState.True, TriState.False, TriState.True)
+                    ' Concatenating with Nothing turns the DBNull that SUM returns for no matching
+                    ' rows into "", which Val reads as 0; ValInvariant reads the cost the same way,
+                    ' from its text with a dot, the only decimal separator that Val reads.
+                    CType(colDirections.Item(k), clsDirections).Mevcut = FormatNumber(ValInvariant(odr.Item("sumCost")), 2, TriState.True, TriState.False, TriState.True)
                     CType(colDirections.Item(k), clsDirections).Adet = CInt(Val(odr.Item("cntNumber") & Nothing))
-                    sngGenelToplam = sngGenelToplam + Val(Convert.ToString(odr.Item("sumCost"), System.Globalization.CultureInfo.InvariantCulture))
+                    sngGenelToplam = sngGenelToplam + ValInvariant(odr.Item("sumCost"))
                 End If
 
                 odr.Close()

@@ -291,9 +291,8 @@ Cikis_Gec:
         For intTip = 0 To strGenelAramaTipleri.Length - 1
             For Each objSatir As Object() In GenelRaporOku("SELECT COUNT(*), SUM(sec_log1.cost), SUM(" & strSQLTimeToSecPart & ") FROM sec_log1" & _
                 " WHERE " & strSecim & " AND (" & GetDirectionSQLEx(intTip) & ")", lstDegerler)
-                ' A type with no calls has no sums; Val reads the empty text as 0. The cost is
-                ' turned into text with a dot, the only decimal separator that Val reads.
-                lstSatirlar.Add(New Object() {myDictionary(strGenelAramaTipleri(intTip)), objSatir(0), Val(Convert.ToString(objSatir(1), System.Globalization.CultureInfo.InvariantCulture)), Val(objSatir(2) & "")})
+                ' A type with no calls has no sums, which Val and ValInvariant read as 0.
+                lstSatirlar.Add(New Object() {myDictionary(strGenelAramaTipleri(intTip)), objSatir(0), ValInvariant(objSatir(1)), Val(objSatir(2) & "")})
             Next
         Next
         GenelRaporuOlustur("btn_Genel_Rapor8_RaporAl_Click", "report_table2", "isimsoyad, toplam_adet, toplam_ucret, toplam_sure", lstSatirlar, _

@@ -144,10 +144,10 @@ Partial Public Class frm_Main
          For intIDX = 0 To UBound(strIDs)
             If strIDs(intIDX) = resultReader(0) Then Exit For
          Next
-         ' Appending "" (Convert.ToString for the cost) turns a DBNull into an empty string, which
-         ' Val reads as 0. The cost's text has a dot, the only decimal separator that Val reads.
+         ' Appending "" turns a DBNull into an empty string, which Val reads as 0; ValInvariant
+         ' reads the cost the same way, from its text with a dot.
          strAllDirection(intIDX, 0, 0) = Val((resultReader(1) & ""))
-         strAllDirection(intIDX, 0, 1) = Val(Convert.ToString(resultReader(2), System.Globalization.CultureInfo.InvariantCulture))
+         strAllDirection(intIDX, 0, 1) = ValInvariant(resultReader(2))
          ' The cost is written into the SQL text as a literal, so a comma decimal separator from
          ' the current culture is switched to a dot. For example, 12,5 becomes 12.5; without the
          ' switch, the comma would split the value into two columns.
@@ -182,7 +182,7 @@ Partial Public Class frm_Main
             If strIDs(intIDX) = resultReader(0) Then Exit For
          Next
          strAllDirection(intIDX, 1, 0) = Val((resultReader(1) & ""))
-         strAllDirection(intIDX, 1, 1) = Val(Convert.ToString(resultReader(2), System.Globalization.CultureInfo.InvariantCulture))
+         strAllDirection(intIDX, 1, 1) = ValInvariant(resultReader(2))
          strAllDirection(intIDX, 1, 1) = strAllDirection(intIDX, 1, 1).Replace(",", ".")
          strAllDirection(intIDX, 1, 2) = Val((resultReader(3) & ""))
          intToplams(intIDX) += Val(strAllDirection(intIDX, 1, 0))
@@ -212,7 +212,7 @@ Partial Public Class frm_Main
             If strIDs(intIDX) = resultReader(0) Then Exit For
          Next
          strAllDirection(intIDX, 2, 0) = Val((resultReader(1) & ""))
-         strAllDirection(intIDX, 2, 1) = Val(Convert.ToString(resultReader(2), System.Globalization.CultureInfo.InvariantCulture))
+         strAllDirection(intIDX, 2, 1) = ValInvariant(resultReader(2))
          strAllDirection(intIDX, 2, 1) = strAllDirection(intIDX, 2, 1).Replace(",", ".")
          strAllDirection(intIDX, 2, 2) = Val((resultReader(3) & ""))
          intToplams(intIDX) += Val(strAllDirection(intIDX, 2, 0))
@@ -242,7 +242,7 @@ Partial Public Class frm_Main
             If strIDs(intIDX) = resultReader(0) Then Exit For
          Next
          strAllDirection(intIDX, 3, 0) = Val((resultReader(1) & ""))
-         strAllDirection(intIDX, 3, 1) = Val(Convert.ToString(resultReader(2), System.Globalization.CultureInfo.InvariantCulture))
+         strAllDirection(intIDX, 3, 1) = ValInvariant(resultReader(2))
          strAllDirection(intIDX, 3, 1) = strAllDirection(intIDX, 3, 1).Replace(",", ".")
          strAllDirection(intIDX, 3, 2) = Val((resultReader(3) & ""))
          intToplams(intIDX) += Val(strAllDirection(intIDX, 3, 0))

@@ -233,6 +233,14 @@ Module mdl_Globals
     End Function
 
     ''' <summary>
+    ''' Reads a number that the database returned as Val does, DBNull as 0, from its text written
+    ''' with a dot, the only decimal separator that Val reads, whatever the machine's own is.
+    ''' </summary>
+    Public Function ValInvariant(ByVal objValue As Object) As Double
+        Return Val(Convert.ToString(objValue, System.Globalization.CultureInfo.InvariantCulture))
+    End Function
+
+    ''' <summary>
     ''' Enables or disables the controls of a tool window but not the window itself, which then
     ''' holds the focus: a disabled window gets no key, and Escape must reach its KeyDown to stop a
     ''' run.

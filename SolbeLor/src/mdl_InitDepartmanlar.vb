@@ -151,7 +151,7 @@ Module mdl_InitDepartmanlar
                         Case GraphType.Cost
                             ' Conversion to Long rounds to the nearest whole number with halves to
                             ' even, so fractional amounts are not charted.
-                            iCostresult = CType(Val(Convert.ToString(odbcrdr.Item(0), System.Globalization.CultureInfo.InvariantCulture)), Long)
+                            iCostresult = CType(ValInvariant(odbcrdr.Item(0)), Long)
                         Case GraphType.Duration
                             ' Seconds are shown as whole hours, e.g. 5400 s is 1.5 and rounds to
                             ' 2, while 9000 s is 2.5 and also rounds to 2.

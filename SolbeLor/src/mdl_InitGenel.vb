@@ -63,7 +63,7 @@ Module mdl_InitGenel
                             ' whole number. Fractional cost is lost, and duration is rounded to
                             ' whole hours. For example, 3723 seconds divided by 3600 is about
                             ' 1.03, which is stored as 1.
-                            dblValTemp = Val(Convert.ToString(dbrData.Item(0), System.Globalization.CultureInfo.InvariantCulture))
+                            dblValTemp = ValInvariant(dbrData.Item(0))
                         Case GraphType.Duration
                             dblValTemp = Val(dbrData.Item(0) & Nothing) / (3600)
                         Case GraphType.Amount
@@ -296,7 +296,7 @@ Module mdl_InitGenel
                 If IsNumeric(dbrData.Item(0)) Then
                     Select Case gfxGenel_Departman
                         Case GraphType.Cost
-                            dblValTemp = Val(Convert.ToString(dbrData.Item(0), System.Globalization.CultureInfo.InvariantCulture))
+                            dblValTemp = ValInvariant(dbrData.Item(0))
                         Case GraphType.Duration
                             dblValTemp = Val(dbrData.Item(0) & Nothing) / 3600
                         Case GraphType.Amount
@@ -488,7 +488,7 @@ Module mdl_InitGenel
                 If IsNumeric(dbrData.Item(0)) Then
                     Select Case gfxGenel_Kullanici
                         Case GraphType.Cost
-                            dblValTemp = Val(Convert.ToString(dbrData.Item(0), System.Globalization.CultureInfo.InvariantCulture))
+                            dblValTemp = ValInvariant(dbrData.Item(0))
                         Case GraphType.Duration
                             dblValTemp = Val(dbrData.Item(0) & Nothing) / 3600
                         Case GraphType.Amount

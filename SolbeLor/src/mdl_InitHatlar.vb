@@ -75,7 +75,7 @@ Module mdl_InitHatlar
                 If IsNumeric(odrSQLResult(0)) Then
                     Select Case gfxHatlar_Hat
                         Case GraphType.Cost
-                            lngValue = Val(Convert.ToString(odrSQLResult(0), System.Globalization.CultureInfo.InvariantCulture))
+                            lngValue = ValInvariant(odrSQLResult(0))
                         Case GraphType.Duration
                             ' Seconds become hours, and storing the result in a Long rounds to the
                             ' nearest whole hour with halves going to even. So 5400 s and 9000 s

@@ -107,7 +107,7 @@ Module mdl_InitKullanicilar
                     If IsNumeric(odrSQLResult(0)) Then
                         Select Case gfxKullanicilar_Kullanici
                             Case GraphType.Cost
-                                lngValue = Val(Convert.ToString(odrSQLResult(0), System.Globalization.CultureInfo.InvariantCulture))
+                                lngValue = ValInvariant(odrSQLResult(0))
                             Case GraphType.Duration
                                 ' Storing into a Long rounds to the nearest whole hour with halves
                                 ' going to even, so 5400 s gives 2.
